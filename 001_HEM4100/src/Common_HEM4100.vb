@@ -430,7 +430,7 @@ Err_Out:
     Public Function Info(ByVal inftxt As ParaSet_HEM4100.info_Text) As String
         If Language = _Language.Chinese Then
             Return ParaSet_HEM4100.info_Text_C(inftxt)
-        ElseIf Language = _Language.TraditionalChinese Then
+        ElseIf Language = _Language.TW Then
             Return ParaSet_HEM4100.info_Text_TW(inftxt)
         Else
             Return ParaSet_HEM4100.info_Text_E(inftxt)
@@ -442,7 +442,7 @@ Err_Out:
         Combo.Items.Clear()
         If Language = _Language.Chinese Then
             Combo.Items.AddRange(Str_C)
-        ElseIf Language = _Language.TraditionalChinese Then
+        ElseIf Language = _Language.TW Then
             Combo.Items.AddRange(Str_TW)
         Else
             Combo.Items.AddRange(Str_E)
@@ -766,7 +766,7 @@ Err_Out:
             HighStr = "高"
             LowStr = "低"
             ErrStr = "错误"
-        ElseIf Language = _Language.TraditionalChinese Then
+        ElseIf Language = _Language.TW Then
             OpenStr = "開路"
             HighStr = "高"
             LowStr = "低"

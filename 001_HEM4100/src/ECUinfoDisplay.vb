@@ -1,6 +1,6 @@
 Option Strict On
 Option Explicit On
-Imports NorleNixHEM.Common
+Imports SmartGenHEM.Common
 ''' <summary>
 ''' Settings dialog that maps each display check box to one bit of a configuration value.
 ''' </summary>
@@ -125,7 +125,7 @@ Public Class ECUinfoDisplay
             CheckBox18.Text = ("燃料阀位置")
             CheckBox19.Text = ("尿素液位")
             CheckBox20.Text = ("D+电压")
-        ElseIf Language = _Language.Taiwanese Then
+        ElseIf Language = _Language.TW Then
             GroupBox1.Text = "ECU資訊顯示設置"
             CheckBox0.Text = ("ECU資訊智能顯示")
             CheckBox1.Text = ("機油溫度")

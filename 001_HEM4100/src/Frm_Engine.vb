@@ -382,7 +382,7 @@ Public Class Frm_Engine
     Private Sub Linguister()
 
         ' Any language other than the two Chinese values falls through to English.
-        If Language = _Language.汉语 Then
+        If Language = _Language.Chinese Then
             GroupBox1.Text = "发动机选项"
             CheckBox1.Text = "ECU停机使能"
             Label1.Text = "发动机类型"
@@ -441,7 +441,7 @@ Public Class Frm_Engine
             GroupBox10.Text = "出水停机压力设置"
             EditConfig_18.CName = "设置值"
 
-        ElseIf Language = _Language.繁体 Then
+        ElseIf Language = _Language.TW Then
             GroupBox1.Text = "發動機選項"
             CheckBox1.Text = "ECU停機使能"
             Label1.Text = "發動機類型"

@@ -32,19 +32,19 @@ Partial Class Frm_Engine4100
         Me.Label5 = New System.Windows.Forms.Label
         Me.ComboBox2 = New System.Windows.Forms.ComboBox
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
-        Me.EditConfig_13 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_2 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_12 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_13 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_2 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_12 = New SmartGenHEM.EditConfig_
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
-        Me.EditConfig_7 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_3 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_7 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_3 = New SmartGenHEM.EditConfig_
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.CheckBox5 = New System.Windows.Forms.CheckBox
         Me.CheckBox3 = New System.Windows.Forms.CheckBox
-        Me.EditConfig_5 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_4 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_5 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_4 = New SmartGenHEM.EditConfig_
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
@@ -69,28 +69,28 @@ Partial Class Frm_Engine4100
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label23 = New System.Windows.Forms.Label
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown
-        Me.EditConfig_1 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_6 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_1 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_6 = New SmartGenHEM.EditConfig_
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
         Me.PictureBox2 = New System.Windows.Forms.PictureBox
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
-        Me.EditConfig_8 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_8 = New SmartGenHEM.EditConfig_
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
         Me.CheckBox4 = New System.Windows.Forms.CheckBox
         Me.Panel10 = New System.Windows.Forms.Panel
-        Me.EditConfig_9 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_9 = New SmartGenHEM.EditConfig_
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
         Me.GroupBox9 = New System.Windows.Forms.GroupBox
         Me.Panel11 = New System.Windows.Forms.Panel
-        Me.EditConfig_17 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_16 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_17 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_16 = New SmartGenHEM.EditConfig_
         Me.GroupBox8 = New System.Windows.Forms.GroupBox
         Me.CheckBox11 = New System.Windows.Forms.CheckBox
         Me.Panel12 = New System.Windows.Forms.Panel
-        Me.EditConfig_19 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_20 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_21 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_19 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_20 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_21 = New SmartGenHEM.EditConfig_
         Me.CheckBox0 = New System.Windows.Forms.CheckBox
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.GroupBox4.SuspendLayout()
@@ -251,7 +251,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_13.CUnit = "s"
         Me.EditConfig_13.CValue = 0
         Me.EditConfig_13.CView = "CView"
-        Me.EditConfig_13.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_13.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_13.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_13.Location = New System.Drawing.Point(10, 79)
         Me.EditConfig_13.Margin = New System.Windows.Forms.Padding(0)
@@ -275,7 +275,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_2.CUnit = "s"
         Me.EditConfig_2.CValue = 0
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_2.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(11, 22)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)
@@ -299,7 +299,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_12.CUnit = "s"
         Me.EditConfig_12.CValue = 0
         Me.EditConfig_12.CView = "CView"
-        Me.EditConfig_12.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_12.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_12.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_12.Location = New System.Drawing.Point(10, 50)
         Me.EditConfig_12.Margin = New System.Windows.Forms.Padding(0)
@@ -336,7 +336,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_7.CUnit = "s"
         Me.EditConfig_7.CValue = 0
         Me.EditConfig_7.CView = "CView"
-        Me.EditConfig_7.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_7.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_7.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_7.Location = New System.Drawing.Point(10, 27)
         Me.EditConfig_7.Margin = New System.Windows.Forms.Padding(0)
@@ -360,7 +360,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_3.CUnit = "kPa"
         Me.EditConfig_3.CValue = 0
         Me.EditConfig_3.CView = "CView"
-        Me.EditConfig_3.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_3.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_3.Location = New System.Drawing.Point(10, 55)
         Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(0)
@@ -452,7 +452,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_5.CUnit = "kPa"
         Me.EditConfig_5.CValue = 0
         Me.EditConfig_5.CView = "CView"
-        Me.EditConfig_5.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_5.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_5.Location = New System.Drawing.Point(24, 28)
         Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(0)
@@ -476,7 +476,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_4.CUnit = "%"
         Me.EditConfig_4.CValue = 0
         Me.EditConfig_4.CView = "CView"
-        Me.EditConfig_4.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_4.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_4.Location = New System.Drawing.Point(24, 2)
         Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(0)
@@ -792,7 +792,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_1.CUnit = "r/min"
         Me.EditConfig_1.CValue = 0
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_1.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(11, 112)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -816,7 +816,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_6.CUnit = "%"
         Me.EditConfig_6.CValue = 0
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_6.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(11, 140)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -884,7 +884,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_8.CUnit = ""
         Me.EditConfig_8.CValue = 0
         Me.EditConfig_8.CView = "CView"
-        Me.EditConfig_8.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_8.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_8.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_8.Location = New System.Drawing.Point(4, 2)
         Me.EditConfig_8.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -942,7 +942,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_9.CUnit = "℃"
         Me.EditConfig_9.CValue = 0
         Me.EditConfig_9.CView = "CView"
-        Me.EditConfig_9.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_9.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_9.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_9.Location = New System.Drawing.Point(-5, -1)
         Me.EditConfig_9.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -1001,7 +1001,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_17.CUnit = "s"
         Me.EditConfig_17.CValue = 0
         Me.EditConfig_17.CView = "CView"
-        Me.EditConfig_17.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_17.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_17.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_17.Location = New System.Drawing.Point(8, 31)
         Me.EditConfig_17.Margin = New System.Windows.Forms.Padding(0)
@@ -1025,7 +1025,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_16.CUnit = "s"
         Me.EditConfig_16.CValue = 0
         Me.EditConfig_16.CView = "CView"
-        Me.EditConfig_16.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_16.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_16.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_16.Location = New System.Drawing.Point(8, 2)
         Me.EditConfig_16.Margin = New System.Windows.Forms.Padding(0)
@@ -1087,7 +1087,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_19.CUnit = "s"
         Me.EditConfig_19.CValue = 0
         Me.EditConfig_19.CView = "CView"
-        Me.EditConfig_19.CViewStyle = NorleNixHEM.EditConfig_.CVType.ChooseItems
+        Me.EditConfig_19.CViewStyle = SmartGenHEM.EditConfig_.CVType.ChooseItems
         Me.EditConfig_19.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_19.Location = New System.Drawing.Point(4, 63)
         Me.EditConfig_19.Margin = New System.Windows.Forms.Padding(0)
@@ -1111,7 +1111,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_20.CUnit = "rpm"
         Me.EditConfig_20.CValue = 0
         Me.EditConfig_20.CView = "CView"
-        Me.EditConfig_20.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_20.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_20.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_20.Location = New System.Drawing.Point(5, 33)
         Me.EditConfig_20.Margin = New System.Windows.Forms.Padding(0)
@@ -1135,7 +1135,7 @@ Partial Class Frm_Engine4100
         Me.EditConfig_21.CUnit = "rpm"
         Me.EditConfig_21.CValue = 0
         Me.EditConfig_21.CView = "CView"
-        Me.EditConfig_21.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_21.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_21.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_21.Location = New System.Drawing.Point(5, 3)
         Me.EditConfig_21.Margin = New System.Windows.Forms.Padding(0)
@@ -1235,18 +1235,18 @@ Partial Class Frm_Engine4100
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
-    Friend WithEvents EditConfig_1 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_1 As SmartGenHEM.EditConfig_
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents EditConfig_4 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_5 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_6 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_4 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_5 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_6 As SmartGenHEM.EditConfig_
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
-    Friend WithEvents EditConfig_3 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_3 As SmartGenHEM.EditConfig_
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents EditConfig_2 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_2 As SmartGenHEM.EditConfig_
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
@@ -1258,8 +1258,8 @@ Partial Class Frm_Engine4100
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents EditConfig_12 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_13 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_12 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_13 As SmartGenHEM.EditConfig_
     Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
     Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
@@ -1267,8 +1267,8 @@ Partial Class Frm_Engine4100
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
     Friend WithEvents FlowLayoutPanel4 As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents CheckBox0 As System.Windows.Forms.CheckBox
-    Friend WithEvents EditConfig_7 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_8 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_7 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_8 As SmartGenHEM.EditConfig_
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
@@ -1278,17 +1278,17 @@ Partial Class Frm_Engine4100
     Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
     Friend WithEvents Panel10 As System.Windows.Forms.Panel
     Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
-    Friend WithEvents EditConfig_9 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_9 As SmartGenHEM.EditConfig_
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel11 As System.Windows.Forms.Panel
-    Friend WithEvents EditConfig_17 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_16 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_17 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_16 As SmartGenHEM.EditConfig_
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel12 As System.Windows.Forms.Panel
-    Friend WithEvents EditConfig_19 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_20 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_21 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_19 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_20 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_21 As SmartGenHEM.EditConfig_
 End Class

@@ -1,4 +1,4 @@
-Imports NorleNixHEM.Common
+Imports SmartGenHEM.Common
 
 Public Class Frm_Engine4100
     ''' <summary>
@@ -316,7 +316,7 @@ Public Class Frm_Engine4100
     ''' from the designer.
     ''' </summary>
     Private Sub Linguister()
-        If Language = _Language.CHN Then
+        If Language = _Language.Chinese Then
             GroupBox1.Text = "发动机选项"
             CheckBox1.Text = "ECU停机使能"
             Label1.Text = "发动机类型"

@@ -78,7 +78,7 @@ Public Class Frm_Sensor_Fuel
 
     Private Sub Linguister()
         ' Any language other than zh_CN or zh_TW gets the English labels.
-        If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.zh_CN Then
+        If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.Chinese Then
             GroupBox1.Text = "燃油位传感器关联设置"
             Label1.Text = "关联传感器设置"
             CheckBox1.Text = "油箱容积设置"
@@ -88,7 +88,7 @@ Public Class Frm_Sensor_Fuel
             EditConfig_2.CName = "打开"
             EditConfig_3.CName = "关闭"
             EditConfig_4.CName = "最长打开时间"
-        ElseIf SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.zh_TW Then
+        ElseIf SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.TW Then
             GroupBox1.Text = "燃油位傳感器關聯設置"
             Label1.Text = "關聯傳感器設置"
             CheckBox1.Text = "油箱容積設置"

@@ -1,4 +1,4 @@
-Imports NorleNixHEM
+Imports SmartGenHEM
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Frm_Sensor_Oil
     Inherits System.Windows.Forms.Form
@@ -27,14 +27,14 @@ Partial Class Frm_Sensor_Oil
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
         Me.Panel3 = New System.Windows.Forms.Panel
-        Me.EditConfig_5 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_3 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_4 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_5 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_3 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_4 = New SmartGenHEM.EditConfig_
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.Panel2 = New System.Windows.Forms.Panel
-        Me.EditConfig_2 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_1 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_2 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_1 = New SmartGenHEM.EditConfig_
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.GroupBox8 = New System.Windows.Forms.GroupBox
         Me.ComboBox3 = New System.Windows.Forms.ComboBox
@@ -113,7 +113,7 @@ Partial Class Frm_Sensor_Oil
         Me.EditConfig_5.CUnit = "s"
         Me.EditConfig_5.CValue = 0
         Me.EditConfig_5.CView = "CView"
-        Me.EditConfig_5.CViewStyle = NorleNixHEM.EditConfig_.CVType.C_TextBox
+        Me.EditConfig_5.CViewStyle = SmartGenHEM.EditConfig_.CVType.C_TextBox
         Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_5.Location = New System.Drawing.Point(6, 61)
         Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(0)
@@ -137,7 +137,7 @@ Partial Class Frm_Sensor_Oil
         Me.EditConfig_3.CUnit = "kPa"
         Me.EditConfig_3.CValue = 0
         Me.EditConfig_3.CView = "CView"
-        Me.EditConfig_3.CViewStyle = NorleNixHEM.EditConfig_.CVType.C_Trackbar
+        Me.EditConfig_3.CViewStyle = SmartGenHEM.EditConfig_.CVType.C_Trackbar
         Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_3.Location = New System.Drawing.Point(6, 3)
         Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(0)
@@ -161,7 +161,7 @@ Partial Class Frm_Sensor_Oil
         Me.EditConfig_4.CUnit = "kPa"
         Me.EditConfig_4.CValue = 0
         Me.EditConfig_4.CView = "CView"
-        Me.EditConfig_4.CViewStyle = NorleNixHEM.EditConfig_.CVType.C_Trackbar
+        Me.EditConfig_4.CViewStyle = SmartGenHEM.EditConfig_.CVType.C_Trackbar
         Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_4.Location = New System.Drawing.Point(6, 32)
         Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(0)
@@ -220,7 +220,7 @@ Partial Class Frm_Sensor_Oil
         Me.EditConfig_2.CUnit = "s"
         Me.EditConfig_2.CValue = 0
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = NorleNixHEM.EditConfig_.CVType.C_TextBox
+        Me.EditConfig_2.CViewStyle = SmartGenHEM.EditConfig_.CVType.C_TextBox
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(6, 34)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)
@@ -244,7 +244,7 @@ Partial Class Frm_Sensor_Oil
         Me.EditConfig_1.CUnit = "kPa"
         Me.EditConfig_1.CValue = 0
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = NorleNixHEM.EditConfig_.CVType.C_Trackbar
+        Me.EditConfig_1.CViewStyle = SmartGenHEM.EditConfig_.CVType.C_Trackbar
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(6, 5)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)
@@ -383,14 +383,14 @@ Partial Class Frm_Sensor_Oil
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents EditConfig_5 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_3 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_4 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_5 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_3 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_4 As SmartGenHEM.EditConfig_
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents EditConfig_2 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_1 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_2 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_1 As SmartGenHEM.EditConfig_
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents Button1 As System.Windows.Forms.Button

@@ -1,4 +1,4 @@
-Imports NorleNixHEM
+Imports SmartGenHEM
 Public Class Frm_Sensor_Oil
 
     ''' <summary>
@@ -106,7 +106,7 @@ Public Class Frm_Sensor_Oil
 
     Private Sub Linguister()
         ' Any language other than C or TW falls through to English.
-        If Language = _Language.C Then
+        If Language = _Language.Chinese Then
             GroupBox1.Text = "油压传感器设置"
 
             Label1.Text = "曲线类型"

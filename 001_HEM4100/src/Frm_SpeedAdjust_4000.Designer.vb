@@ -26,15 +26,15 @@ Partial Class Frm_SpeedAdjust_4000
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.GroupBox7 = New System.Windows.Forms.GroupBox
         Me.Panel7 = New System.Windows.Forms.Panel
-        Me.EditConfig_11 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_11 = New SmartGenHEM.EditConfig_
         Me.Label9 = New System.Windows.Forms.Label
         Me.ComboBox4 = New System.Windows.Forms.ComboBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
-        Me.EditConfig_1 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_8 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_7 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_2 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_1 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_8 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_7 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_2 = New SmartGenHEM.EditConfig_
         Me.Lbl_8 = New System.Windows.Forms.Label
         Me.Lbl_7 = New System.Windows.Forms.Label
         Me.Lbl_2 = New System.Windows.Forms.Label
@@ -44,9 +44,9 @@ Partial Class Frm_SpeedAdjust_4000
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
         Me.GroupBox6 = New System.Windows.Forms.GroupBox
-        Me.EditConfig_10 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_10 = New SmartGenHEM.EditConfig_
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
-        Me.EditConfig_9 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_9 = New SmartGenHEM.EditConfig_
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
         Me.LblV_2 = New System.Windows.Forms.Label
         Me.LblC_2 = New System.Windows.Forms.Label
@@ -59,14 +59,14 @@ Partial Class Frm_SpeedAdjust_4000
         Me.Lbl_5 = New System.Windows.Forms.Label
         Me.Lbl_4 = New System.Windows.Forms.Label
         Me.Lbl_3 = New System.Windows.Forms.Label
-        Me.EditConfig_6 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_6 = New SmartGenHEM.EditConfig_
         Me.Button6 = New System.Windows.Forms.Button
-        Me.EditConfig_3 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_3 = New SmartGenHEM.EditConfig_
         Me.Button5 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
         Me.Button4 = New System.Windows.Forms.Button
-        Me.EditConfig_5 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_4 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_5 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_4 = New SmartGenHEM.EditConfig_
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
@@ -138,7 +138,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_11.CUnit = ""
         Me.EditConfig_11.CValue = CType(10, Long)
         Me.EditConfig_11.CView = "CView"
-        Me.EditConfig_11.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_11.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_11.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_11.Location = New System.Drawing.Point(10, 4)
         Me.EditConfig_11.Margin = New System.Windows.Forms.Padding(0)
@@ -221,7 +221,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_1.CUnit = "V"
         Me.EditConfig_1.CValue = CType(50, Long)
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_1.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(8, 23)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(0)
@@ -245,7 +245,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_8.CUnit = "%"
         Me.EditConfig_8.CValue = CType(20, Long)
         Me.EditConfig_8.CView = "CView"
-        Me.EditConfig_8.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_8.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_8.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_8.Location = New System.Drawing.Point(8, 183)
         Me.EditConfig_8.Margin = New System.Windows.Forms.Padding(0)
@@ -270,7 +270,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_7.CUnit = "%"
         Me.EditConfig_7.CValue = CType(20, Long)
         Me.EditConfig_7.CView = "CView"
-        Me.EditConfig_7.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_7.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_7.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_7.Location = New System.Drawing.Point(8, 145)
         Me.EditConfig_7.Margin = New System.Windows.Forms.Padding(0)
@@ -295,7 +295,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_2.CUnit = "V"
         Me.EditConfig_2.CValue = CType(20, Long)
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_2.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(8, 58)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(0)
@@ -426,7 +426,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_10.CUnit = ""
         Me.EditConfig_10.CValue = CType(0, Long)
         Me.EditConfig_10.CView = "CView"
-        Me.EditConfig_10.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_10.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_10.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_10.Location = New System.Drawing.Point(8, 22)
         Me.EditConfig_10.Margin = New System.Windows.Forms.Padding(0)
@@ -463,7 +463,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_9.CUnit = "kPa"
         Me.EditConfig_9.CValue = CType(0, Long)
         Me.EditConfig_9.CView = "CView"
-        Me.EditConfig_9.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_9.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_9.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_9.Location = New System.Drawing.Point(8, 22)
         Me.EditConfig_9.Margin = New System.Windows.Forms.Padding(0)
@@ -636,7 +636,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_6.CUnit = "%"
         Me.EditConfig_6.CValue = CType(0, Long)
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_6.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(8, 31)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(0)
@@ -671,7 +671,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_3.CUnit = ""
         Me.EditConfig_3.CValue = CType(25, Long)
         Me.EditConfig_3.CView = "CView"
-        Me.EditConfig_3.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_3.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_3.Location = New System.Drawing.Point(8, 129)
         Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(0)
@@ -728,7 +728,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_5.CUnit = "s"
         Me.EditConfig_5.CValue = CType(5, Long)
         Me.EditConfig_5.CView = "CView"
-        Me.EditConfig_5.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_5.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_5.Location = New System.Drawing.Point(8, 97)
         Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(0)
@@ -752,7 +752,7 @@ Partial Class Frm_SpeedAdjust_4000
         Me.EditConfig_4.CUnit = "%"
         Me.EditConfig_4.CValue = CType(0, Long)
         Me.EditConfig_4.CView = "CView"
-        Me.EditConfig_4.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_4.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_4.Location = New System.Drawing.Point(8, 64)
         Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(0)
@@ -870,31 +870,31 @@ Partial Class Frm_SpeedAdjust_4000
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents EditConfig_1 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_8 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_7 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_2 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_1 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_8 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_7 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_2 As SmartGenHEM.EditConfig_
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents Panel7 As System.Windows.Forms.Panel
-    Friend WithEvents EditConfig_11 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_11 As SmartGenHEM.EditConfig_
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
-    Friend WithEvents EditConfig_10 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_10 As SmartGenHEM.EditConfig_
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents EditConfig_9 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_9 As SmartGenHEM.EditConfig_
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Lbl_6 As System.Windows.Forms.Label
     Friend WithEvents Lbl_5 As System.Windows.Forms.Label
     Friend WithEvents Lbl_4 As System.Windows.Forms.Label
     Friend WithEvents Lbl_3 As System.Windows.Forms.Label
-    Friend WithEvents EditConfig_6 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_6 As SmartGenHEM.EditConfig_
     Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents EditConfig_3 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_3 As SmartGenHEM.EditConfig_
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents EditConfig_5 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_4 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_5 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_4 As SmartGenHEM.EditConfig_
 End Class

@@ -1,5 +1,5 @@
-Imports NorleNixHEM
-Imports NorleNixHEM.Common
+Imports SmartGenHEM
+Imports SmartGenHEM.Common
 
 ''' <summary>
 ''' Settings page for speed-governor parameters. The stored values live in
@@ -248,7 +248,7 @@ Public Class Frm_SpeedAdjust_4000
     ''' </summary>
     Private Sub Linguister()
 
-        If Language = _Language.C Then
+        If Language = _Language.Chinese Then
             CheckBox1.Text = "GOV输出反向"
             GroupBox1.Text = "调速器类型"
             GroupBox3.Text = "调速控制(继电器)"
@@ -281,7 +281,7 @@ Public Class Frm_SpeedAdjust_4000
             GroupBox7.Text = "调速设置"
             Label9.Text = "调速接口类型"
             EditConfig_11.CName = "调速步进系数"
-        ElseIf Language = _Language.T Then
+        ElseIf Language = _Language.TW Then
             CheckBox1.Text = "GOV輸出反向"
             GroupBox1.Text = "調速器類型"
             GroupBox3.Text = "調速控制(繼電器)"

@@ -190,7 +190,7 @@ Public Class Frm_SpeedAdjust_4100
 
     Private Sub Linguister()
 
-        If Language = _Language.CHINESE Then
+        If Language = _Language.Chinese Then
             GroupBox7.Text = "调速设置"
             Label9.Text = "调速接口类型"
             ' Only the step-ratio label depends on ModName. The field and its slot stay the same.
@@ -229,7 +229,7 @@ Public Class Frm_SpeedAdjust_4100
             Label2.Text = "本地传感器通道选择"
             Label5.Text = "远程传感器通道选择"
             CheckBox3.Text = "油门电机使能"
-        ElseIf Language = _Language.TRADITIONAL_WEIWU Then
+        ElseIf Language = _Language.TW Then
             GroupBox7.Text = "調速設置"
             Label9.Text = "調速接口類型"
             If ModName = "HEM4000" Then

@@ -127,7 +127,7 @@ Public Class Frm_Volt
     ''' Any language other than the two Chinese variants falls back to English.
     ''' </summary>
     Private Sub Linguister()
-        If Common.Language = Common._Language.Simplified_Chinese Then
+        If Common.Language = Common._Language.Chinese Then
             CheckBox5.Text = "充电失败设置"
             EditConfig_5.CName = "设置值"
             EditConfig_6.CName = "返回值"
@@ -148,7 +148,7 @@ Public Class Frm_Volt
 
             CheckBox3.Text = "电池亏电检测设置"
             EditConfig_11.CName = "设置值"
-        ElseIf Common.Language = Common._Language.Tranditional_Chinese Then
+        ElseIf Common.Language = Common._Language.TW Then
             CheckBox5.Text = "充電失敗設置"
             EditConfig_5.CName = "設置值"
             EditConfig_6.CName = "返回值"

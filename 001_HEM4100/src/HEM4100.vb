@@ -18,7 +18,7 @@ Public Class HEM4100
         ' TreeViewEvents selects forms by these keys, so a key renamed here must also be renamed
         ' there.
         Select Case Language
-            Case _Language.CHS
+            Case _Language.Chinese
                 TV.Nodes.Add("Config", "模块配置")
                 With TV.Nodes("Config").Nodes
                     .Add("Module", "模块设置")
@@ -78,7 +78,7 @@ Public Class HEM4100
                 With TV.Nodes("Adjust").Nodes
                     .Add("TimeAdjust", "日期/时间及累计数据")
                 End With
-            Case _Language.CHT
+            Case _Language.TW
                 TV.Nodes.Add("Config", "模塊配置")
                 With TV.Nodes("Config").Nodes
                     .Add("Module", "模塊設置")

@@ -16,7 +16,7 @@ Module InitValue_HEM4100
 
     ''' <summary>
     ''' Fills every configuration table with factory defaults, then wraps each table for the device.
-    ''' The model is read from NorleNixHEM.Common.ModName at each test, so the model must be set
+    ''' The model is read from SmartGenHEM.Common.ModName at each test, so the model must be set
     ''' before this runs. Some slots are written only under one model. Those slots are not cleared
     ''' here and keep whatever the array held before the call.
     ''' </summary>
@@ -85,14 +85,14 @@ Module InitValue_HEM4100
         ' to Else; others compare with "HEM4000" and do the same. A name that is neither gets the
         ' non-HEM4100 values in the "HEM4100" tests and the non-HEM4000 values in the "HEM4000"
         ' tests.
-        If NorleNixHEM.Common.ModName = "HEM4100" Then
+        If SmartGenHEM.Common.ModName = "HEM4100" Then
             InitValue_Config_Engine(42) = 3      'PWM1输出控制         42
         Else
             InitValue_Config_Engine(42) = 0
         End If
         ' Indices 43-45 are non-zero only for HEM4100. 65535 is the largest UShort value, with all
         ' 16 bits set. Every other model name gets zeros here.
-        If NorleNixHEM.Common.ModName = "HEM4100" Then
+        If SmartGenHEM.Common.ModName = "HEM4100" Then
             InitValue_Config_Engine(43) = 1      'PWM模式输出频率   43
             InitValue_Config_Engine(44) = 65535      '标定使用值                                  44
             InitValue_Config_Engine(45) = 65535      '故障显示画面切换时间 ( Sec )                45
@@ -105,7 +105,7 @@ Module InitValue_HEM4100
         InitValue_Config_Engine(47) = 0      '最大限值
         InitValue_Config_Engine(48) = 0      '最大位置
         ' HEM4000 gets zero for 49 and 50. Every other model, HEM4100 included, gets 5 and 15.
-        If NorleNixHEM.Common.ModName = "HEM4000" Then
+        If SmartGenHEM.Common.ModName = "HEM4000" Then
             InitValue_Config_Engine(49) = 0
             InitValue_Config_Engine(50) = 0
         Else
@@ -120,7 +120,7 @@ Module InitValue_HEM4100
         InitValue_Config_Engine(56) = 60   '怠速油量
         ' HEM4000 gets 0, 65535, 65535 here, and every other model gets 2, 4, 2. This test checks
         ' for HEM4000, while the one at 78 checks for HEM4100.
-        If NorleNixHEM.Common.ModName = "HEM4000" Then           'modification 20171211-1-3
+        If SmartGenHEM.Common.ModName = "HEM4000" Then           'modification 20171211-1-3
             InitValue_Config_Engine(57) = 0
             InitValue_Config_Engine(58) = 65535
             InitValue_Config_Engine(59) = 65535
@@ -135,7 +135,7 @@ Module InitValue_HEM4100
         InitValue_Config_Module(2) = 0      '故障显示画面切换时间 ( Sec )  2  
         InitValue_Config_Module(3) = 318    '锅炉功能
         ' HEM4000 gets 0 here and every other model gets 1.
-        If NorleNixHEM.Common.ModName = "HEM4000" Then
+        If SmartGenHEM.Common.ModName = "HEM4000" Then
             InitValue_Config_Module(4) = 0      '产品模式     4
         Else
             InitValue_Config_Module(4) = 1      '产品模式     4
@@ -146,7 +146,7 @@ Module InitValue_HEM4100
         InitValue_Config_Module(8) = 0000    '总工作请求时间 ( Hour )   8
         InitValue_Config_Module(9) = 0000    '模块工作请求时间 ( Hour )   9
         ' HEM4000 gets 2 and every other model gets 1.
-        If NorleNixHEM.Common.ModName = "HEM4000" Then
+        If SmartGenHEM.Common.ModName = "HEM4000" Then
             InitValue_Config_Module(10) = 2      '故障当量     10
         Else
             InitValue_Config_Module(10) = 1      '故障当量     10
@@ -759,7 +759,7 @@ Module InitValue_HEM4100
         InitValue_Config_Output(85) = 0
 
         '///----- InitValue_Config_AdjSpeed
-        If NorleNixHEM.Common.ModName = "HEM4100" Then
+        If SmartGenHEM.Common.ModName = "HEM4100" Then
             InitValue_Config_AdjSpeed(0) = 0 '控制方式		0
             InitValue_Config_AdjSpeed(1) = 110 '频率直接控制		1
             InitValue_Config_AdjSpeed(2) = 3200 '输出频率50Hz对应波特率		2
@@ -945,7 +945,7 @@ Module InitValue_HEM4100
         InitValue_Config_Maintenance(113) = 30     '维护定时6
         InitValue_Config_Maintenance(114) = 0
         ' Index 115 is 25 for HEM4100 and 0 for every other model.
-        If NorleNixHEM.Common.ModName = "HEM4100" Then
+        If SmartGenHEM.Common.ModName = "HEM4100" Then
             InitValue_Config_Maintenance(115) = 25
         Else
             InitValue_Config_Maintenance(115) = 0
@@ -954,7 +954,7 @@ Module InitValue_HEM4100
         ' Only 117 and 118 differ between the two branches (5 against 0). Indices 119-129 carry
         ' the same values in both, so a change to a shared default has to be made in both
         ' branches.
-        If NorleNixHEM.Common.ModName = "HEM4100" Then
+        If SmartGenHEM.Common.ModName = "HEM4100" Then
             InitValue_Config_Maintenance(117) = 5
             InitValue_Config_Maintenance(118) = 5
             InitValue_Config_Maintenance(119) = 0
@@ -986,7 +986,7 @@ Module InitValue_HEM4100
 
         ' BackUp is written only for HEM4000. For any other model the array is left as it was, yet
         ' it is still wrapped at the end with all 10 words.
-        If NorleNixHEM.Common.ModName = "HEM4000" Then
+        If SmartGenHEM.Common.ModName = "HEM4000" Then
 
             '调速执行器后备
             InitValue_Config_BackUp(0) = 5

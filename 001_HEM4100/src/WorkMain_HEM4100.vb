@@ -1,4 +1,4 @@
-Imports NorleNixHEM.Common
+Imports SmartGenHEM.Common
 Imports HEM4100.ParaSet_HEM4100
 
 Module WorkMain_HEM4100

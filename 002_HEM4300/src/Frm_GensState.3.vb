@@ -185,7 +185,7 @@ Partial Public Class Frm_GensState
             Me.LblC_351.Text = "排气口20温度"
             Me.LblC_352.Text = "灰分百分比"
 
-        ElseIf Common.Language = Common._Language.Taiwanese Then
+        ElseIf Common.Language = Common._Language.TW Then
             Me.GroupBox1.Text = "發動機信息"
             Me.LblC_11.Text = "發動機轉速"
             Me.LblC_12.Text = "充電機電壓"

@@ -36,36 +36,36 @@ Partial Class Frm_SpeedAdjust_4300
         Me.Panel3 = New System.Windows.Forms.Panel
         Me.Label2 = New System.Windows.Forms.Label
         Me.ComboBox2 = New System.Windows.Forms.ComboBox
-        Me.EditConfig_15 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_1 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_15 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_1 = New SmartGenHEM.EditConfig_
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.CheckBox1 = New System.Windows.Forms.CheckBox
         Me.Panel4 = New System.Windows.Forms.Panel
         Me.Label5 = New System.Windows.Forms.Label
         Me.ComboBox6 = New System.Windows.Forms.ComboBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.EditConfig_2 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_2 = New SmartGenHEM.EditConfig_
         Me.ComboBox3 = New System.Windows.Forms.ComboBox
-        Me.EditConfig_3 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_3 = New SmartGenHEM.EditConfig_
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.CheckBox2 = New System.Windows.Forms.CheckBox
         Me.Panel5 = New System.Windows.Forms.Panel
         Me.Label6 = New System.Windows.Forms.Label
         Me.ComboBox7 = New System.Windows.Forms.ComboBox
         Me.Label4 = New System.Windows.Forms.Label
-        Me.EditConfig_4 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_4 = New SmartGenHEM.EditConfig_
         Me.ComboBox5 = New System.Windows.Forms.ComboBox
-        Me.EditConfig_5 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_5 = New SmartGenHEM.EditConfig_
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel
         Me.CheckBox0 = New System.Windows.Forms.CheckBox
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.CheckBox5 = New System.Windows.Forms.CheckBox
         Me.Panel6 = New System.Windows.Forms.Panel
-        Me.EditConfig_6 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_7 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_8 = New NorleNixHEM.EditConfig_
-        Me.EditConfig_9 = New NorleNixHEM.EditConfig_
+        Me.EditConfig_6 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_7 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_8 = New SmartGenHEM.EditConfig_
+        Me.EditConfig_9 = New SmartGenHEM.EditConfig_
         Me.GroupBox7.SuspendLayout()
         Me.FlowLayoutPanel3.SuspendLayout()
         Me.Panel2.SuspendLayout()
@@ -251,7 +251,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_15.CUnit = "rpm"
         Me.EditConfig_15.CValue = CType(300, Long)
         Me.EditConfig_15.CView = "CView"
-        Me.EditConfig_15.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_15.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_15.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_15.Location = New System.Drawing.Point(6, 84)
         Me.EditConfig_15.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -275,7 +275,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_1.CUnit = "rpm"
         Me.EditConfig_1.CValue = CType(1000, Long)
         Me.EditConfig_1.CView = "CView"
-        Me.EditConfig_1.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_1.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_1.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_1.Location = New System.Drawing.Point(6, 113)
         Me.EditConfig_1.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -369,7 +369,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_2.CUnit = "Ω"
         Me.EditConfig_2.CValue = CType(100, Long)
         Me.EditConfig_2.CView = "CView"
-        Me.EditConfig_2.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_2.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_2.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_2.Location = New System.Drawing.Point(9, 39)
         Me.EditConfig_2.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -404,7 +404,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_3.CUnit = "Ω"
         Me.EditConfig_3.CValue = CType(100, Long)
         Me.EditConfig_3.CView = "CView"
-        Me.EditConfig_3.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_3.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_3.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_3.Location = New System.Drawing.Point(9, 10)
         Me.EditConfig_3.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -498,7 +498,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_4.CUnit = "V"
         Me.EditConfig_4.CValue = CType(500, Long)
         Me.EditConfig_4.CView = "CView"
-        Me.EditConfig_4.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_4.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_4.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_4.Location = New System.Drawing.Point(9, 39)
         Me.EditConfig_4.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -533,7 +533,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_5.CUnit = "V"
         Me.EditConfig_5.CValue = CType(500, Long)
         Me.EditConfig_5.CView = "CView"
-        Me.EditConfig_5.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_5.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_5.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_5.Location = New System.Drawing.Point(9, 10)
         Me.EditConfig_5.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -614,7 +614,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_6.CUnit = "rpm"
         Me.EditConfig_6.CValue = CType(1000, Long)
         Me.EditConfig_6.CView = "CView"
-        Me.EditConfig_6.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_6.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_6.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_6.Location = New System.Drawing.Point(9, 10)
         Me.EditConfig_6.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -638,7 +638,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_7.CUnit = "rpm"
         Me.EditConfig_7.CValue = CType(1000, Long)
         Me.EditConfig_7.CView = "CView"
-        Me.EditConfig_7.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_7.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_7.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_7.Location = New System.Drawing.Point(9, 39)
         Me.EditConfig_7.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -662,7 +662,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_8.CUnit = "rpm"
         Me.EditConfig_8.CValue = CType(1000, Long)
         Me.EditConfig_8.CView = "CView"
-        Me.EditConfig_8.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_8.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_8.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_8.Location = New System.Drawing.Point(9, 68)
         Me.EditConfig_8.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -686,7 +686,7 @@ Partial Class Frm_SpeedAdjust_4300
         Me.EditConfig_9.CUnit = "rpm"
         Me.EditConfig_9.CValue = CType(1000, Long)
         Me.EditConfig_9.CView = "CView"
-        Me.EditConfig_9.CViewStyle = NorleNixHEM.EditConfig_.CVType.CView
+        Me.EditConfig_9.CViewStyle = SmartGenHEM.EditConfig_.CVType.CView
         Me.EditConfig_9.Font = New System.Drawing.Font("宋体", 9.0!)
         Me.EditConfig_9.Location = New System.Drawing.Point(9, 97)
         Me.EditConfig_9.Margin = New System.Windows.Forms.Padding(6, 0, 0, 0)
@@ -743,23 +743,23 @@ Partial Class Frm_SpeedAdjust_4300
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
-    Friend WithEvents EditConfig_15 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_1 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_15 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_1 As SmartGenHEM.EditConfig_
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents EditConfig_2 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_2 As SmartGenHEM.EditConfig_
     Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
-    Friend WithEvents EditConfig_3 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_3 As SmartGenHEM.EditConfig_
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents EditConfig_4 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_4 As SmartGenHEM.EditConfig_
     Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
-    Friend WithEvents EditConfig_5 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_5 As SmartGenHEM.EditConfig_
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents ComboBox6 As System.Windows.Forms.ComboBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
@@ -767,8 +767,8 @@ Partial Class Frm_SpeedAdjust_4300
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
-    Friend WithEvents EditConfig_9 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_8 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_7 As NorleNixHEM.EditConfig_
-    Friend WithEvents EditConfig_6 As NorleNixHEM.EditConfig_
+    Friend WithEvents EditConfig_9 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_8 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_7 As SmartGenHEM.EditConfig_
+    Friend WithEvents EditConfig_6 As SmartGenHEM.EditConfig_
 End Class

@@ -1,4 +1,4 @@
-Imports NorleNixHEM
+Imports SmartGenHEM
 
 ''' <summary>
 ''' Edits reach the shared configuration in two ways: on close, and whenever the form is re-enabled
@@ -140,7 +140,7 @@ Public Class Frm_SpeedAdjust_4300
 
     Private Sub Linguister()
         ' Any language other than CHINESE or TAIWEN falls through to the English texts.
-        If Common.Language = Common._Language.CHINESE Then
+        If Common.Language = Common._Language.Chinese Then
             Me.GroupBox7.Text = "调速设置"
             Me.Label9.Text = "调速方式"
 
@@ -166,7 +166,7 @@ Public Class Frm_SpeedAdjust_4300
             Me.EditConfig_7.CName = "F3对应挡位转速"
             Me.EditConfig_8.CName = "F4对应挡位转速"
             Me.EditConfig_9.CName = "F5对应挡位转速"
-        ElseIf Common.Language = Common._Language.TAIWEN Then
+        ElseIf Common.Language = Common._Language.TW Then
             Me.GroupBox7.Text = "調速設置"
             Me.Label9.Text = "調速方式"
 

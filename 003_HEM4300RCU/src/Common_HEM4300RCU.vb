@@ -1,6 +1,6 @@
 #Const DEBUG = True
 Imports System.Text
-Imports NorleNixHEM.Common
+Imports SmartGenHEM.Common
 Module Common_HEM4300RCU
 
     Public Event ReadOverEvent()
@@ -25,14 +25,14 @@ Module Common_HEM4300RCU
     ''' <returns>值为True表示modbus指令下的通讯成功，False表示通讯失败</returns>
     Public Function ReadWriteData(ByVal Addr As Byte, ByVal FunNum As Byte, ByVal StartAddr As Integer, _
                             ByVal DataLeng As UInt16, Optional ByVal ByteNum As UInt16 = 0) As Boolean
-        NorleNixHEM.Common.debugPrint("#############880 波特率" & COM.BaudRate & "停止位" & CInt(COM.StopBits), False)
+        SmartGenHEM.Common.debugPrint("#############880 波特率" & COM.BaudRate & "停止位" & CInt(COM.StopBits), False)
         Dim TXData() As Byte
         Dim PackageNum, CurrNum, dataindex, UShort16, QuotientLen As UInt16
         Dim RecOver As Boolean
         Dim TrialNum As Int16
         Dim index As Byte
 
-        NorleNixHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData功能码" & CStr(FunNum) & "起始地址" & vbTab _
+        SmartGenHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData功能码" & CStr(FunNum) & "起始地址" & vbTab _
                     & CStr(StartAddr) & "长度" & CStr(DataLeng), False)
         QuotientLen = 0
         PackageNum = 0
@@ -269,8 +269,8 @@ L1:
         Dim index As Byte
         Dim addrindex As Integer
 
-        NorleNixHEM.Common.debugPrint("#######开机界面操作", False)
-        NorleNixHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic功能码" & CStr(FunNum) & "起始地址" & vbTab & CStr(StartAddr) _
+        SmartGenHEM.Common.debugPrint("#######开机界面操作", False)
+        SmartGenHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic功能码" & CStr(FunNum) & "起始地址" & vbTab & CStr(StartAddr) _
                     & "长度" & CStr(DataLeng) & "内容" & ByteNum, False)
         ReDim TXData(0)
         rwindex = 0
@@ -352,7 +352,7 @@ L1:
                     TXData(7 + DataNum) = CRCL
                     TXData(8 + DataNum) = CRCH
                 End If
-                NorleNixHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic发送数据" & vbTab & ByteArray2HexString(TXData), False)
+                SmartGenHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWritePic发送数据" & vbTab & ByteArray2HexString(TXData), False)
                 If USB_Com Then
                     If USB_HID_HEM4300RCU.WriteReport(TXData) = 0 Then
                         ' Unlike ReadWriteData, a failed USB write here is not retried and ends
@@ -396,7 +396,7 @@ L1:
                         COM.Read(TXData, 0, TXData.Length)
                     End If
                 End If
-                NorleNixHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(TXData), False)
+                SmartGenHEM.Common.debugPrint(Format(Now, "yyyy-MM-dd HH:mm:ss.fff").ToString & "ReadWriteData收到数据" & vbTab & ByteArray2HexString(TXData), False)
                 CRCH = &HFF
                 CRCL = &HFF
                 For dataindex = 0 To TXData.Length - 3
@@ -469,9 +469,9 @@ L1:
     Public Function Info(ByVal inftxt As ParaSet_HEM4300RCU.info_Text) As String
         ' Any language other than 中文 and 台语 falls back to English. AddComboItem and GetString
         ' follow the same rule.
-        If Language = _Language.中文 Then
+        If Language = _Language.Chinese Then
             Return (ParaSet_HEM4300RCU.info_Text_C(inftxt))
-        ElseIf Language = _Language.台语 Then
+        ElseIf Language = _Language.TW Then
             Return (ParaSet_HEM4300RCU.info_Text_TW(inftxt))
         Else
             Return (ParaSet_HEM4300RCU.info_Text_E(inftxt))
@@ -488,9 +488,9 @@ L1:
     Public Sub AddComboItem(ByRef Combo As System.Windows.Forms.ComboBox, _
                       ByVal Str_C As String(), ByVal Str_TW As String(), ByVal Str_E As String())
         Combo.Items.Clear()
-        If Language = _Language.中文 Then
+        If Language = _Language.Chinese Then
             Combo.Items.AddRange(Str_C)
-        ElseIf Language = _Language.台语 Then
+        ElseIf Language = _Language.TW Then
             Combo.Items.AddRange(Str_TW)
         Else
             Combo.Items.AddRange(Str_E)
@@ -735,9 +735,9 @@ L1:
         End Try
     End Function
     Private Function GetString(ByVal str_C As String, ByVal str_TW As String, ByVal str_E As String) As String
-        If Language = _Language.中文 Then
+        If Language = _Language.Chinese Then
             Return str_C
-        ElseIf Language = _Language.台语 Then
+        ElseIf Language = _Language.TW Then
             Return str_TW
         Else
             Return str_E
@@ -1065,9 +1065,9 @@ L1:
     ''' </summary>
     Public Function UserConfiguredStr(ByVal AlarmType As Int32, ByVal Num As Int32, ByVal Str As String) As String
         Dim LCNStr, HCNStr, LCHStr, TempStr As String
-        If Language = _Language.中文 Then
+        If Language = _Language.Chinese Then
             LCHStr = "开路" : HCNStr = "高" : LCNStr = "低" : TempStr = "错误"
-        ElseIf Language = _Language.台语 Then
+        ElseIf Language = _Language.TW Then
             LCHStr = "開路" : HCNStr = "高" : LCNStr = "低" : TempStr = "錯誤"
         Else
             LCHStr = " Open" : HCNStr = " High" : LCNStr = " Low" : TempStr = "Err"

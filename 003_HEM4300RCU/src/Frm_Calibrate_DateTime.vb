@@ -156,7 +156,7 @@ Public Class Frm_Calibrate_DateTime
     ''' Any language other than the two Chinese ones falls through to the English texts.
     ''' </summary>
     Private Sub Linguister()
-        If (Common.Language = _Language.SimpChine) Then
+        If (Common.Language = _Language.Chinese) Then
             Groupbox11.Text = "日期/时间"
             Groupbox12.Text = "设置模块日期/时间"
             Groupbox13.Text = "当前模块"
@@ -185,7 +185,7 @@ Public Class Frm_Calibrate_DateTime
             LblC_32.Text = "累计燃油消耗"
             RunFlowSet_Command.Text = "设置"
 
-        ElseIf (Common.Language = _Language.TradChinese) Then
+        ElseIf (Common.Language = _Language.TW) Then
             Groupbox11.Text = "日期/時間"
             Groupbox12.Text = "設置模塊日期/時間"
             Groupbox13.Text = "當前模塊"

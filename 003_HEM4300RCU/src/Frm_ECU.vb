@@ -89,7 +89,7 @@ Public Class Frm_ECU
     ''' Any language other than the two Chinese options gets the English texts.
     ''' </summary>
     Private Sub Linguister()
-        If Common.Language = Common._Language.中文 Then
+        If Common.Language = Common._Language.Chinese Then
             CheckBox22.Text = "ECU数据显示"
             CheckBox1.Text = "D+电压"
             CheckBox2.Text = "机油温度"
@@ -111,7 +111,7 @@ Public Class Frm_ECU
             CheckBox18.Text = "SCR出口温度"
             CheckBox19.Text = "ECU累计运行时间"
             CheckBox20.Text = "DPF出口温度"
-        ElseIf Common.Language = Common._Language.繁体 Then
+        ElseIf Common.Language = Common._Language.TW Then
             CheckBox22.Text = "ECU數據顯示"
             CheckBox1.Text = "D+電壓"
             CheckBox2.Text = "機油溫度"

@@ -823,7 +823,7 @@ Partial Public Class Frm_GensState
             If BitByteN(BitData(0), 3) Then
                 If Language = _Language.Chinese Then
                     LblV_278.Text = Mode_C(0)
-                ElseIf Language = _Language.Taiwan Then
+                ElseIf Language = _Language.TW Then
                     LblV_278.Text = Mode_TW(0)
                 Else
                     LblV_278.Text = Mode_E(0)
@@ -831,7 +831,7 @@ Partial Public Class Frm_GensState
             ElseIf BitByteN(BitData(0), 4) Then
                 If Language = _Language.Chinese Then
                     LblV_278.Text = Mode_C(1)
-                ElseIf Language = _Language.Taiwan Then
+                ElseIf Language = _Language.TW Then
                     LblV_278.Text = Mode_TW(1)
                 Else
                     LblV_278.Text = Mode_E(1)
@@ -839,7 +839,7 @@ Partial Public Class Frm_GensState
             ElseIf BitByteN(BitData(0), 5) Then
                 If Language = _Language.Chinese Then
                     LblV_278.Text = Mode_C(2)
-                ElseIf Language = _Language.Taiwan Then
+                ElseIf Language = _Language.TW Then
                     LblV_278.Text = Mode_TW(2)
                 Else
                     LblV_278.Text = Mode_E(2)
@@ -882,7 +882,7 @@ Partial Public Class Frm_GensState
                     End If
                 Next
             Else
-                If Language = _Language.Taiwan Then
+                If Language = _Language.TW Then
                     For i = 0 To UBound(Alarms6)
                         Alarms6(i) = Alarm_ShutDown_TW(i)
                         If i >= 18 And i <= 20 And RealTimeData270(8) <= 100 And RealTimeData270(8) > 0 Then
@@ -964,7 +964,7 @@ Partial Public Class Frm_GensState
                     End If
                 Next
             Else
-                If Language = _Language.Taiwan Then
+                If Language = _Language.TW Then
                     For i = 0 To UBound(Alarms6)
                         Alarms6(i) = Warn_TW(i)
                         If i >= 18 And i <= 20 And RealTimeData270(8) <= 100 And RealTimeData270(8) > 0 Then
@@ -1030,7 +1030,7 @@ Partial Public Class Frm_GensState
                 For i = 0 To UBound(Alarms6)
                     Alarms6(i) = Indicate_C(i)
                 Next
-            ElseIf Language = _Language.Taiwan Then
+            ElseIf Language = _Language.TW Then
                 For i = 0 To UBound(Alarms6)
                     Alarms6(i) = Indicate_TW(i)
                 Next

@@ -1,4 +1,4 @@
-Imports NorleNixHEM.Common
+Imports SmartGenHEM.Common
 
 Partial Public Class Frm_GensState
     Inherits System.Windows.Forms.Form

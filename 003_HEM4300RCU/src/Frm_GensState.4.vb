@@ -12,7 +12,7 @@ Partial Public Class Frm_GensState
         ' Only Language_Chinese and Language_TW get their own branch. Any other value of
         ' Common.Language, including one added to _Language later, falls through to the English
         ' texts.
-        If SmartGenHEM.Common.Language = Global.SmartGenHEM.Common._Language.Language_Chinese Then
+        If SmartGenHEM.Common.Language = Global.SmartGenHEM.Common._Language.Chinese Then
             ' Every branch must assign the same set of controls. A control left out of one branch
             ' keeps whatever text it had before the call, which may be another language's text.
             ' Calling this again after Common.Language changes relabels every listed control.
@@ -149,7 +149,7 @@ Partial Public Class Frm_GensState
             Me.LblC_278.Text = "当前模式"
             Me.LblC_280.Text = "电机功率"
 
-        ElseIf SmartGenHEM.Common.Language = Global.SmartGenHEM.Common._Language.Language_TW Then
+        ElseIf SmartGenHEM.Common.Language = Global.SmartGenHEM.Common._Language.TW Then
             ' The Traditional Chinese branch sets the same controls as the Simplified branch, in
             ' the same order, so the two can be compared line by line.
             Me.GroupBox1.Text = "發動機信息"

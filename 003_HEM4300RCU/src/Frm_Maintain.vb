@@ -263,7 +263,7 @@ Public Class Frm_Maintain
     ''' gets the English labels.
     ''' </summary>
     Private Sub Linguister()
-        If Common.Language = Common._Language.中文 Then
+        If Common.Language = Common._Language.Chinese Then
             ' Reminder numbers in the enable captions follow 3 * MaintenanceCount + 1..3. Example:
             ' page 3 shows 10, 11 and 12. Values outside 0-4 keep the designer captions.
             Select Case MaintenanceCount
@@ -321,7 +321,7 @@ Public Class Frm_Maintain
             Me.EditConfig_4.CName = "设置值"
             Me.EditConfig_5.CName = "设置值"
             Me.EditConfig_6.CName = "设置值"
-        ElseIf Common.Language = Common._Language.繁体中文 Then
+        ElseIf Common.Language = Common._Language.TW Then
             Select Case MaintenanceCount
                 Case 0
                     Me.CheckBox1.Text = "維護1使能"

@@ -280,7 +280,7 @@ Partial Public Class Frm_Maintenance
             chkReset4.Text = "重置维护时间"
             chkReset5.Text = "重置维护时间"
 
-        ElseIf Language = _Language.Taiwanese Then
+        ElseIf Language = _Language.TW Then
             ' The numbering matches the Simplified Chinese branch, so both Chinese captions show
             ' the same item numbers.
             chkWH1.Text = "維護" & CStr(MaintenanceCount * 5 + 1) & "設置"

@@ -144,7 +144,7 @@ Public Class Frm_Sensor_Flow
             EditConfig_6.CName = "打开"
             EditConfig_7.CName = "关闭"
             EditConfig_1.CName = "最长打开时间"
-        ElseIf Common.Language = Common._Language.TraditionalChinese Then
+        ElseIf Common.Language = Common._Language.TW Then
             GroupBox2.Text = "關聯設置"
             Label3.Text = "發動機溫度關聯"
             Label1.Text = "發動機油壓關聯"

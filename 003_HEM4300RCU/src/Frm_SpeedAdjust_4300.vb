@@ -156,7 +156,7 @@ Public Class Frm_SpeedAdjust_4300
     Private Sub Linguister()
         ' The designer texts are only defaults. Each branch must set the same controls, or a label
         ' keeps its designer text in that language.
-        If Language = _Language.C Then
+        If Language = _Language.Chinese Then
             GroupBox7.Text = "调速设置"
             Label9.Text = "调速方式"
             Label1.Text = "自动稳定对象"

@@ -92,7 +92,7 @@ Public Class Frm_XZX
    ''' branch repeats the designer's default text.
    ''' </summary>
    Private Sub Linguister()
-      If (SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.C) Then
+      If (SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.Chinese) Then
          GroupBox1.Text = "选择性配置"
          CheckBox1.Text = "选择性配置1"
          CheckBox2.Text = "选择性配置2"

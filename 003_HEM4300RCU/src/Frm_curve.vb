@@ -80,9 +80,9 @@ Public Class Frm_curve
 
         End If
         If Curve_Type = Curve.FlowSensor Then
-            If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language._cn Then
+            If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.Chinese Then
                 AxTChart1.Header.Text.ControlDefault(0) = "流量转换曲线"
-            ElseIf SmartGenHEM.Common.Language = SmartGenHEM.Common._Language._hk Then
+            ElseIf SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.TW Then
                 AxTChart1.Header.Text.ControlDefault(0) = "流量轉換曲綫"
             Else
                 AxTChart1.Header.Text.ControlDefault(0) = "Flow Curve"
@@ -1628,7 +1628,7 @@ Public Class Frm_curve
     ''' Chinese texts mirror the English ones.
     ''' </summary>
     Private Sub Linguister()
-        If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language._cn Then
+        If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.Chinese Then
             Button1.Text = "确定"
             Button2.Text = "取消"
             Button3.Text = "单位"
@@ -1636,7 +1636,7 @@ Public Class Frm_curve
             GroupBox1.Text = "坐标个数"
             GroupBox2.Text = "坐标值"
             Label1.Text = "注：在曲线界面按下鼠标右键，可拖动显示区域"
-        ElseIf SmartGenHEM.Common.Language = SmartGenHEM.Common._Language._hk Then
+        ElseIf SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.TW Then
             Button1.Text = "確定"
             Button2.Text = "取消"
             Button3.Text = "單位"

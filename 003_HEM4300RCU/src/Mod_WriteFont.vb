@@ -1,4 +1,4 @@
-Imports NorleNixHEM
+Imports SmartGenHEM
 Imports HEM4300RCU.ParaSet_HEM4300RCU
 
 ''' <summary>

@@ -1,8 +1,8 @@
 Option Strict Off
 Option Explicit On
 Imports System.IO.Ports
-Imports NorleNixHEM
-Imports NorleNixHEM.Common
+Imports SmartGenHEM
+Imports SmartGenHEM.Common
 
 ''' <summary>
 ''' Communication state machine for the HEM4300RCU. Main_BigCycle advances one step per call: it
@@ -61,7 +61,7 @@ Module WorkMain_HEM4300RCU
                 ComCmd.WriteLangString = False
                 ComCmd.WritePicture = False
                 ComCmd.WritePicturePIC = False
-                AlarmType = _AlarmType.None   '读取前初始化'
+                AlarmType = _AlarmType.关机   '读取前初始化'
                 ProgressBar.Visible = False   '读取前初始化'
                 ProgressBar.Value = 0 '读取前初始化'
 
@@ -112,11 +112,11 @@ Module WorkMain_HEM4300RCU
                 ' Bit 1 is tested first, so if bits 1 and 2 are both set the alarm type is
                 ' Before_DangPu.
                 If BitByteN(BitData(0), 1) Then
-                    AlarmType = _AlarmType.Before_DangPu
+                    AlarmType = _AlarmType.停机
                 ElseIf BitByteN(BitData(0), 2) Then
-                    AlarmType = _AlarmType.After_DangPu
+                    AlarmType = _AlarmType.预警
                 Else
-                    AlarmType = _AlarmType.None
+                    AlarmType = _AlarmType.关机
                 End If
 
                 ' ReadJZData is not cleared here, so the calibration block is re-read on every

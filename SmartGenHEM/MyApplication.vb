@@ -1,0 +1,8 @@
+Namespace My
+    ' The program starts with the main window.
+    Partial Friend Class MyApplication
+        Protected Overrides Sub OnCreateMainForm()
+            MainForm = New Global.SmartGenHEM.frmMain
+        End Sub
+    End Class
+End Namespace
