@@ -27,8 +27,8 @@ Public Class EditConfig_
     Public Event CValueChange(ByVal sender As Object, ByVal e As EventArgs)
 
     Private ReadOnly LblName As New Label With {.AutoSize = False, .TextAlign = Drawing.ContentAlignment.MiddleLeft}
-    Private ReadOnly NumValue As New NumericUpDown With {.TextAlign = HorizontalAlignment.Right}
-    Private ReadOnly TxtValue As New TextBox With {.TextAlign = HorizontalAlignment.Right, .Visible = False}
+    Private ReadOnly NumValue As New NumericUpDown
+    Private ReadOnly TxtValue As New TextBox With {.Visible = False}
     Private ReadOnly TrkValue As New TrackBar With {.TickStyle = TickStyle.None, .AutoSize = False, .Visible = False}
     Private ReadOnly LblUnit As New Label With {.AutoSize = True}
     Private ReadOnly LblView As New Label With {.AutoSize = True}

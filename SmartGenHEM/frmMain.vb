@@ -89,6 +89,9 @@ Public Class frmMain
         AddHandler Btn_Cancel.Click, Sub() CancelFlag = True
         AddHandler Tree.AfterSelect, AddressOf Tree_AfterSelect
         AddHandler Timer1.Tick, AddressOf Timer1_Tick
+        ' A page opens maximized; under Mono a maximized child that also sizes itself to its
+        ' contents lays itself out again and again and never paints, so the child keeps its size.
+        AddHandler MdiChildActivate, Sub() If ActiveMdiChild IsNot Nothing Then ActiveMdiChild.AutoSize = False
 
         Common.frmMain = Me
         Frm_MDI = Me
