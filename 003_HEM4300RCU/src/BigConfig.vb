@@ -149,7 +149,7 @@ Public Class BigConfig
                     If Not ReadWriteData(0, 6, ConfigList(i).Address, ConfigList(i).IndataValue, 0) Then
                         ' The flags combine to 5, giving Retry and Cancel buttons; Retry steps i
                         ' back so the same setting is written again.
-                        If MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation Or MsgBoxStyle.Critical) = vbRetry Then i = i - 1 Else Return False
+                        If MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.OkCancel Or MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation Or MsgBoxStyle.Critical) = vbRetry Then i = i - 1 Else Return False
                     End If
                 Else : If CancelFlag Then Return False '取消
                 End If

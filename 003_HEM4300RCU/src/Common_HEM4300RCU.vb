@@ -466,7 +466,7 @@ L1:
     ''' <param name="inftxt"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function Info(ByVal inftxt As ParaSet_HEM4300RCU.info_Text) As String
+    Public Function Info(ByVal inftxt As ParaSet_HEM4300.info_Text) As String
         ' Any language other than 中文 and 台语 falls back to English. AddComboItem and GetString
         ' follow the same rule.
         If Language = _Language.Chinese Then
@@ -612,7 +612,7 @@ L1:
                 DataByte = CByte(InData(Index1) Mod 256)
                 Select Case CByte(InData(Index1) >> 8)
                     Case 0 '开停机事件
-                        EventRecord(Temp).EventType = Info(ParaSet_HEM4300RCU.info_Text.开停机事件)
+                        EventRecord(Temp).EventType = Info(ParaSet_HEM4300.info_Text.开停机事件)
                         If DataByte = 0 Then
                             EventNum = GetString("手动开机", "手動開機", "Manual Start")
                         ElseIf DataByte = 1 Then
@@ -631,7 +631,7 @@ L1:
                             EventNum = GetString("", "", "")
                         End If
                     Case 1 '停机报警事件
-                        EventRecord(Temp).EventType = Info(ParaSet_HEM4300RCU.info_Text.停机报警事件)
+                        EventRecord(Temp).EventType = Info(ParaSet_HEM4300.info_Text.停机报警事件)
                         EventNum = GetLanString(DataByte, ParaSet_HEM4300RCU.Alarm_ShutDown_C, ParaSet_HEM4300RCU.Alarm_ShutDown_TW, ParaSet_HEM4300RCU.Alarm_ShutDown_E, "")
                 End Select
                 EventRecord(Temp).EventItem = EventNum

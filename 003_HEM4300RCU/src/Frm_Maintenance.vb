@@ -289,6 +289,9 @@ Partial Public Class Frm_Maintenance
         NumDValueChanged(cboClockType1, Convert.ToInt16(nudTime1.Value), lblWH_Time1)
     End Sub
 
+    ' The controller's clock, the base of the due times.
+    Private controllerClock As DateTime
+
     '获取控制器内的时钟
     Private Sub GetContrClock()
         ' If there is a communication or data error, the PC clock is used, so due times are never

@@ -47,7 +47,7 @@ Public Class Frm_curve
         Next
         ' frmTagStr is a String compared with the number 0, so VB converts it for the comparison.
         ' A tag of "0" means the first, untagged sensor of each type.
-        If Curve_Type = Curve.TempSensor And frmTagStr = 0 Then
+        If Curve_Type = CurveType.温度曲线 And frmTagStr = 0 Then
             For Each tmpYnum As NumericUpDown In YNums
                 tmpYnum.Minimum = -40
             Next
@@ -55,7 +55,7 @@ Public Class Frm_curve
             For Each tmpYnum As NumericUpDown In YNums
                 tmpYnum.Maximum = 32767
             Next
-        ElseIf Curve_Type = Curve.PressureSensor And frmTagStr = 0 Then
+        ElseIf Curve_Type = CurveType.油压曲线 And frmTagStr = 0 Then
             For Each tmpYnum As NumericUpDown In YNums
                 tmpYnum.Minimum = 0
             Next
@@ -63,7 +63,7 @@ Public Class Frm_curve
                 tmpYnum.Maximum = 32767
             Next
 
-        ElseIf Curve_Type = Curve.FlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_出水压力 Then
             For Each tmpYnum As NumericUpDown In YNums
                 tmpYnum.Minimum = 0
             Next
@@ -79,7 +79,7 @@ Public Class Frm_curve
             Next
 
         End If
-        If Curve_Type = Curve.FlowSensor Then
+        If Curve_Type = CurveType.流量曲线_出水压力 Then
             If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.Chinese Then
                 AxTChart1.Header.Text.ControlDefault(0) = "流量转换曲线"
             ElseIf SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.TW Then
@@ -93,12 +93,12 @@ Public Class Frm_curve
         End If
         ' Value formats follow the same unit and selection split as SetNumsPoint_Value. One
         ' decimal is used wherever that method shows values in tenths.
-        If Curve_Type = Curve.pTempSensor And Curve_CommBox.SelectedIndex <> 2 Then
+        If Curve_Type = CurveType.MPa曲线 And Curve_CommBox.SelectedIndex <> 2 Then
             AxTChart1.Series(0).ValueFormat = "##0.0"
-        ElseIf Curve_Type = Curve.pTempSensor And Curve_CommBox.SelectedIndex = 2 Then
+        ElseIf Curve_Type = CurveType.MPa曲线 And Curve_CommBox.SelectedIndex = 2 Then
             AxTChart1.Series(0).ValueFormat = "##0.0"
             AxTChart1.Axis.Bottom.Labels.ValueFormat = "##0.0"
-        ElseIf Curve_Type = Curve.ProgrammableSensor Then
+        ElseIf Curve_Type = CurveType.水压曲线 Then
             If PressureUnit = Pressure_Unit.MPa And Curve_CommBox.SelectedIndex = 2 Then
                 AxTChart1.Series(0).ValueFormat = "##0.0"
                 AxTChart1.Axis.Bottom.Labels.ValueFormat = "##0.0"
@@ -113,7 +113,7 @@ Public Class Frm_curve
                 AxTChart1.Series(0).ValueFormat = "0"
                 AxTChart1.Axis.Bottom.Labels.ValueFormat = "0"
             End If
-        ElseIf Curve_Type = Curve.FlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_出水压力 Then
             If PressureUnit = Pressure_Unit.MPa Then
                 AxTChart1.Axis.Bottom.Labels.ValueFormat = "##0.0"
             Else
@@ -167,7 +167,7 @@ Public Class Frm_curve
 
     Private Sub SetNumsPoint_Value()
         Dim tmpIndex As Byte
-        If Curve_Type = Curve.pTempSensor And Curve_CommBox.SelectedIndex = 2 Then
+        If Curve_Type = CurveType.MPa曲线 And Curve_CommBox.SelectedIndex = 2 Then
             For Each tmpYnum As NumericUpDown In YNums
                 tmpYnum.DecimalPlaces = 1
                 tmpYnum.Increment = 0.1
@@ -183,7 +183,7 @@ Public Class Frm_curve
                 XNums(tmpIndex).Value = DisCurve.Points(tmpIndex).X / 10
                 YNums(tmpIndex).Value = DisCurve.Points(tmpIndex).Y / 10
             Next
-        ElseIf Curve_Type = Curve.pTempSensor And Curve_CommBox.SelectedIndex <> 2 Then
+        ElseIf Curve_Type = CurveType.MPa曲线 And Curve_CommBox.SelectedIndex <> 2 Then
             For Each tmpYnum As NumericUpDown In YNums
                 tmpYnum.DecimalPlaces = 1
                 tmpYnum.Increment = 0.1
@@ -195,7 +195,7 @@ Public Class Frm_curve
                 YNums(tmpIndex).Value = DisCurve.Points(tmpIndex).Y / 10
             Next
 
-        ElseIf Curve_Type = Curve.ProgrammableSensor Then
+        ElseIf Curve_Type = CurveType.水压曲线 Then
             If PressureUnit = Pressure_Unit.MPa And Curve_CommBox.SelectedIndex = 2 Then
                 For Each tmpYnum As NumericUpDown In YNums
                     tmpYnum.DecimalPlaces = 1
@@ -236,7 +236,7 @@ Public Class Frm_curve
                     YNums(tmpIndex).Value = DisCurve.Points(tmpIndex).Y
                 Next
             End If
-        ElseIf Curve_Type = Curve.FlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_出水压力 Then
             If PressureUnit = Pressure_Unit.MPa Then
                 For Each tmpXnum As NumericUpDown In XNums
                     tmpXnum.DecimalPlaces = 1
@@ -342,11 +342,11 @@ Public Class Frm_curve
                 Series.PointValue(CurrentPoint) = AxTChart1.Axis.Left.Maximum
             ElseIf ((Series.YScreenToValue(e.y) < AxTChart1.Axis.Left.Minimum) And (Series.YScreenToValue(e.y) > 0)) Then
                 Series.PointValue(CurrentPoint) = AxTChart1.Axis.Left.Minimum
-            ElseIf ((Series.YScreenToValue(e.y) < 0) And (Curve_Type = Curve.PressureSensor) And (frmTagStr = 0)) Then
+            ElseIf ((Series.YScreenToValue(e.y) < 0) And (Curve_Type = CurveType.油压曲线) And (frmTagStr = 0)) Then
                 Series.PointValue(CurrentPoint) = 0
-            ElseIf ((Series.YScreenToValue(e.y) < 0) And (Curve_Type = Curve.FlowSensor) And (frmTagStr = 0)) Then
+            ElseIf ((Series.YScreenToValue(e.y) < 0) And (Curve_Type = CurveType.流量曲线_出水压力) And (frmTagStr = 0)) Then
                 Series.PointValue(CurrentPoint) = 0
-            ElseIf Series.YScreenToValue(e.y) < -50 And Curve_Type = Curve.TempSensor And frmTagStr = 0 Then
+            ElseIf Series.YScreenToValue(e.y) < -50 And Curve_Type = CurveType.温度曲线 And frmTagStr = 0 Then
                 Series.PointValue(CurrentPoint) = -50
             ElseIf Series.YScreenToValue(e.y) < -32768 And frmTagStr <> 0 Then
                 Series.PointValue(CurrentPoint) = -32768
@@ -565,7 +565,7 @@ Public Class Frm_curve
             m_flag = False
         End If
         ReDim DisCurve.Points(7)
-        If (Curve_Type = Curve.PressureSensor Or Curve_Type = Curve.ProgrammableSensor) Then
+        If (Curve_Type = CurveType.油压曲线 Or Curve_Type = CurveType.水压曲线) Then
             Button3.Visible = True
             If m_flag = False Then
                 For mIndex = 0 To 7
@@ -600,7 +600,7 @@ Public Class Frm_curve
                 ElseIf frmTagStr = "6" Then
                     tmpXConfig_Sensor = "传感器8第1个点X电阻"
                     tmpYConfig_Sensor = "传感器8第1个点Y值"
-                ElseIf Curve_Type = Curve.PressureSensor Then
+                ElseIf Curve_Type = CurveType.油压曲线 Then
                     tmpXConfig_Sensor = "传感器2第1个点X电阻"
                     tmpYConfig_Sensor = "传感器2第1个点Y值"
                 Else
@@ -619,7 +619,7 @@ Public Class Frm_curve
                     DisCurve.Points(mIndex).Y = Cint16(BigConfig_Sensor.ConfigList(tmpConfig_Sensor1 + mIndex).IndataValue)
                 Next
             End If
-            If Curve_Type = Curve.ProgrammableSensor And PressureUnit = Pressure_Unit.MPa Then
+            If Curve_Type = CurveType.水压曲线 And PressureUnit = Pressure_Unit.MPa Then
                 ' Tools.Items(1) carries the Y unit. Button1_Click and Button3_Click branch on
                 ' this exact text.
                 AxTChart1.Tools.Items(1).asAnnotation.Text = "MPa"
@@ -627,7 +627,7 @@ Public Class Frm_curve
                 AxTChart1.Tools.Items(1).asAnnotation.Text = "kPa"
             End If
 
-        ElseIf Curve_Type = Curve.TempSensor Then
+        ElseIf Curve_Type = CurveType.温度曲线 Then
             Button3.Visible = True
 
             If m_flag = False Then
@@ -669,7 +669,7 @@ Public Class Frm_curve
             End If
             AxTChart1.Tools.Items(1).asAnnotation.Text = "°C"
 
-        ElseIf Curve_Type = Curve.fuelSensor Then
+        ElseIf Curve_Type = CurveType.液位曲线 Then
             Button3.Visible = False
             If m_flag = False Then
                 For mIndex = 0 To 7
@@ -711,7 +711,7 @@ Public Class Frm_curve
             AxTChart1.Tools.Items(1).asAnnotation.Text = "％"
 
 
-        ElseIf Curve_Type = Curve.pTempSensor Then
+        ElseIf Curve_Type = CurveType.MPa曲线 Then
             Button3.Visible = True
             If m_flag = False Then
                 For mIndex = 0 To 7
@@ -739,7 +739,7 @@ Public Class Frm_curve
             End If
             AxTChart1.Tools.Items(1).asAnnotation.Text = "MPa"
 
-        ElseIf Curve_Type = Curve.FlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_出水压力 Then
             Button3.Visible = False
             ' For the flow curve only selection 1 reads stored values, and Y is taken without
             ' Cint16. This matches the 0..65535 range set on the Y controls at load.
@@ -768,7 +768,7 @@ Public Class Frm_curve
 
             End If
 
-        ElseIf Curve_Type = Curve.GeneralFlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_常规 Then
             Button3.Visible = False
             If m_flag = False Then
                 For mIndex = 0 To 7
@@ -809,7 +809,7 @@ Public Class Frm_curve
             AxTChart1.Tools.Items(2).asAnnotation.Text = "V"
             Label4.Text = "V"
             Button4.Visible = False
-        ElseIf Curve_Type = Curve.FlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_出水压力 Then
             If PressureUnit = Pressure_Unit.MPa Then
                 AxTChart1.Tools.Items(2).asAnnotation.Text = "MPa"
                 Label4.Text = "MPa"
@@ -845,7 +845,7 @@ Public Class Frm_curve
         Dim tmpMP As Double
         Dim tmpa As Double
 
-        If Curve_Type = Curve.PressureSensor Or (Curve_Type = Curve.ProgrammableSensor And PressureUnit = Pressure_Unit.kPa) Then
+        If Curve_Type = CurveType.油压曲线 Or (Curve_Type = CurveType.水压曲线 And PressureUnit = Pressure_Unit.kPa) Then
             ' The save path is chosen by the exact text of the Y-unit annotation (Tools.Items(1)).
             ' Button3 rotates that text, so each spelling here must match what Button3_Click sets.
             ' Any other text writes nothing.
@@ -855,7 +855,7 @@ Public Class Frm_curve
                 If tmp >= 1 And tmp <= 6 Then
                     tmpXConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点X电阻"
                     tmpYConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点Y值"
-                ElseIf Curve_Type = Curve.PressureSensor Then
+                ElseIf Curve_Type = CurveType.油压曲线 Then
                     tmpXConfig_Sensor = "传感器2第1个点X电阻"
                     tmpYConfig_Sensor = "传感器2第1个点Y值"
                 Else
@@ -886,7 +886,7 @@ Public Class Frm_curve
                 If tmpF >= 1 And tmpF <= 6 Then
                     tmpXConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点X电阻"
                     tmpYConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点Y值"
-                ElseIf Curve_Type = Curve.PressureSensor Then
+                ElseIf Curve_Type = CurveType.油压曲线 Then
                     tmpXConfig_Sensor = "传感器2第1个点X电阻"
                     tmpYConfig_Sensor = "传感器2第1个点Y值"
                 Else
@@ -912,7 +912,7 @@ Public Class Frm_curve
                 If tmpk >= 1 And tmpk <= 6 Then
                     tmpXConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点X电阻"
                     tmpYConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点Y值"
-                ElseIf Curve_Type = Curve.PressureSensor Then
+                ElseIf Curve_Type = CurveType.油压曲线 Then
                     tmpXConfig_Sensor = "传感器2第1个点X电阻"
                     tmpYConfig_Sensor = "传感器2第1个点Y值"
 
@@ -935,7 +935,7 @@ Public Class Frm_curve
                     BigConfig_Sensor.ConfigList(tmpConfig_Sensor1 + mIndex).IndataValue = Cuint16(CShort(YNums(mIndex).Value * 100))
                 Next
             End If
-        ElseIf Curve_Type = Curve.TempSensor Then
+        ElseIf Curve_Type = CurveType.温度曲线 Then
 
             If AxTChart1.Tools.Items(1).asAnnotation.Text = "°F" Then
                 tmpM = Val(frmTagStr)
@@ -984,7 +984,7 @@ Public Class Frm_curve
                     BigConfig_Sensor.ConfigList(tmpConfig_Sensor1 + mIndex).IndataValue = Cuint16(CShort(YNums(mIndex).Value))
                 Next
             End If
-        ElseIf Curve_Type = Curve.fuelSensor Then
+        ElseIf Curve_Type = CurveType.液位曲线 Then
             tmpM = Val(frmTagStr)
             If tmpM >= 1 And tmpM <= 6 Then
                 tmpXConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点X电阻"
@@ -1005,7 +1005,7 @@ Public Class Frm_curve
                 End If
                 BigConfig_Sensor.ConfigList(tmpConfig_Sensor1 + mIndex).IndataValue = Cuint16(CShort(YNums(mIndex).Value))
             Next
-        ElseIf Curve_Type = Curve.pTempSensor Or (Curve_Type = Curve.ProgrammableSensor And PressureUnit = Pressure_Unit.MPa) Then
+        ElseIf Curve_Type = CurveType.MPa曲线 Or (Curve_Type = CurveType.水压曲线 And PressureUnit = Pressure_Unit.MPa) Then
             If AxTChart1.Tools.Items(1).asAnnotation.Text = "psi" Then
 
                 tmpMP = Val(frmTagStr)
@@ -1094,7 +1094,7 @@ Public Class Frm_curve
                     End If
                 Next
             End If
-        ElseIf Curve_Type = Curve.FlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_出水压力 Then
             tmpXConfig_Sensor = "流量转换曲线第1个点X电阻"
             tmpYConfig_Sensor = "流量转换曲线第1个点Y值"
 
@@ -1114,7 +1114,7 @@ Public Class Frm_curve
                     BigConfig_Sensor.ConfigList(tmpConfig_Sensor1 + mIndex).IndataValue = CUShort(YNums(mIndex).Value)
                 End If
             Next
-        ElseIf Curve_Type = Curve.GeneralFlowSensor Then
+        ElseIf Curve_Type = CurveType.流量曲线_常规 Then
             tmpXConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点X电阻"
             tmpYConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点Y值"
 
@@ -1134,7 +1134,7 @@ Public Class Frm_curve
         ' After saving, any selection other than 2 or 3 is moved to 1. All three are stored-curve
         ' selections, so reopening the dialog reads back what was just written rather than a
         ' preset.
-        If Curve_Type = Curve.FlowSensor Then
+        If Curve_Type = CurveType.流量曲线_出水压力 Then
             Curve_CommBox.SelectedIndex = 1
         Else
             Select Case Curve_CommBox.SelectedIndex
@@ -1162,7 +1162,7 @@ Public Class Frm_curve
             ' Units cycle MPa -> bar -> psi -> MPa for this branch. They cycle psi -> kPa -> bar
             ' -> psi, or °C <-> °F, in the other branch. Each press converts every chart Y value
             ' and the left-axis limits in place.
-            If Curve_Type = Curve.pTempSensor Or (Curve_Type = Curve.ProgrammableSensor And PressureUnit = Pressure_Unit.MPa) Then
+            If Curve_Type = CurveType.MPa曲线 Or (Curve_Type = CurveType.水压曲线 And PressureUnit = Pressure_Unit.MPa) Then
                 If AxTChart1.Tools.Items(1).asAnnotation.Text = "psi" Then
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "MPa"
                     For k = 0 To XYNums
@@ -1292,7 +1292,7 @@ Public Class Frm_curve
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
-        ' These cases compare Curve_Type with numbers, not with Curve members. Changing the enum
+        ' These cases compare Curve_Type with numbers, not with CurveType members. Changing the enum
         ' order changes which default is applied.
         Select Case Curve_Type
             Case 0
@@ -1419,7 +1419,7 @@ Public Class Frm_curve
         IsLoad = False
 
 
-        If (Curve_Type = Curve.pTempSensor And Curve_CommBox.SelectedIndex = 2) Or (Curve_Type = Curve.ProgrammableSensor And Curve_CommBox.SelectedIndex = 2 And PressureUnit = Pressure_Unit.MPa) Then
+        If (Curve_Type = CurveType.MPa曲线 And Curve_CommBox.SelectedIndex = 2) Or (Curve_Type = CurveType.水压曲线 And Curve_CommBox.SelectedIndex = 2 And PressureUnit = Pressure_Unit.MPa) Then
             For mIndex = 0 To 7
                 ' Default X values are shown divided by 10. For example, 40 and 200 are shown as
                 ' 4.0 and 20.0.

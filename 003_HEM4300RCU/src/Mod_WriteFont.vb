@@ -89,12 +89,108 @@ Module Mod_WriteFont
     End Sub
 
     ''' <summary>
+    ''' Fills Config_string from the edited settings. Every label is 15 words of UTF-8: sensors at
+    ''' +34 of their blocks, inputs at +6 of their 21-word blocks, maintenance items at +13 of their
+    ''' 28-word blocks from 10; the module description takes Module 25-44.
+    ''' </summary>
+    Public Sub Get_Config_string()
+        With Config_string
+            .模块描述 = stringFromConfig(BigConfig_Module, 25, 20)
+            .传感器3字符串 = SensorLabel(3, False)
+            .传感器4字符串 = SensorLabel(4, False)
+            .传感器5字符串 = SensorLabel(5, False)
+            .传感器6字符串 = SensorLabel(6, False)
+            .传感器7字符串 = SensorLabel(7, False)
+            .传感器8字符串 = SensorLabel(8, False)
+            .传感器9字符串 = SensorLabel(9, False)
+            .传感器10字符串 = SensorLabel(10, False)
+            .开关量输入口1显示字符串 = InputLabel(1, False)
+            .开关量输入口2显示字符串 = InputLabel(2, False)
+            .开关量输入口3显示字符串 = InputLabel(3, False)
+            .开关量输入口4显示字符串 = InputLabel(4, False)
+            .开关量输入口5显示字符串 = InputLabel(5, False)
+            .开关量输入口6显示字符串 = InputLabel(6, False)
+            .开关量输入口7显示字符串 = InputLabel(7, False)
+            .开关量输入口8显示字符串 = InputLabel(8, False)
+            .维护1标签 = MaintainLabel(1, False)
+            .维护2标签 = MaintainLabel(2, False)
+            .维护3标签 = MaintainLabel(3, False)
+            .维护4标签 = MaintainLabel(4, False)
+            .维护5标签 = MaintainLabel(5, False)
+            .维护6标签 = MaintainLabel(6, False)
+            .维护7标签 = MaintainLabel(7, False)
+            .维护8标签 = MaintainLabel(8, False)
+            .维护9标签 = MaintainLabel(9, False)
+            .维护10标签 = MaintainLabel(10, False)
+            .维护11标签 = MaintainLabel(11, False)
+            .维护12标签 = MaintainLabel(12, False)
+            .维护13标签 = MaintainLabel(13, False)
+            .维护14标签 = MaintainLabel(14, False)
+            .维护15标签 = MaintainLabel(15, False)
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Fills Monitor_string the same way from the values the controller holds (ModValue).
+    ''' </summary>
+    Public Sub Get_Monitor_string()
+        With Monitor_string
+            .模块描述 = stringFromConfig(BigConfig_Module, 25, 20, True)
+            .传感器3字符串 = SensorLabel(3, True)
+            .传感器4字符串 = SensorLabel(4, True)
+            .传感器5字符串 = SensorLabel(5, True)
+            .传感器6字符串 = SensorLabel(6, True)
+            .传感器7字符串 = SensorLabel(7, True)
+            .传感器8字符串 = SensorLabel(8, True)
+            .传感器9字符串 = SensorLabel(9, True)
+            .传感器10字符串 = SensorLabel(10, True)
+            .开关量输入口1显示字符串 = InputLabel(1, True)
+            .开关量输入口2显示字符串 = InputLabel(2, True)
+            .开关量输入口3显示字符串 = InputLabel(3, True)
+            .开关量输入口4显示字符串 = InputLabel(4, True)
+            .开关量输入口5显示字符串 = InputLabel(5, True)
+            .开关量输入口6显示字符串 = InputLabel(6, True)
+            .开关量输入口7显示字符串 = InputLabel(7, True)
+            .开关量输入口8显示字符串 = InputLabel(8, True)
+            .维护1标签 = MaintainLabel(1, True)
+            .维护2标签 = MaintainLabel(2, True)
+            .维护3标签 = MaintainLabel(3, True)
+            .维护4标签 = MaintainLabel(4, True)
+            .维护5标签 = MaintainLabel(5, True)
+            .维护6标签 = MaintainLabel(6, True)
+            .维护7标签 = MaintainLabel(7, True)
+            .维护8标签 = MaintainLabel(8, True)
+            .维护9标签 = MaintainLabel(9, True)
+            .维护10标签 = MaintainLabel(10, True)
+            .维护11标签 = MaintainLabel(11, True)
+            .维护12标签 = MaintainLabel(12, True)
+            .维护13标签 = MaintainLabel(13, True)
+            .维护14标签 = MaintainLabel(14, True)
+            .维护15标签 = MaintainLabel(15, True)
+        End With
+    End Sub
+
+    ' Sensor N (2-10) starts at 57 + 49 * (N - 2).
+    Private Function SensorLabel(ByVal N As Integer, ByVal fromModValue As Boolean) As String
+        Return stringFromConfig(BigConfig_Sensor, 57 + 49 * (N - 2) + 34, 15, fromModValue)
+    End Function
+
+    Private Function InputLabel(ByVal N As Integer, ByVal fromModValue As Boolean) As String
+        Return stringFromConfig(BigConfig_Input, 21 * (N - 1) + 6, 15, fromModValue)
+    End Function
+
+    ' The same words Frm_Maintain writes with string2Config (23, 51, 79 ...).
+    Private Function MaintainLabel(ByVal N As Integer, ByVal fromModValue As Boolean) As String
+        Return stringFromConfig(BigConfig_Maintenance, 10 + 28 * (N - 1) + 13, 15, fromModValue)
+    End Function
+
+    ''' <summary>
     ''' Trims a text box (late-bound sender) so its UTF-8 length stays at most MaxByte - 1, the same
     ''' limit string2Config keeps for Length = MaxByte / 2. It takes a prefix of exactly MaxByte - 1
     ''' bytes, or else the prefix just before the count reaches MaxByte, and moves the caret to the
     ''' end.
     ''' </summary>
-    Public Sub ChkTxtMaxByte_UTF8(ByVal sender, Optional ByVal MaxByte As Integer = 30)
+    Public Sub ChkTxtMaxByte_UTF8(ByVal sender As Object, Optional ByVal MaxByte As Integer = 30)
         Dim mybyte = System.Text.Encoding.UTF8.GetBytes(sender.Text)
         If mybyte.Length >= MaxByte - 1 Then
             Dim i As Integer, clen As Integer
@@ -322,7 +418,7 @@ Module Mod_WriteFont
                 Return False
             End If
             Unicode_Contr_ZiKu.AddRange(InData)
-            Dim ZiKuStr As String = ""
+            ZiKuStr = ""
             For i As Integer = 0 To Unicode_Contr_ZiKu.Count - 1
                 Codestr = Mid(Hex(Unicode_Contr_ZiKu.Item(i) + &H10000), 2, 4) 'this can avoid fist data miss,if miss use this
                 OtherStrWordUcode += Codestr
@@ -545,7 +641,7 @@ Module Mod_WriteFont
         If Not WriteFont(True) Then
             WorkNum = 0
             common.ProgressBar.Visible = False
-            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End If
         common.ProgressBar.Value = 90
@@ -554,7 +650,7 @@ Module Mod_WriteFont
             Exit Sub
         End If
         common.ProgressBar.Visible = False
-        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
+        MsgBox(Info(ParaSet_HEM4300.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
     End Sub
 
     ''' <summary>
@@ -573,7 +669,7 @@ Module Mod_WriteFont
         If Not ReadWriteDataShow(0, 9, &H8010000, 0, Nothing, 0, 10) Then      'erase configuration
             WorkNum = 0
             common.ProgressBar.Visible = False
-            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End If
 
@@ -583,7 +679,7 @@ Module Mod_WriteFont
         If Not ReadWriteDataShow(0, 9, &H8010000, 1, Nothing, 10, 30) Then      'set valid register
             WorkNum = 0
             common.ProgressBar.Visible = False
-            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End If
 
@@ -593,21 +689,21 @@ Module Mod_WriteFont
         If Not ReadWriteDataShow(0, 9, &H8010000, 2, Nothing, 30, 60) Then      'write the address
             WorkNum = 0
             common.ProgressBar.Visible = False
-            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End If
 
         If Not ReadWriteDataShow(0, 6, &H7531, 0, Nothing, 60, 80) Then
             WorkNum = 0
             common.ProgressBar.Visible = False
-            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End If
 
         If Not ReadWriteDataShow(0, 6, &H7532, 0, Nothing, 80, 90) Then
             WorkNum = 0
             common.ProgressBar.Visible = False
-            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
             Exit Sub
         End If
 
@@ -618,7 +714,7 @@ Module Mod_WriteFont
 
         common.ProgressBar.Value = 100
         common.ProgressBar.Visible = False
-        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
+        MsgBox(Info(ParaSet_HEM4300.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(info_Text.提示))
     End Sub
 
     ''' <summary>

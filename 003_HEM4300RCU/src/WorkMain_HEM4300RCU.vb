@@ -283,7 +283,7 @@ Module WorkMain_HEM4300RCU
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 27
@@ -292,7 +292,7 @@ Module WorkMain_HEM4300RCU
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 35
@@ -300,7 +300,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 50
@@ -308,7 +308,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ' This runs right after the module group is read. The value just read for module
@@ -320,7 +320,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 70
@@ -328,7 +328,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 75
@@ -336,7 +336,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 80
@@ -344,7 +344,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 85
@@ -352,7 +352,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.RConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If RealTimeData(69) >= 12 Then
@@ -360,7 +360,7 @@ Module WorkMain_HEM4300RCU
                         WorkNum = 0
                         ComCmd.RConfig = False
                         ProgressBar.Visible = False
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
                     End If
                 End If
@@ -381,7 +381,7 @@ Module WorkMain_HEM4300RCU
                 ReadValueFlag = False
                 frmMain.Text = ModName + "  " + "V" + Application.ProductVersion
                 ReadOrNot = True
-                MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取配置完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                MsgBox(Info(ParaSet_HEM4300.info_Text.读取配置完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
 
             Case 6  '写Mod配置数据
                 If ComCmd.WConfig = False Then Exit Sub
@@ -390,16 +390,16 @@ Module WorkMain_HEM4300RCU
                     Exit Sub
                 End If
 
-                ' Cancel reports a failed write, OK_Not_Writing stops without a message, and any
-                ' other result continues with the write.
+                ' A cancelled password reports a failed write, a failed read stops without a
+                ' message, and any other result continues with the write.
                 Dim pw As ReadPWResult = ReadModulePassword()
 
                 Select Case pw
-                    Case ReadPWResult.Cancel
+                    Case ReadPWResult.密码错误
                         ComCmd.WConfig = False
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
-                    Case ReadPWResult.OK_Not_Writing
+                    Case ReadPWResult.通讯失败
                         ComCmd.WConfig = False
                         ProgressBar.Visible = False
                         Exit Sub
@@ -425,7 +425,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If BigConfig_XZX.ReadModValue(-1) = False Then
@@ -434,7 +434,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 8
@@ -444,7 +444,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 11
@@ -454,7 +454,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 15
@@ -464,7 +464,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 20
@@ -474,7 +474,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 25
@@ -484,7 +484,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 28
@@ -494,7 +494,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 ProgressBar.Value = 30
@@ -504,7 +504,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
 
@@ -513,7 +513,7 @@ Module WorkMain_HEM4300RCU
                         WorkNum = 0
                         ComCmd.RConfig = False
                         ProgressBar.Visible = False
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
                     End If
                 End If
@@ -524,7 +524,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
 
@@ -534,7 +534,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If BigConfig_Engine.WriteConfig(35, 5, -1) = False Then
@@ -543,7 +543,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If BigConfig_Module.WriteConfig(40, 5, BigConfig_Module_Size) = False Then
@@ -551,7 +551,7 @@ Module WorkMain_HEM4300RCU
                     ComCmd.WConfig = False
                     ProgressBar.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If BigConfig_Sensor.WriteConfig(45, 5, -1) = False Then
@@ -560,7 +560,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If BigConfig_Input.WriteConfig(50, 5, -1) = False Then
@@ -569,7 +569,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If BigConfig_Output.WriteConfig(55, 5, -1) = False Then
@@ -578,7 +578,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
 
@@ -588,7 +588,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 If BigConfig_Maintenance.WriteConfig(65, 5, -1) = False Then
@@ -597,7 +597,7 @@ Module WorkMain_HEM4300RCU
                     ProgressBar.Visible = False
                     BtnCancel.Visible = False
                     Call RestoreInitPassword()
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
 
@@ -608,7 +608,7 @@ Module WorkMain_HEM4300RCU
                         ProgressBar.Visible = False
                         BtnCancel.Visible = False
                         Call RestoreInitPassword()
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
                     End If
                 End If
@@ -617,7 +617,7 @@ Module WorkMain_HEM4300RCU
                     WorkNum = 0
                     ComCmd.WConfig = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     BtnCancel.Visible = False
                     Exit Sub
                 End If
@@ -632,7 +632,7 @@ Module WorkMain_HEM4300RCU
                         ProgressBar.Visible = False
                         BtnCancel.Visible = False
                         Call RestoreInitPassword()
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
                     End If
                 End If
@@ -646,14 +646,14 @@ Module WorkMain_HEM4300RCU
                         ProgressBar.Visible = False
                         BtnCancel.Visible = False
                         Call RestoreInitPassword()
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
                     End If
                 End If
                 ComCmd.WConfig = False
                 ProgressBar.Visible = False
                 BtnCancel.Visible = False
-                MsgBox(Info(ParaSet_HEM4300RCU.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                MsgBox(Info(ParaSet_HEM4300.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
 
             Case 7  ' 读历史记录
                 If ComCmd.ReadEventLog = False Then
@@ -664,13 +664,13 @@ Module WorkMain_HEM4300RCU
                 If ReadEventlog() = True Then
                     ProgressBar.Visible = False
                     ComCmd.ReadEventLog = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读历史记录成功), MsgBoxStyle.Information, ModName)
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读历史记录成功), MsgBoxStyle.Information, ModName)
                     Exit Sub
                 Else
                     WorkNum = 0
                     ComCmd.ReadEventLog = False
                     ProgressBar.Visible = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.读历史记录失败), MsgBoxStyle.Information, ModName)
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.读历史记录失败), MsgBoxStyle.Information, ModName)
                     Exit Sub
                 End If
 
@@ -683,11 +683,11 @@ Module WorkMain_HEM4300RCU
                 Dim pw As ReadPWResult = ReadModulePassword()
 
                 Select Case pw
-                    Case ReadPWResult.Cancel
+                    Case ReadPWResult.密码错误
                         ComCmd.ClrEventLog = False
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
-                    Case ReadPWResult.OK_Not_Writing
+                    Case ReadPWResult.通讯失败
                         ComCmd.ClrEventLog = False
                         ProgressBar.Visible = False
                         Exit Sub
@@ -696,11 +696,11 @@ Module WorkMain_HEM4300RCU
                 ' A failed clear only reports and drops the request. WorkNum is left alone, so
                 ' polling continues without a reset.
                 If ClearEvent() = False Then
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     ComCmd.ClrEventLog = False
                     Exit Sub
                 Else
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.清除历史记录成功), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.清除历史记录成功), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                 End If
                 ComCmd.ClrEventLog = False
 
@@ -710,11 +710,11 @@ Module WorkMain_HEM4300RCU
                 Dim pw As ReadPWResult = ReadModulePassword()
 
                 Select Case pw
-                    Case ReadPWResult.Cancel
+                    Case ReadPWResult.密码错误
                         ComCmd.WriteJZData = 0
-                        MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
-                    Case ReadPWResult.OK_Not_Writing
+                    Case ReadPWResult.通讯失败
                         ComCmd.WriteJZData = 0
                         ProgressBar.Visible = False
                         Exit Sub
@@ -784,29 +784,29 @@ Module WorkMain_HEM4300RCU
                             WorkNum = 0
                             ComCmd.WriteLangString = False
                             ProgressBar.Visible = False
-                            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                             Exit Sub
                         Else
                             ComCmd.WriteLangString = False
                             ProgressBar.Visible = False
-                            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                            MsgBox(Info(ParaSet_HEM4300.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         End If
                     Else
                         If WriteLongZiKu() = False Then
                             WorkNum = 0
                             ComCmd.WriteLangString = False
                             ProgressBar.Visible = False
-                            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                            MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                             Exit Sub
                         Else
                             ComCmd.WriteLangString = False
                             ProgressBar.Visible = False
-                            MsgBox(Info(ParaSet_HEM4300RCU.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                            MsgBox(Info(ParaSet_HEM4300.info_Text.模块配置写入完成), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         End If
                     End If
                 Else
                     ComCmd.WriteLangString = False
-                    MsgBox(Info(ParaSet_HEM4300RCU.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300RCU.info_Text.提示))
+                    MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                     Exit Sub
                 End If
                 '==========读字库字符信息==============

@@ -5,7 +5,7 @@ Imports SmartGenHEM.Common
 ''' The main window and MDI container: the model's tree on the left, its pages on the right, the
 ''' link settings and the commands above, the progress of a read or write below.
 ''' </summary>
-Public Class frmMain
+Public Class Frm_Main
     Inherits Form
 
     ' Model name, assembly of the part that holds it, model class.
