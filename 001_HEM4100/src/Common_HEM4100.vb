@@ -427,13 +427,13 @@ Err_Out:
     End Sub
 
     '按当前语言取提示文本
-    Public Function Info(ByVal inftxt As ParaSet_HEM4100.info_Text) As String
+    Public Function Info(ByVal inftxt As ParaSet_HEM4300.info_Text) As String
         If Language = _Language.Chinese Then
-            Return ParaSet_HEM4100.info_Text_C(inftxt)
+            Return ParaSet_HEM4300.info_Text_C(inftxt)
         ElseIf Language = _Language.TW Then
-            Return ParaSet_HEM4100.info_Text_TW(inftxt)
+            Return ParaSet_HEM4300.info_Text_TW(inftxt)
         Else
-            Return ParaSet_HEM4100.info_Text_E(inftxt)
+            Return ParaSet_HEM4300.info_Text_E(inftxt)
         End If
     End Function
 
@@ -531,29 +531,29 @@ Err_Out:
                 Return True
             End If
             ReDim EventRecord(Total - 1)
-            If Not ReadWriteData(ModAddr, 3, 10002, 6 * Total) Then Return False
+            If Not ReadWriteData(ModAddr, 3, 10002, 5 * Total) Then Return False
             Common.ProgressBar.Value = 85
             ' Text 78 of the shutdown table is set per MonitorName before any record is
             ' translated.
             If MonitorName = "HEM4000" Then
-                ParaSet_HEM4100.ShutDown_E(78) = "Insuff.FlowShutdown"
-                ParaSet_HEM4100.ShutDown_C(78) = "欠流量停机"
+                ParaSet_HEM4300.ShutDown_E(78) = "Insuff.FlowShutdown"
+                ParaSet_HEM4300.ShutDown_C(78) = "欠流量停机"
             Else
-                ParaSet_HEM4100.ShutDown_E(78) = "Under Flow Shutdown"
-                ParaSet_HEM4100.ShutDown_C(78) = "欠流量报警停机"
+                ParaSet_HEM4300.ShutDown_E(78) = "Under Flow Shutdown"
+                ParaSet_HEM4300.ShutDown_C(78) = "欠流量报警停机"
             End If
             n = 0
-            ' Each record is parsed as 5 words. Word 0: type in the high byte, code in the low
+            ' Each record is 5 words. Word 0: type in the high byte, code in the low
             ' byte. Words 1 to 3: the six date and time fields, one byte each, high byte first.
             ' Word 4: the value.
             For i = 0 To Total * 5 - 1 Step 5
                 Select Case CByte(InData(i) >> 8)
                     Case 0
-                        EventRecord(n).EventType = Info(ParaSet_HEM4100.info_Text.开停机事件)
-                        EventStr = GetLanString(InData(i) Mod 256, ParaSet_HEM4100.StartEvent_C, ParaSet_HEM4100.StartEvent_TW, ParaSet_HEM4100.StartEvent_E, "")
+                        EventRecord(n).EventType = Info(ParaSet_HEM4300.info_Text.开停机事件)
+                        EventStr = GetLanString(InData(i) Mod 256, ParaSet_HEM4300.StartEvent_C, ParaSet_HEM4300.StartEvent_TW, ParaSet_HEM4300.StartEvent_E, "")
                     Case 1
-                        EventRecord(n).EventType = Info(ParaSet_HEM4100.info_Text.停机报警事件)
-                        EventStr = GetLanString(InData(i) Mod 256, ParaSet_HEM4100.ShutDown_C, ParaSet_HEM4100.ShutDown_TW, ParaSet_HEM4100.ShutDown_E, "")
+                        EventRecord(n).EventType = Info(ParaSet_HEM4300.info_Text.停机报警事件)
+                        EventStr = GetLanString(InData(i) Mod 256, ParaSet_HEM4300.ShutDown_C, ParaSet_HEM4300.ShutDown_TW, ParaSet_HEM4300.ShutDown_E, "")
                         EventStr = UserConfiguredStr(1, InData(i) Mod 256, EventStr)
                     Case Else
                         EventRecord(n).EventType = " "
@@ -566,9 +566,9 @@ Err_Out:
                 EventRecord(n).EventItem = EventStr
                 EventRecord(n).EventDate = "20" & Right(Format(InData(i + 1) >> 8, "00"), 2) & "-" & Right(Format(InData(i + 1) Mod 256, "00"), 2) & "-" & Right(Format(InData(i + 2) >> 8, "00"), 2)
                 EventRecord(n).EventTime = Format(InData(i + 2) Mod 256, "00") & ":" & Format(InData(i + 3) >> 8, "00") & ":" & Format(InData(i + 3) Mod 256, "00")
-                If EventRecord(n).EventType = Info(ParaSet_HEM4100.info_Text.开停机事件) Then
+                If EventRecord(n).EventType = Info(ParaSet_HEM4300.info_Text.开停机事件) Then
                     EventRecord(n).EventValue = " "
-                ElseIf EventRecord(n).EventType = Info(ParaSet_HEM4100.info_Text.停机报警事件) Then
+                ElseIf EventRecord(n).EventType = Info(ParaSet_HEM4300.info_Text.停机报警事件) Then
                     Select Case InData(i) Mod 256
                         Case 1, 2, 25, 26, 29, 30
                             ' The value word is stored low byte first, so its bytes are swapped.
@@ -1070,5 +1070,287 @@ Err_Out:
         密码正确 = 1
         密码错误 = 2
     End Enum
+
+    ''' <summary>
+    ''' The sixteen labels the .hgm file and the event log use: flexible sensors 1 to 6 (传感器3 to
+    ''' 8), inputs 1 to 5 and maintenance 1 to 5, with the group and first index of the ten words
+    ''' each takes.
+    ''' </summary>
+    Private Const LabelCount As Integer = 16
+    Private ReadOnly LabelStart() As Integer = {130, 174, 218, 262, 342, 386, 5, 20, 35, 50, 65, 10, 30, 50, 70, 90}
+
+    Private Function GetLabel(ByVal n As Integer) As String
+        With Config_string
+            Select Case n
+                Case 0 : Return .传感器3字符串
+                Case 1 : Return .传感器4字符串
+                Case 2 : Return .传感器5字符串
+                Case 3 : Return .传感器6字符串
+                Case 4 : Return .传感器7字符串
+                Case 5 : Return .传感器8字符串
+                Case 6 : Return .开关量输入口1显示字符串
+                Case 7 : Return .开关量输入口2显示字符串
+                Case 8 : Return .开关量输入口3显示字符串
+                Case 9 : Return .开关量输入口4显示字符串
+                Case 10 : Return .开关量输入口5显示字符串
+                Case 11 : Return .维护1标签
+                Case 12 : Return .维护2标签
+                Case 13 : Return .维护3标签
+                Case 14 : Return .维护4标签
+                Case 15 : Return .维护5标签
+            End Select
+        End With
+        Return ""
+    End Function
+
+    Private Sub SetLabel(ByVal n As Integer, ByVal Str As String, ByVal MonStr As String)
+        Select Case n
+            Case 0 : Config_string.传感器3字符串 = Str : Monitor_string.传感器3字符串 = MonStr
+            Case 1 : Config_string.传感器4字符串 = Str : Monitor_string.传感器4字符串 = MonStr
+            Case 2 : Config_string.传感器5字符串 = Str : Monitor_string.传感器5字符串 = MonStr
+            Case 3 : Config_string.传感器6字符串 = Str : Monitor_string.传感器6字符串 = MonStr
+            Case 4 : Config_string.传感器7字符串 = Str : Monitor_string.传感器7字符串 = MonStr
+            Case 5 : Config_string.传感器8字符串 = Str : Monitor_string.传感器8字符串 = MonStr
+            Case 6 : Config_string.开关量输入口1显示字符串 = Str : Monitor_string.开关量输入口1显示字符串 = MonStr
+            Case 7 : Config_string.开关量输入口2显示字符串 = Str : Monitor_string.开关量输入口2显示字符串 = MonStr
+            Case 8 : Config_string.开关量输入口3显示字符串 = Str : Monitor_string.开关量输入口3显示字符串 = MonStr
+            Case 9 : Config_string.开关量输入口4显示字符串 = Str : Monitor_string.开关量输入口4显示字符串 = MonStr
+            Case 10 : Config_string.开关量输入口5显示字符串 = Str : Monitor_string.开关量输入口5显示字符串 = MonStr
+            Case 11 : Config_string.维护1标签 = Str : Monitor_string.维护1标签 = MonStr
+            Case 12 : Config_string.维护2标签 = Str : Monitor_string.维护2标签 = MonStr
+            Case 13 : Config_string.维护3标签 = Str : Monitor_string.维护3标签 = MonStr
+            Case 14 : Config_string.维护4标签 = Str : Monitor_string.维护4标签 = MonStr
+            Case 15 : Config_string.维护5标签 = Str : Monitor_string.维护5标签 = MonStr
+        End Select
+    End Sub
+
+    Private Function LabelGroup(ByVal n As Integer) As BigConfig
+        If n < 6 Then Return BigConfig_Sensor
+        If n < 11 Then Return BigConfig_Input
+        Return BigConfig_Maintenance
+    End Function
+
+    ''' <summary>
+    ''' A label is 20 bytes in 10 words, high byte first. A character below 128 takes one byte. Any
+    ''' other takes two, &amp;H80 plus the high part of its position and then the low part, where the
+    ''' position counts through ZK.StrWord and then ZK.LabelStrWord. Spaces fill the rest, so the
+    ''' default word 8224 is two spaces.
+    ''' </summary>
+    Private Function WordsToLabel(ByVal Group As BigConfig, ByVal Start As Integer, ByVal FromModValue As Boolean) As String
+        Dim Chars As String = ZK.StrWord & ZK.LabelStrWord
+        Dim B As New List(Of Byte)
+        For i As Integer = Start To Start + 9
+            Dim W As UInt16 = If(FromModValue, Group.ConfigList(i).ModValue, Group.ConfigList(i).IndataValue)
+            B.Add(CByte(W >> 8))
+            B.Add(CByte(W And &HFF))
+        Next
+        Dim Str As String = ""
+        Dim k As Integer = 0
+        Do While k < B.Count AndAlso B(k) <> 0
+            If B(k) < &H80 Then
+                Str &= ChrW(B(k))
+                k += 1
+            Else
+                If k + 1 >= B.Count Then Exit Do
+                Dim Pos As Integer = ((B(k) And &H7F) << 8) Or B(k + 1)
+                If Pos < Chars.Length Then Str &= Chars.Chars(Pos)
+                k += 2
+            End If
+        Loop
+        Return RTrim(Str)
+    End Function
+
+    ''' <summary>
+    ''' The reverse of WordsToLabel, into IndataValue. A character not in the table is left out, and
+    ''' one that does not fit in the 20 bytes ends the label.
+    ''' </summary>
+    Private Sub LabelToWords(ByVal Str As String, ByVal Group As BigConfig, ByVal Start As Integer)
+        Dim Chars As String = ZK.StrWord & ZK.LabelStrWord
+        Dim B As New List(Of Byte)
+        For Each Ch As Char In If(Str, "")
+            If AscW(Ch) < &H80 Then
+                If B.Count + 1 > 20 Then Exit For
+                B.Add(CByte(AscW(Ch)))
+            Else
+                Dim Pos As Integer = Chars.IndexOf(Ch)
+                If Pos < 0 Then Continue For
+                If B.Count + 2 > 20 Then Exit For
+                B.Add(CByte(&H80 Or (Pos >> 8)))
+                B.Add(CByte(Pos And &HFF))
+            End If
+        Next
+        Do While B.Count < 20
+            B.Add(32)
+        Loop
+        For i As Integer = 0 To 9
+            Group.ConfigList(Start + i).IndataValue = CUShort((CInt(B(2 * i)) << 8) Or B(2 * i + 1))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Fills Config_string from the edited values and Monitor_string from the controller's values
+    ''' of the label words, after a configuration read. The character table must have been read.
+    ''' </summary>
+    Public Sub Get_Config_string()
+        For n As Integer = 0 To LabelCount - 1
+            SetLabel(n, WordsToLabel(LabelGroup(n), LabelStart(n), False), WordsToLabel(LabelGroup(n), LabelStart(n), True))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Lays the labels' characters into the character table and the labels into their words. The
+    ''' label section (ZK.LabelStrWord) keeps the characters already there that a label still uses,
+    ''' in their order, and adds the new ones; characters below 128 and those in ZK.StrWord need no
+    ''' entry. When the section changes, ZK.ByteNum gets the glyphs of ZK.StrWord and the new section
+    ''' as hex, for WriteFlashZK; otherwise it is emptied.
+    ''' </summary>
+    Public Sub Set_Config_string_Position()
+        Dim Used As String = ""
+        For n As Integer = 0 To LabelCount - 1
+            For Each Ch As Char In If(GetLabel(n), "")
+                If AscW(Ch) >= &H80 AndAlso InStr(ZK.StrWord, Ch) = 0 AndAlso InStr(Used, Ch) = 0 Then Used &= Ch
+            Next
+        Next
+        Dim Table As String = ""
+        For Each Ch As Char In If(ZK.LabelStrWord, "")
+            If InStr(Used, Ch) > 0 Then Table &= Ch
+        Next
+        For Each Ch As Char In Used
+            If InStr(Table, Ch) = 0 Then Table &= Ch
+        Next
+
+        If Table <> If(ZK.LabelStrWord, "") Then
+            ZK.LabelStrWord = Table
+            ZK.LabelStrWordUcode = ""
+            For Each Ch As Char In Table
+                ZK.LabelStrWordUcode &= Mid(Hex(AscW(Ch) + 65536), 2, 4)
+            Next
+            ZK.ZK_Num_Label = Table.Length
+            Dim Glyphs As New System.Text.StringBuilder
+            For Each Ch As Char In ZK.StrWord & ZK.LabelStrWord
+                For Each b As Byte In Glyph(Ch)
+                    Glyphs.Append(Right("0" & Hex(b), 2))
+                Next
+            Next
+            ZK.ByteNum = Glyphs.ToString()
+        Else
+            ZK.ByteNum = ""
+        End If
+
+        For n As Integer = 0 To LabelCount - 1
+            LabelToWords(GetLabel(n), LabelGroup(n), LabelStart(n))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A 12 x 12 glyph in 24 bytes: two bytes a row, top row first, the leftmost pixel in the high
+    ''' bit. The character is drawn on a larger bitmap and the 12 x 12 square centred on its ink is
+    ''' taken, so the font's line spacing does not push it out of the square.
+    ''' </summary>
+    Private Function Glyph(ByVal Ch As Char) As Byte()
+        Dim G(23) As Byte
+        Using Bmp As New Bitmap(24, 24), Gr As Graphics = Graphics.FromImage(Bmp), F As New Font("宋体", 12, FontStyle.Regular, GraphicsUnit.Pixel)
+            Gr.Clear(Color.White)
+            Gr.TextRenderingHint = Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit
+            Gr.DrawString(Ch, F, Brushes.Black, 4, 4, StringFormat.GenericTypographic)
+            Dim X1 As Integer = 24, Y1 As Integer = 24, X2 As Integer = -1, Y2 As Integer = -1
+            For y As Integer = 0 To 23
+                For x As Integer = 0 To 23
+                    If Bmp.GetPixel(x, y).GetBrightness() < 0.5 Then
+                        X1 = Math.Min(X1, x) : X2 = Math.Max(X2, x)
+                        Y1 = Math.Min(Y1, y) : Y2 = Math.Max(Y2, y)
+                    End If
+                Next
+            Next
+            If X2 < 0 Then Return G
+            Dim X0 As Integer = (X1 + X2 + 1) \ 2 - 6, Y0 As Integer = (Y1 + Y2 + 1) \ 2 - 6
+            For y As Integer = 0 To 11
+                For x As Integer = 0 To 11
+                    If X0 + x >= 0 AndAlso X0 + x < 24 AndAlso Y0 + y >= 0 AndAlso Y0 + y < 24 AndAlso Bmp.GetPixel(X0 + x, Y0 + y).GetBrightness() < 0.5 Then
+                        G(2 * y + x \ 8) = G(2 * y + x \ 8) Or CByte(&H80 >> (x Mod 8))
+                    End If
+                Next
+            Next
+        End Using
+        Return G
+    End Function
+
+    ''' <summary>
+    ''' Clears the character flash ahead of Cases 11 and 12: function 9, step 0, on the string area
+    ''' and on the glyph area.
+    ''' </summary>
+    Public Sub ClrFlashZK()
+        ZK.WriteChineseFail = False
+        Common.ProgressBar.Visible = True
+        Common.ProgressBar.Value = 5
+        If Not ReadWritePic(ModAddr, 9, ZK.MainotherString_Addr, 0) OrElse Not ReadWritePic(ModAddr, 9, ZK.Chinese_Addr, 0) Then ZK.WriteChineseFail = True
+    End Sub
+
+    ''' <summary>
+    ''' Writes the glyphs in ZK.ByteNum to the glyph area as WritePicture writes the picture: step
+    ''' 1, a pause, the data with function 10, step 2. Sets ZK.WriteChineseFail on failure, or when
+    ''' ClrFlashZK failed.
+    ''' </summary>
+    Public Sub WriteFlashZK()
+        If ZK.WriteChineseFail Then GoTo Fail
+        ZK.WritingZK = True
+        If Not ReadWritePic(ModAddr, 9, ZK.Chinese_Addr, 1) Then GoTo Fail
+        Threading.Thread.Sleep(2000)
+        If Not ReadWritePic(ModAddr, 10, ZK.Chinese_Addr, Len(ZK.ByteNum) / 2, ZK.ByteNum, 10, 80) Then GoTo Fail
+        If Not ReadWritePic(ModAddr, 9, ZK.Chinese_Addr, 2) Then GoTo Fail
+        ZK.WritingZK = False
+        Exit Sub
+Fail:
+        ZK.WritingZK = False
+        ZK.WriteChineseFail = True
+        Common.ProgressBar.Visible = False
+        MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+    End Sub
+
+    ''' <summary>
+    ''' Writes the character table where Case 13 reads it: the four counts at 20000 and the codes of
+    ''' the four sections from 20004, as one block with function 10. A failure restarts the cycle
+    ''' and leaves ZK.WriteChineseFail set, so WriteFlashString does not run on it.
+    ''' </summary>
+    Public Sub WriteUcode()
+        Dim Str As String = Right("000" & Hex(ZK.ZK_Num_HZ), 4) & Right("000" & Hex(ZK.ZK_Num_OHZ), 4) &
+            Right("000" & Hex(ZK.ZK_Num_OASC), 4) & Right("000" & Hex(ZK.ZK_Num_Label), 4) &
+            ZK.StrWordUcode & ZK.OtherStrWordUcode & ZK.OtherStrAscUcode & ZK.LabelStrWordUcode
+        If Not ReadWritePic(ModAddr, 10, ZK.ChineseUcode_Addr, Len(Str) / 2, Str, 80, 90) Then
+            WorkNum = 0
+            ZK.WriteChineseFail = True
+            Common.ProgressBar.Visible = False
+            MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes the sixteen labels, as the words they now hold, to the string area that ClrFlashZK
+    ''' cleared: step 1, a pause, the data with function 10, step 2.
+    ''' </summary>
+    Public Sub WriteFlashString()
+        If ZK.WriteChineseFail Then
+            ZK.WriteChineseFail = False
+            Exit Sub
+        End If
+        ZK.WritingLang = True
+        Dim Str As New System.Text.StringBuilder
+        For n As Integer = 0 To LabelCount - 1
+            For i As Integer = LabelStart(n) To LabelStart(n) + 9
+                Str.Append(Right("000" & Hex(LabelGroup(n).ConfigList(i).IndataValue), 4))
+            Next
+        Next
+        Dim Ok As Boolean = ReadWritePic(ModAddr, 9, ZK.MainotherString_Addr, 1)
+        If Ok Then
+            Threading.Thread.Sleep(2000)
+            Ok = ReadWritePic(ModAddr, 10, ZK.MainotherString_Addr, Str.Length / 2, Str.ToString(), 90, 100) AndAlso ReadWritePic(ModAddr, 9, ZK.MainotherString_Addr, 2)
+        End If
+        ZK.WritingLang = False
+        If Not Ok Then
+            WorkNum = 0
+            Common.ProgressBar.Visible = False
+            MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
+        End If
+    End Sub
 
 End Module

@@ -21,21 +21,21 @@ Public Class Frm_Engine
 
         ' The combo items are added before ReadValue assigns SelectedIndex. Assigning an index
         ' outside the item list throws ArgumentOutOfRangeException.
-        AddComboItem(ComboBox1, ParaSet_HEM4100.EngineType_C, ParaSet_HEM4100.EngineType_TW, ParaSet_HEM4100.EngineType_E)
-        AddComboItem(ComboBox2, ParaSet_HEM4100.SelfprimingPumpType_C, ParaSet_HEM4100.SelfprimingPumpType_TW, ParaSet_HEM4100.SelfprimingPumpType_E)
-        AddComboItem(ComboBox3, ParaSet_HEM4100.SpeedSignal_C, ParaSet_HEM4100.SpeedSignal_TW, ParaSet_HEM4100.SpeedSignal_E)
-        AddComboItem(ComboBox5, ParaSet_HEM4100.InuputPresserCheck_C, ParaSet_HEM4100.InuputPresserCheck_TW, ParaSet_HEM4100.InuputPresserCheck_E)
+        AddComboItem(ComboBox1, ParaSet_HEM4300.EngineType_C, ParaSet_HEM4300.EngineType_TW, ParaSet_HEM4300.EngineType_E)
+        AddComboItem(ComboBox2, ParaSet_HEM4300.SelfprimingPumpType_C, ParaSet_HEM4300.SelfprimingPumpType_TW, ParaSet_HEM4300.SelfprimingPumpType_E)
+        AddComboItem(ComboBox3, ParaSet_HEM4300.SpeedSignal_C, ParaSet_HEM4300.SpeedSignal_TW, ParaSet_HEM4300.SpeedSignal_E)
+        AddComboItem(ComboBox5, ParaSet_HEM4300.InuputPresserCheck_C, ParaSet_HEM4300.InuputPresserCheck_TW, ParaSet_HEM4300.InuputPresserCheck_E)
 
         ' On HEM4000 the engine-type row is hidden, and the engine type is read and written as 0
         ' no matter what the combo holds.
         If ModName = "HEM4000" Then
-            AddComboItem(ComboBox4, ParaSet_HEM4100.AdjSpeedType4000_C, ParaSet_HEM4100.AdjSpeedType4000_TW, ParaSet_HEM4100.AdjSpeedType4000_E)
+            AddComboItem(ComboBox4, ParaSet_HEM4300.AdjSpeedType4000_C, ParaSet_HEM4300.AdjSpeedType4000_TW, ParaSet_HEM4300.AdjSpeedType4000_E)
             Panel8.Visible = False
             GroupBox7.Visible = False
             EditConfig_12.Visible = False
             EditConfig_13.Visible = False
         Else
-            AddComboItem(ComboBox4, ParaSet_HEM4100.AdjSpeedType_C, ParaSet_HEM4100.AdjSpeedType_TW, ParaSet_HEM4100.AdjSpeedType_E)
+            AddComboItem(ComboBox4, ParaSet_HEM4300.AdjSpeedType_C, ParaSet_HEM4300.AdjSpeedType_TW, ParaSet_HEM4300.AdjSpeedType_E)
             Panel8.Visible = True
             GroupBox7.Visible = False
             EditConfig_12.Visible = True
@@ -560,25 +560,25 @@ Public Class Frm_Engine
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ReDim JZDataBuf(0)
-        JZDataBuf(0) = EditConfig_6.CValue
+        JZDataBuf(0) = EditConfig_8.CValue
         ComCmd.WriteJZData = 0 + BigConfig_AdjSpeed.ConfigList(Mod_Enum_HEM4100.Config_AdjSpeed.低怠速不工作区).Address
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ReDim JZDataBuf(0)
-        JZDataBuf(0) = EditConfig_4.CValue
+        JZDataBuf(0) = EditConfig_11.CValue
         ComCmd.WriteJZData = 0 + BigConfig_AdjSpeed.ConfigList(Mod_Enum_HEM4100.Config_AdjSpeed.低怠速增益).Address
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ReDim JZDataBuf(0)
-        JZDataBuf(0) = EditConfig_5.CValue
+        JZDataBuf(0) = EditConfig_10.CValue
         ComCmd.WriteJZData = 0 + BigConfig_AdjSpeed.ConfigList(Mod_Enum_HEM4100.Config_AdjSpeed.低怠速稳定度).Address
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ReDim JZDataBuf(0)
-        JZDataBuf(0) = EditConfig_3.CValue
+        JZDataBuf(0) = EditConfig_9.CValue
         ComCmd.WriteJZData = 0 + BigConfig_AdjSpeed.ConfigList(Mod_Enum_HEM4100.Config_AdjSpeed.低怠速响应).Address
     End Sub
 

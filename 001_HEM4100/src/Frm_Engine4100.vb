@@ -33,10 +33,10 @@ Public Class Frm_Engine4100
     ''' </summary>
     Private Sub Frm_Engine4100_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '设置组合框中的项目
-        AddComboItem(ComboBox1, ParaSet_HEM4100.EngineType_4100_C, ParaSet_HEM4100.EngineType_4100_TW, ParaSet_HEM4100.EngineType_4100_E)
-        AddComboItem(ComboBox2, ParaSet_HEM4100.SelfprimingPumpType_C, ParaSet_HEM4100.SelfprimingPumpType_TW, ParaSet_HEM4100.SelfprimingPumpType_E)
-        AddComboItem(ComboBox3, ParaSet_HEM4100.SpeedSignal_C, ParaSet_HEM4100.SpeedSignal_TW, ParaSet_HEM4100.SpeedSignal_E)
-        AddComboItem(ComboBox5, ParaSet_HEM4100.InuputPresserCheck_C, ParaSet_HEM4100.InuputPresserCheck_TW, ParaSet_HEM4100.InuputPresserCheck_E)
+        AddComboItem(ComboBox1, ParaSet_HEM4300.EngineType_4100_C, ParaSet_HEM4300.EngineType_4100_TW, ParaSet_HEM4300.EngineType_4100_E)
+        AddComboItem(ComboBox2, ParaSet_HEM4300.SelfprimingPumpType_C, ParaSet_HEM4300.SelfprimingPumpType_TW, ParaSet_HEM4300.SelfprimingPumpType_E)
+        AddComboItem(ComboBox3, ParaSet_HEM4300.SpeedSignal_C, ParaSet_HEM4300.SpeedSignal_TW, ParaSet_HEM4300.SpeedSignal_E)
+        AddComboItem(ComboBox5, ParaSet_HEM4300.InuputPresserCheck_C, ParaSet_HEM4300.InuputPresserCheck_TW, ParaSet_HEM4300.InuputPresserCheck_E)
         ' For HEM4000 these controls are only hidden. They keep the values read from the
         ' configuration, and WriteValue still writes them back.
         If ModName = "HEM4000" Then

@@ -33,14 +33,14 @@ Public Class Frm_SpeedAdjust_4000
     ''' the items added here.
     ''' </summary>
     Private Sub Frm_SpeedAdjust_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        AddComboItem(ComboBox1, ParaSet_HEM4100.AdjustSpeedInterface_C, ParaSet_HEM4100.AdjustSpeedInterface_TW, ParaSet_HEM4100.AdjustSpeedInterface_E)
-        AddComboItem(ComboBox2, ParaSet_HEM4100.AdjustSpeedTarget_C, ParaSet_HEM4100.AdjustSpeedTarget_TW, ParaSet_HEM4100.AdjustSpeedTarget_E)
+        AddComboItem(ComboBox1, ParaSet_HEM4300.AdjustSpeedInterface_C, ParaSet_HEM4300.AdjustSpeedInterface_TW, ParaSet_HEM4300.AdjustSpeedInterface_E)
+        AddComboItem(ComboBox2, ParaSet_HEM4300.AdjustSpeedTarget_C, ParaSet_HEM4300.AdjustSpeedTarget_TW, ParaSet_HEM4300.AdjustSpeedTarget_E)
         ' Model HEM4000 gets its own interface-type list, so the index stored in slot 6 is read
         ' against whichever list is loaded.
         If Common.ModName = "HEM4000" Then
-            AddComboItem(ComboBox4, ParaSet_HEM4100.AdjSpeedType4000_C, ParaSet_HEM4100.AdjSpeedType4000_TW, ParaSet_HEM4100.AdjSpeedType4000_E)
+            AddComboItem(ComboBox4, ParaSet_HEM4300.AdjSpeedType4000_C, ParaSet_HEM4300.AdjSpeedType4000_TW, ParaSet_HEM4300.AdjSpeedType4000_E)
         Else
-            AddComboItem(ComboBox4, ParaSet_HEM4100.AdjSpeedType_C, ParaSet_HEM4100.AdjSpeedType_TW, ParaSet_HEM4100.AdjSpeedType_E)
+            AddComboItem(ComboBox4, ParaSet_HEM4300.AdjSpeedType_C, ParaSet_HEM4300.AdjSpeedType_TW, ParaSet_HEM4300.AdjSpeedType_E)
         End If
 
         Linguister()

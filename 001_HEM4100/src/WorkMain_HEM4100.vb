@@ -1,5 +1,5 @@
 Imports SmartGenHEM.Common
-Imports HEM4100.ParaSet_HEM4100
+Imports HEM4300.ParaSet_HEM4300
 
 Module WorkMain_HEM4100
     Dim BigConfig_Module_Size As Integer = BigConfig_Module.ConfigList.Count
@@ -326,7 +326,7 @@ Module WorkMain_HEM4100
                         ComCmd.WConfig = False
                         MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                         Exit Sub
-                    Case ReadPWResult.超时
+                    Case ReadPWResult.通讯失败
                         ComCmd.WConfig = False
                         ProgressBar.Visible = False
                         Exit Sub
@@ -671,7 +671,7 @@ Module WorkMain_HEM4100
                         ComCmd.ClrEventLog = False
                         MsgBox(Info(info_Text.清除历史记录失败), MsgBoxStyle.Information, Info(info_Text.提示))
                         Exit Sub
-                    Case ReadPWResult.超时
+                    Case ReadPWResult.通讯失败
                         ComCmd.ClrEventLog = False
                         ProgressBar.Visible = False
                         Exit Sub
@@ -694,7 +694,7 @@ Module WorkMain_HEM4100
                         ComCmd.WriteJZData = 0
                         MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.Information, Info(info_Text.提示))
                         Exit Sub
-                    Case ReadPWResult.超时
+                    Case ReadPWResult.通讯失败
                         ComCmd.WriteJZData = 0
                         ProgressBar.Visible = False
                         Exit Sub

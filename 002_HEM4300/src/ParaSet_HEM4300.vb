@@ -7,7 +7,7 @@
 ''' an index equal to or past Length throws IndexOutOfRangeException. The fields are Public and not
 ''' ReadOnly, so an assignment anywhere changes the text for every later reader.
 ''' </summary>
-Module ParaSet_HEM4300
+Public Module ParaSet_HEM4300
 
     ''' <summary>
     ''' Stop is 0, manual is 1 and auto is 2. The texts carry no number prefix, so the position is
@@ -190,6 +190,15 @@ Module ParaSet_HEM4300
     "37 DEUTZ", "38 CUMMINS-CM2880", "39 GTSC1-PLUS"}
 
     ''' <summary>
+    ''' The HEM4100 engine list: the same forty codes as EngineType, kept as its own arrays so the
+    ''' two can differ. Codes 10, 12, 22, 28 and 39 are the ones for which the engine page shows the
+    ''' ECU address.
+    ''' </summary>
+    Public EngineType_4100_C() As String = CType(EngineType_C.Clone(), String())
+    Public EngineType_4100_TW() As String = CType(EngineType_TW.Clone(), String())
+    Public EngineType_4100_E() As String = CType(EngineType_E.Clone(), String())
+
+    ''' <summary>
     ''' Shutdown is 0, warning is 1 and no action is 2. ActionType and InputAT put warning at 0, so
     ''' the same word sits at different indexes in different lists.
     ''' </summary>
@@ -202,6 +211,17 @@ Module ParaSet_HEM4300
     Public SelfprimingPumpType_C() As String = {"0 未使用", "1 柴驱吸水泵", "2 电控吸水泵"}
     Public SelfprimingPumpType_TW() As String = {"0 未使用", "1 柴驅吸水泵", "2 電控吸水泵"}
     Public SelfprimingPumpType_E() As String = {"0 Not Used", "1 D-driven Suction Pump", "2 E-driven Suction Pump"}
+
+    ''' <summary>
+    ''' Inlet pressure check: the flexible sensor that measures the inlet pressure. Index 0 is not
+    ''' used and index n from 1 to 6 is flexible sensor n, as in CorrelateSensorSet.
+    ''' </summary>
+    Public InuputPresserCheck_C() As String = {"0 未使用", "1 可编程传感器1", "2 可编程传感器2",
+                                              "3 可编程传感器3", "4 可编程传感器4", "5 可编程传感器5", "6 可编程传感器6"}
+    Public InuputPresserCheck_TW() As String = {"0 未使用", "1 可編程傳感器1", "2 可編程傳感器2",
+                                               "3 可編程傳感器3", "4 可編程傳感器4", "5 可編程傳感器5", "6 可編程傳感器6"}
+    Public InuputPresserCheck_E() As String = {"0 Not Used", "1 Flexible Sensor 1", "2 Flexible Sensor 2",
+                                              "3 Flexible Sensor 3", "4 Flexible Sensor 4", "5 Flexible Sensor 5", "6 Flexible Sensor 6"}
 
     ''' <summary>
     ''' Index 2 enables the setting only while speed is adjusted automatically. Index 0 disables it
@@ -1326,6 +1346,26 @@ Module ParaSet_HEM4300
                                                "5 Flexible Sensor 5", "6 Flexible Sensor 6"}
 
     ''' <summary>
+    ''' Sensor channel of the throttle. The stored code skips 1 and 2 (the temperature and oil
+    ''' pressure sensors): index 0 is code 0, not used, and index n from 1 to 6 is code n + 2,
+    ''' flexible sensor n. The page converts between index and code.
+    ''' </summary>
+    Public PT_CorrelateSensorSet_C() As String = {"0 未使用", "1 可编程传感器1", "2 可编程传感器2",
+                                                 "3 可编程传感器3", "4 可编程传感器4", "5 可编程传感器5", "6 可编程传感器6"}
+    Public PT_CorrelateSensorSet_TW() As String = {"0 未使用", "1 可編程傳感器1", "2 可編程傳感器2",
+                                                  "3 可編程傳感器3", "4 可編程傳感器4", "5 可編程傳感器5", "6 可編程傳感器6"}
+    Public PT_CorrelateSensorSet_E() As String = {"0 Not Used", "1 Flexible Sensor 1", "2 Flexible Sensor 2",
+                                                 "3 Flexible Sensor 3", "4 Flexible Sensor 4", "5 Flexible Sensor 5", "6 Flexible Sensor 6"}
+
+    ''' <summary>
+    ''' Throttle type. Index 0 is not used; 1 and 2 both turn throttle speed adjustment on, rising
+    ''' or falling from the idle voltage to the rated voltage.
+    ''' </summary>
+    Public PTType_C() As String = {"0 未使用", "1 正向油门", "2 反向油门"}
+    Public PTType_TW() As String = {"0 未使用", "1 正向油門", "2 反向油門"}
+    Public PTType_E() As String = {"0 Not Used", "1 Forward Throttle", "2 Reverse Throttle"}
+
+    ''' <summary>
     ''' Indexes 1 to 6 match CorrelateSensorSet, but index 0 is ECU coolant temperature instead of
     ''' not used.
     ''' </summary>
@@ -1528,8 +1568,8 @@ Module ParaSet_HEM4300
     Public DeadlineAction_E() As String = {"No Action", "Warn", "Shutdown"}
 
     ''' <summary>
-    ''' 76 messages. Each position equals the value of the info_Text enum member further down, and
-    ''' its last member, 总数 = 76, equals the Length. A new message goes at the end of all three
+    ''' 77 messages. Each position equals the value of the info_Text enum member further down, and
+    ''' its last member, 总数 = 77, equals the Length. A new message goes at the end of all three
     ''' sets, with a new enum member before 总数 and 总数 raised by one. Entries 59 and 70 have the same
     ''' Chinese text but keep separate numbers, so neither can be removed. The spaces inside entries
     ''' 15 to 17, 64 and 65 are part of the text.
@@ -1581,10 +1621,11 @@ Module ParaSet_HEM4300
     "当前配置模块与连接的模块型号不符，请选择正确的型号！", "故障怠速报警", "散热停机报警", "文件错误,请与厂家联系", _
     "该型号控制器的测试软件尚未上传,请通知厂商添加!", "网络连接超时!", "输入显示内容,如：维护时间到", "通讯已连接，是否读取配置?", _
     "同样的设置已经存在扩展输入口", _
-                                          "语言选项将不写入！"}
+                                          "语言选项将不写入！", _
+                                          "自定义新字过多,请使用控制器中的字!"}
 
     ''' <summary>
-    ''' Must hold the same 76 entries in the same order as info_Text_C, so the enum values also
+    ''' Must hold the same 77 entries in the same order as info_Text_C, so the enum values also
     ''' index this set.
     ''' </summary>
     Public info_Text_TW() As String = {"通訊失敗!", "讀取數據失敗!", "寫入數據失敗!", "文件類型錯誤!", "打開文件時出錯!", "提示", "警告", "錯誤", _
@@ -1633,10 +1674,11 @@ Module ParaSet_HEM4300
     "當前配置模塊與連接的模塊型號不符，請選擇正確的型號！", "故障怠速報警", "散熱停機報警", "文件錯誤,請與廠家聯繫", _
     "該型號控制器的測試軟件尚未上傳,請通知廠商添加!", "網絡連接超時!", "輸入顯示內容,如：維護時間到", "通訊已連接，是否讀取配置?", _
     "同樣的設置已經存在擴展輸入口", _
-                                          "語言選項將不寫入！"}
+                                          "語言選項將不寫入！", _
+                                          "自定義新字過多,請使用控制器中的字!"}
 
     ''' <summary>
-    ''' English set of the 76 messages, indexed by the same info_Text enum values.
+    ''' English set of the 77 messages, indexed by the same info_Text enum values.
     ''' </summary>
     Public info_Text_E() As String = {"Communication fail!", "Read data fail!", "Download data fail!", "Document type error!", "Open error!", "Info", "Warn", "Error", _
                                       "Reads completely!", "Writes completely!", "COM Error!", "COM OK", "This operation will lead to clearance of all event logs thoroughly in the module.Are you sure to do like this?", _
@@ -1685,7 +1727,8 @@ Module ParaSet_HEM4300
     "Wrong module type! Please select the right one!", "Fault Idle", "Trip and Stop", "File error,please contact the manufacturer", _
     "The module's test software has not been upload yet.", "Network Timeout", "Enter remarks(e.g.Maintenance Due).", "Communication has been connected.Read the configuration or not?", _
     "The options already exist expansion input:", _
-     "language option won't be written"}
+     "language option won't be written", _
+     "Too many new characters in the labels, please use characters the controller holds!"}
 
     ''' <summary>
     ''' Eleven entries. Remote start appears at both 3 and 4, and scheduled run at both 7 and 8.
@@ -2051,7 +2094,8 @@ Module ParaSet_HEM4300
         通讯已连接是否读取配置 = 73
         同样的设置已经存在扩展输入口 = 74
         语言选项将不写入 = 75
-        总数 = 76
+        自定义新字过多请使用控制器中的字 = 76
+        总数 = 77
     End Enum
 
 
