@@ -13,26 +13,30 @@ Public Class Controller
 
     Public Shared ReadOnly Root As String = FindRoot()
     Private ReadOnly Script As Process
-    Public ReadOnly Port As String
+    Public Port As String
     Public ReadOnly Log As New Text.StringBuilder
 
     Public Sub New(ByVal Settings As String)
         Dim Info As New ProcessStartInfo("bash", """" & Path.Combine(Root, "stubs", "start-controller.sh") & """ """ & Path.Combine(Root, "stubs", Settings) & """") With {
             .UseShellExecute = False, .RedirectStandardOutput = True}
         Info.EnvironmentVariables("HEM_PORT_DIR") = Path.Combine(Path.GetTempPath(), "hem-test-" & Process.GetCurrentProcess().Id)
-        Script = Process.Start(Info)
-        Dim Line As String = Script.StandardOutput.ReadLine()
-        Do Until Line Is Nothing OrElse Line.StartsWith("PORT=")
-            Line = Script.StandardOutput.ReadLine()
-        Loop
-        If Line Is Nothing Then Throw New InvalidOperationException("the controller stand-in did not start")
-        Port = Line.Substring(5)
+        Script = New Process With {.StartInfo = Info}
+        Dim Started As New Threading.ManualResetEvent(False)
         AddHandler Script.OutputDataReceived, Sub(s, e)
                                                   SyncLock Log
                                                       Log.AppendLine(e.Data)
                                                   End SyncLock
+                                                  If e.Data IsNot Nothing AndAlso e.Data.StartsWith("PORT=") Then
+                                                      Port = e.Data.Substring(5)
+                                                      Started.Set()
+                                                  End If
                                               End Sub
+        Script.Start()
         Script.BeginOutputReadLine()
+        If Not Started.WaitOne(60000) Then
+            Dispose()
+            Throw New InvalidOperationException("the controller stand-in did not start")
+        End If
         Common.USB_Com = False
         Common.COM.PortName = Port
         Common.COM.BaudRate = Common._BaudRate
@@ -44,7 +48,7 @@ Public Class Controller
     Public Sub Dispose() Implements IDisposable.Dispose
         Common.ComCmd.isOpen = False
         If Common.COM.IsOpen Then Common.COM.Close()
-        Process.Start("kill", "-TERM " & Script.Id).WaitForExit()
+        If Not Script.HasExited Then Process.Start("kill", "-TERM " & Script.Id).WaitForExit()
         Script.WaitForExit(5000)
     End Sub
 
