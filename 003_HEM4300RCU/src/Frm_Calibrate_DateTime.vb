@@ -63,12 +63,13 @@ Public Class Frm_Calibrate_DateTime
 
         ' Fuel total is two 16-bit words, with RealTimeData(44) as the high word and (43) as the
         ' low. For example, high 1 and low 500 give 65536 + 500 = 66036 L.
-        LblV_33.Text = CStr(CUInt(RealTimeData(44) << 16) + RealTimeData(43)) & " L"
+        LblV_33.Text = CU16toInt32(RealTimeData(44), RealTimeData(43), False) & " L"
 
         TimeSet_Command.Enabled = True
         PCTime_Command.Enabled = True
         RuntimeSet_Command.Enabled = True
         RunNumSet_Command.Enabled = True
+        RunFlowSet_Command.Enabled = True
         RunFailNumSet_Command.Enabled = True
     End Sub
 

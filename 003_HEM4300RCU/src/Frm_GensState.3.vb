@@ -152,9 +152,9 @@ Partial Public Class Frm_GensState
     'Initialize the View of the Form
     Private Sub InitView()
         Dim lbl As Label
-        ' Every control in GroupBox1, 2, 3, 5, 6, 11 and 12 is cast to Label by this loop, so
+        ' Every control in GroupBox1, 2, 3, 5, 11 and 12 is cast to Label by this loop, so
         ' placing any other kind of control in those boxes throws InvalidCastException when the
-        ' view is reset.
+        ' view is reset. GroupBox6 also holds PictureBox277, so only its labels are taken.
         For Each lbl In GroupBox1.Controls
             ' Only value labels, those named with the "LblV" prefix, are reset. Caption labels
             ' keep their text.
@@ -180,7 +180,7 @@ Partial Public Class Frm_GensState
             If lbl.Name.StartsWith("LblV") Then lbl.Text = "- - -"
         Next
 
-        For Each lbl In GroupBox6.Controls
+        For Each lbl In GroupBox6.Controls.OfType(Of Label)()
             If lbl.Name.StartsWith("LblV") Then lbl.Text = "- - -"
         Next
 
@@ -250,14 +250,16 @@ Partial Public Class Frm_GensState
     End Sub
 
 
-    Private Sub Frm_GensState_FormClosing(sender As Object, e As FormClosingEventArgs)
-        ' Closing the form clears the ReadMonitorData flag.
+    Private Sub Frm_GensState_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Closing the form clears the ReadMonitorData flag. The timer is stopped too, since the
+        ' form does not dispose it and a later tick would set the flag again.
+        Timer1.Enabled = False
         ComCmd.ReadMonitorData = False
 
     End Sub
 
 
-    Private Sub Frm_GensState_Load(sender As Object, e As EventArgs)
+    Private Sub Frm_GensState_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Linguister()
         Timer1.Enabled = True
 
@@ -337,7 +339,7 @@ Partial Public Class Frm_GensState
     End Sub
 
 
-    Private Sub Btn_11_Click(sender As Object, e As EventArgs) Handles Btn_82.Click, Btn_81.Click, Btn_72.Click, Btn_71.Click
+    Private Sub Btn_11_Click(sender As Object, e As EventArgs) Handles Btn_82.Click, Btn_81.Click, Btn_72.Click, Btn_71.Click, Btn_62.Click, Btn_61.Click, Btn_52.Click, Btn_51.Click, Btn_42.Click, Btn_41.Click, Btn_32.Click, Btn_31.Click, Btn_22.Click, Btn_21.Click, Btn_12.Click, Btn_11.Click
         Try
             Dim btn As Button = CType(sender, Button)
             ' Buttons whose names end in 1 send the command with RemoteContorlFlag 1. Their
@@ -411,7 +413,7 @@ Partial Public Class Frm_GensState
 
     End Sub
 
-    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles PictureBox16.Click, PictureBox18.Click
+    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles PictureBox10.Click, PictureBox14.Click, PictureBox16.Click, PictureBox18.Click
         Dim btn As PictureBox = CType(sender, PictureBox)
         Select Case btn.Name
             Case PictureBox10.Name
@@ -431,7 +433,7 @@ Partial Public Class Frm_GensState
     ''' Alpha 100 marks the pressed state. Hover and release use alpha 50, and leaving the control
     ''' clears the colour.
     ''' </summary>
-    Private Sub PictureBox10_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox16.MouseDown, PictureBox18.MouseDown
+    Private Sub PictureBox10_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox10.MouseDown, PictureBox14.MouseDown, PictureBox16.MouseDown, PictureBox18.MouseDown
         Dim btn As PictureBox = CType(sender, PictureBox)
         btn.BackColor = Color.FromArgb(100, 172, 0, 247)
 
@@ -449,7 +451,7 @@ Partial Public Class Frm_GensState
             ToolTip1.SetToolTip(pic, str_E)
         End If
     End Sub
-    Private Sub PictureBox10_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox16.MouseEnter, PictureBox18.MouseEnter
+    Private Sub PictureBox10_MouseEnter(sender As Object, e As EventArgs) Handles PictureBox10.MouseEnter, PictureBox14.MouseEnter, PictureBox16.MouseEnter, PictureBox18.MouseEnter
         Dim btn As PictureBox = CType(sender, PictureBox)
         btn.BackColor = Color.FromArgb(50, 172, 0, 247)
         btn.Cursor = Cursors.Hand
@@ -465,16 +467,16 @@ Partial Public Class Frm_GensState
         End Select
     End Sub
 
-    Private Sub PictureBox10_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox16.MouseLeave, PictureBox18.MouseLeave
+    Private Sub PictureBox10_MouseLeave(sender As Object, e As EventArgs) Handles PictureBox10.MouseLeave, PictureBox14.MouseLeave, PictureBox16.MouseLeave, PictureBox18.MouseLeave
         Dim btn As PictureBox = CType(sender, PictureBox)
         btn.BackColor = Color.Transparent
     End Sub
-    Private Sub PictureBox10_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox16.MouseUp, PictureBox18.MouseUp
+    Private Sub PictureBox10_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox10.MouseUp, PictureBox14.MouseUp, PictureBox16.MouseUp, PictureBox18.MouseUp
         Dim btn As PictureBox = CType(sender, PictureBox)
         btn.BackColor = Color.FromArgb(50, 172, 0, 247)
     End Sub
 
-    Private Sub Frm_GenStatus_Resize(sender As Object, e As EventArgs)
+    Private Sub Frm_GenStatus_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
         ' Panel1 is centred while the form is wider than it. For example, a 1000-wide form with an
         ' 800-wide panel gives Left = 100. Otherwise the panel is pinned 10 pixels from the left.

@@ -169,24 +169,23 @@ Partial Public Class Frm_GensState
 
 #Region "定义全局变量"
     ''' <summary>
-    ''' The trailing $ makes each of these a String array. They are declared without a size, so each
-    ''' stays Nothing until some code assigns it, and indexing one before that throws
-    ''' NullReferenceException. Being Public, they can be filled or replaced from outside this form.
+    ''' The trailing $ makes each of these a String array, sized like the 21-entry lists the timer
+    ''' compares it with. Being Public, they can be filled or replaced from outside this form.
     ''' </summary>
-    Public Alarms1Str$()
-    Public Alarms2Str$()
-    Public Alarms3Str$()
-    Public Alarms4Str$()
-    Public Alarms5Str$()
+    Public Alarms1Str$(20)
+    Public Alarms2Str$(20)
+    Public Alarms3Str$(20)
+    Public Alarms4Str$(20)
+    Public Alarms5Str$(20)
     ''' <summary>
     ''' These use the same $ String-array form as the Public arrays above but are Private, so only
-    ''' this class can fill them. They are likewise Nothing until assigned.
+    ''' this class can fill them. Each holds the captions Frm_GensState_Load copies into it.
     ''' </summary>
-    Private ConfigSensorStr$()
-    Private InputStr$()
-    Private OutputStr$()
-    Private WHStr$()
-    Private AlarmLbl$()
+    Private ConfigSensorStr$(5)
+    Private InputStr$(4)
+    Private OutputStr$(5)
+    Private WHStr$(14)
+    Private AlarmLbl$(4)
 
     ''' <summary>
     ''' This starts as Nothing, not as an empty string, so calling a String member on it before
@@ -204,13 +203,9 @@ Partial Public Class Frm_GensState
     ''' </summary>
     Private Capacity%
 
-    ''' <summary>
-    ''' These lists are declared but not created here. Each is Nothing until a New List(Of String)
-    ''' is assigned, so calling Add, Clear or Count before that throws NullReferenceException.
-    ''' </summary>
-    Private ListShutDown As List(Of String)
-    Private ListAlarm As List(Of String)
-    Private ListZhiShi As List(Of String)
+    Private ListShutDown As New List(Of String)
+    Private ListAlarm As New List(Of String)
+    Private ListZhiShi As New List(Of String)
 
     ''' <summary>
     ''' This is a field rather than a local, so its value survives between calls and is shared by

@@ -10,176 +10,176 @@ Partial Public Class Frm_Maintenance
 
     '写入维护值
     Private Sub WriteValue()
-        ' Each page holds five maintenances in one block that starts at 115 * MaintenanceCount,
-        ' and each maintenance uses 28 slots (10, 38, 66, 94, 122). If any conversion throws, the
+        ' Each page holds five maintenances of 28 slots each (10, 38, 66, 94, 122), so a page
+        ' spans 140 slots and starts at 140 * MaintenanceCount. If any conversion throws, the
         ' catch below reports it, and the slots already written keep their new values. For
         ' example, CUShort of a year before 2000 or of SelectedIndex -1 throws OverflowException.
         Try
             '第1次
-            BigConfig_Maintenance.ConfigList(17 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(17 + 140 * Common.MaintenanceCount).IndataValue = _
                              CUShort(cboClockType1.SelectedIndex)
             '维护1提示10H
-            BigConfig_Maintenance.ConfigList(10 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH1.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(10 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH1.Checked = True, 1, 0))
             '维护1时间11H
-            BigConfig_Maintenance.ConfigList(11 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime1.Value)
+            BigConfig_Maintenance.ConfigList(11 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime1.Value)
             '维护1动作12H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(12 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(12 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction1.SelectedIndex)
 
             '维护1A动作时间13H
-            BigConfig_Maintenance.ConfigList(13 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime1A.Value)
+            BigConfig_Maintenance.ConfigList(13 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime1A.Value)
             '维护1A动作14H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(14 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(14 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction1A.SelectedIndex)
 
             '维护1B动作时间15H
-            BigConfig_Maintenance.ConfigList(15 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime1B.Value)
+            BigConfig_Maintenance.ConfigList(15 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime1B.Value)
             '维护1B动作16H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(16 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(16 + 140 * Common.MaintenanceCount).IndataValue = _
                            CUShort(cboAction1B.SelectedIndex)
 
             '是否马上复位
-            BigConfig_Maintenance.ConfigList(18 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset1.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(18 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset1.Checked = True, 1, 0))
             '复位时该维护维护起始时间年
-            BigConfig_Maintenance.ConfigList(19 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker1.Value.Year - 2000)
+            BigConfig_Maintenance.ConfigList(19 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker1.Value.Year - 2000)
             '复位时该维护维护起始时间月
-            BigConfig_Maintenance.ConfigList(20 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker1.Value.Month)
+            BigConfig_Maintenance.ConfigList(20 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker1.Value.Month)
             '复位时该维护维护起始时间日
-            BigConfig_Maintenance.ConfigList(21 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker1.Value.Day)
+            BigConfig_Maintenance.ConfigList(21 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker1.Value.Day)
 
 
             '第2次
-            BigConfig_Maintenance.ConfigList(45 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(45 + 140 * Common.MaintenanceCount).IndataValue = _
                              CUShort(cboClockType2.SelectedIndex)
             '维护2提示38H
-            BigConfig_Maintenance.ConfigList(38 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH2.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(38 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH2.Checked = True, 1, 0))
             '维护2时间39H
-            BigConfig_Maintenance.ConfigList(39 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime2.Value)
+            BigConfig_Maintenance.ConfigList(39 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime2.Value)
             '维护2动作40H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(40 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(40 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction2.SelectedIndex)
 
 
             '维护2A动作时间41H
-            BigConfig_Maintenance.ConfigList(41 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime2A.Value)
+            BigConfig_Maintenance.ConfigList(41 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime2A.Value)
             '维护2A动作42H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(42 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(42 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction2A.SelectedIndex)
 
             '维护2B动作时间43H
-            BigConfig_Maintenance.ConfigList(43 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime2B.Value)
+            BigConfig_Maintenance.ConfigList(43 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime2B.Value)
             '维护2B动作44H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(44 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(44 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction2B.SelectedIndex)
 
 
             '是否马上复位
-            BigConfig_Maintenance.ConfigList(46 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset2.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(46 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset2.Checked = True, 1, 0))
             '复位时该维护维护起始时间年
-            BigConfig_Maintenance.ConfigList(47 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker2.Value.Year - 2000)
+            BigConfig_Maintenance.ConfigList(47 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker2.Value.Year - 2000)
             '复位时该维护维护起始时间月
-            BigConfig_Maintenance.ConfigList(48 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker2.Value.Month)
+            BigConfig_Maintenance.ConfigList(48 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker2.Value.Month)
             '复位时该维护维护起始时间日
-            BigConfig_Maintenance.ConfigList(49 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker2.Value.Day)
+            BigConfig_Maintenance.ConfigList(49 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker2.Value.Day)
 
 
             '第3次
-            BigConfig_Maintenance.ConfigList(73 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(73 + 140 * Common.MaintenanceCount).IndataValue = _
                              CUShort(cboClockType3.SelectedIndex)
             '维护3提示66H
-            BigConfig_Maintenance.ConfigList(66 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH3.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(66 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH3.Checked = True, 1, 0))
 
             '维护3时间67H
-            BigConfig_Maintenance.ConfigList(67 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime3.Value)
+            BigConfig_Maintenance.ConfigList(67 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime3.Value)
             '维护3动作68H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(68 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(68 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction3.SelectedIndex)
 
             '维护3A动作时间69H
-            BigConfig_Maintenance.ConfigList(69 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime3A.Value)
+            BigConfig_Maintenance.ConfigList(69 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime3A.Value)
             '维护3A动作70H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(70 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(70 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction3A.SelectedIndex)
 
             '维护3B动作时间71H
-            BigConfig_Maintenance.ConfigList(71 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime3B.Value)
+            BigConfig_Maintenance.ConfigList(71 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime3B.Value)
             '维护3B动作72H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(72 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(72 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction3B.SelectedIndex)
 
             '是否马上复位
-            BigConfig_Maintenance.ConfigList(74 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset3.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(74 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset3.Checked = True, 1, 0))
             '复位时该维护维护起始时间年
-            BigConfig_Maintenance.ConfigList(75 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker3.Value.Year - 2000)
+            BigConfig_Maintenance.ConfigList(75 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker3.Value.Year - 2000)
             '复位时该维护维护起始时间月
-            BigConfig_Maintenance.ConfigList(76 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker3.Value.Month)
+            BigConfig_Maintenance.ConfigList(76 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker3.Value.Month)
             '复位时该维护维护起始时间日
-            BigConfig_Maintenance.ConfigList(77 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker3.Value.Day)
+            BigConfig_Maintenance.ConfigList(77 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker3.Value.Day)
 
 
             '第4次
-            BigConfig_Maintenance.ConfigList(101 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(101 + 140 * Common.MaintenanceCount).IndataValue = _
                              CUShort(cboClockType4.SelectedIndex)
             '维护4提示94H
-            BigConfig_Maintenance.ConfigList(94 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH4.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(94 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH4.Checked = True, 1, 0))
             '维护4时间95H
-            BigConfig_Maintenance.ConfigList(95 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime4.Value)
+            BigConfig_Maintenance.ConfigList(95 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime4.Value)
             '维护4动作96H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(96 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(96 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction4.SelectedIndex)
 
             '维护4A动作时间97H
-            BigConfig_Maintenance.ConfigList(97 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime4A.Value)
+            BigConfig_Maintenance.ConfigList(97 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime4A.Value)
             '维护4A动作98H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(98 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(98 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction4A.SelectedIndex)
 
             '维护4B动作时间99H
-            BigConfig_Maintenance.ConfigList(99 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime4B.Value)
+            BigConfig_Maintenance.ConfigList(99 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime4B.Value)
             '维护4B动作100H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(100 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(100 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction4B.SelectedIndex)
 
             '是否马上复位
-            BigConfig_Maintenance.ConfigList(102 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset4.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(102 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset4.Checked = True, 1, 0))
             '复位时该维护维护起始时间年
-            BigConfig_Maintenance.ConfigList(103 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker4.Value.Year - 2000)
+            BigConfig_Maintenance.ConfigList(103 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker4.Value.Year - 2000)
             '复位时该维护维护起始时间月
-            BigConfig_Maintenance.ConfigList(104 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker4.Value.Month)
+            BigConfig_Maintenance.ConfigList(104 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker4.Value.Month)
             '复位时该维护维护起始时间日
-            BigConfig_Maintenance.ConfigList(105 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker4.Value.Day)
+            BigConfig_Maintenance.ConfigList(105 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker4.Value.Day)
 
             '第5次
-            BigConfig_Maintenance.ConfigList(129 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(129 + 140 * Common.MaintenanceCount).IndataValue = _
                              CUShort(cboClockType5.SelectedIndex)
             '维护5提示122H
-            BigConfig_Maintenance.ConfigList(122 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH5.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(122 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkWH5.Checked = True, 1, 0))
             '维护5时间123H
-            BigConfig_Maintenance.ConfigList(123 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime5.Value)
+            BigConfig_Maintenance.ConfigList(123 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime5.Value)
             '维护5动作124H
-            BigConfig_Maintenance.ConfigList(124 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(124 + 140 * Common.MaintenanceCount).IndataValue = _
                            CUShort(cboAction5.SelectedIndex)
 
             '维护5A动作时间125H
-            BigConfig_Maintenance.ConfigList(125 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime5A.Value)
+            BigConfig_Maintenance.ConfigList(125 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime5A.Value)
             '维护5A动作126H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(126 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(126 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction5A.SelectedIndex)
 
             '维护5B动作时间127H
-            BigConfig_Maintenance.ConfigList(127 + 115 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime5B.Value)
+            BigConfig_Maintenance.ConfigList(127 + 140 * Common.MaintenanceCount).IndataValue = Convert.ToUInt16(nudTime5B.Value)
             '维护5B动作128H  1-报警 2-停机
-            BigConfig_Maintenance.ConfigList(128 + 115 * Common.MaintenanceCount).IndataValue = _
+            BigConfig_Maintenance.ConfigList(128 + 140 * Common.MaintenanceCount).IndataValue = _
                           CUShort(cboAction5B.SelectedIndex)
 
             '是否马上复位 
-            BigConfig_Maintenance.ConfigList(130 + 115 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset5.Checked = True, 1, 0))
+            BigConfig_Maintenance.ConfigList(130 + 140 * Common.MaintenanceCount).IndataValue = CUShort(IIf(chkReset5.Checked = True, 1, 0))
             '复位时该维护维护起始时间年
-            BigConfig_Maintenance.ConfigList(131 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker5.Value.Year - 2000)
+            BigConfig_Maintenance.ConfigList(131 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker5.Value.Year - 2000)
             '复位时该维护维护起始时间月
-            BigConfig_Maintenance.ConfigList(132 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker5.Value.Month)
+            BigConfig_Maintenance.ConfigList(132 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker5.Value.Month)
             '复位时该维护维护起始时间日
-            BigConfig_Maintenance.ConfigList(133 + 115 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker5.Value.Day)
+            BigConfig_Maintenance.ConfigList(133 + 140 * Common.MaintenanceCount).IndataValue = CUShort(DateTimePicker5.Value.Day)
 
             ' MaintenanceCount picks which labels this page edits: 0 gives labels 1-5, 1 gives
             ' 6-10, 2 gives 11-15. Any other value writes no label.

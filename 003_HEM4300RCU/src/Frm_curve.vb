@@ -600,12 +600,14 @@ Public Class Frm_curve
                 ElseIf frmTagStr = "6" Then
                     tmpXConfig_Sensor = "传感器8第1个点X电阻"
                     tmpYConfig_Sensor = "传感器8第1个点Y值"
-                ElseIf Curve_Type = CurveType.油压曲线 Then
+                ElseIf Curve_Type = CurveType.油压曲线 Or PressureUnit <> Pressure_Unit.MPa Then
                     tmpXConfig_Sensor = "传感器2第1个点X电阻"
                     tmpYConfig_Sensor = "传感器2第1个点Y值"
                 Else
-                    tmpXConfig_Sensor = "传感器2第1个点X电阻"
-                    tmpYConfig_Sensor = "传感器2第1个点Y值"
+                    ' A water pressure curve in MPa is saved to sensor 3 (Button1_Click), so it is
+                    ' read from there.
+                    tmpXConfig_Sensor = "传感器3第1个点X电阻"
+                    tmpYConfig_Sensor = "传感器3第1个点Y值"
                 End If
                 tmpConfig_Sensor = CType([Enum].Parse(GetType(Config_Sensor), tmpXConfig_Sensor), Config_Sensor)
                 tmpConfig_Sensor1 = CType([Enum].Parse(GetType(Config_Sensor), tmpYConfig_Sensor), Config_Sensor)
@@ -720,14 +722,14 @@ Public Class Frm_curve
                 Next
             Else
                 ' Val turns a non-numeric tag into 0. That value falls outside 1..6, so the fixed
-                ' default names below are used instead.
+                ' default names below are used instead: sensor 3, where Button1_Click saves.
                 parmVal = Val(frmTagStr)
                 If (parmVal >= 1) And (parmVal <= 6) Then
                     tmpXConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点X电阻"
                     tmpYConfig_Sensor = "传感器" & CStr(Val(frmTagStr) + 2) & "第1个点Y值"
                 Else
-                    tmpXConfig_Sensor = "传感器4第1个点X电阻"
-                    tmpYConfig_Sensor = "传感器4第1个点Y值"
+                    tmpXConfig_Sensor = "传感器3第1个点X电阻"
+                    tmpYConfig_Sensor = "传感器3第1个点Y值"
                 End If
 
                 tmpConfig_Sensor = CType([Enum].Parse(GetType(Config_Sensor), tmpXConfig_Sensor), Config_Sensor)

@@ -29,6 +29,7 @@ Public Class HEM4300RCU
                     .Add("ECUinfoDisplay", "ECU信息显示设置")
                     .Add("XZX", "选择性配置")
                     .Add("Sensor Correlate", "燃油位及出水压力关联设置")
+                    .Add("Sensor Curve", "传感器曲线设置")
                     .Add("Maintenance", "维护设置")
                 End With
                 With TV.Nodes("Config").Nodes("Maintenance").Nodes
@@ -41,6 +42,7 @@ Public Class HEM4300RCU
                 TV.Nodes.Add("Monitor", "模块监控")
                 With TV.Nodes("Monitor").Nodes
                     .Add("Engine Status", "发动机状态")
+                    .Add("Event Log", "历史记录")
                 End With
                 TV.Nodes.Add("Adjust", "模块校准")
                 With TV.Nodes("Adjust").Nodes
@@ -53,6 +55,7 @@ Public Class HEM4300RCU
                     .Add("ECUinfoDisplay", "ECU信息顯示設置")
                     .Add("XZX", "選擇性配置")
                     .Add("Sensor Correlate", "燃油位及出水壓力關聯設置")
+                    .Add("Sensor Curve", "傳感器曲綫設置")
                     .Add("Maintenance", "維護設置")
                 End With
                 With TV.Nodes("Config").Nodes("Maintenance").Nodes
@@ -65,6 +68,7 @@ Public Class HEM4300RCU
                 TV.Nodes.Add("Monitor", "模塊監控")
                 With TV.Nodes("Monitor").Nodes
                     .Add("Engine Status", "發動機狀態")
+                    .Add("Event Log", "歷史記錄")
                 End With
                 TV.Nodes.Add("Adjust", "模塊校準")
                 With TV.Nodes("Adjust").Nodes
@@ -77,6 +81,7 @@ Public Class HEM4300RCU
                     .Add("ECUinfoDisplay", "ECU Info Display Set")
                     .Add("XZX", "Alternative Config")
                     .Add("Sensor Correlate", "Fuel/Outlet Press Correlate")
+                    .Add("Sensor Curve", "Sensor Curve Set")
                     .Add("Maintenance", "Maintenance")
                 End With
                 With TV.Nodes("Config").Nodes("Maintenance").Nodes
@@ -89,6 +94,7 @@ Public Class HEM4300RCU
                 TV.Nodes.Add("Monitor", "Module Monitoring")
                 With TV.Nodes("Monitor").Nodes
                     .Add("Engine Status", "Engine Status")
+                    .Add("Event Log", "Event Log")
                 End With
                 TV.Nodes.Add("Adjust", "Module Calibrate")
                 With TV.Nodes("Adjust").Nodes
@@ -117,7 +123,11 @@ Public Class HEM4300RCU
                 fr = New Frm_XZX
             Case "Sensor Correlate"
                 fr = New Frm_Sensor_Flow
+            Case "Sensor Curve"
+                fr = New Frm_Sensor_Curve
             ' Each maintenance page shows three reminders; MaintenanceCount picks the page.
+            ' Frm_Maintain serves them: it loads, reloads and stores its page and puts the labels
+            ' into the table, where Frm_Maintenance has no load and no wired handler.
             Case "Maintenance", "Maintenance 1-3"
                 MaintenanceCount = 0
                 fr = New Frm_Maintain
@@ -135,6 +145,8 @@ Public Class HEM4300RCU
                 fr = New Frm_Maintain
             Case "Monitor", "Engine Status"
                 fr = New Frm_GensState
+            Case "Event Log"
+                fr = New Frm_Event
             Case "Adjust", "TimeAdjust"
                 fr = New Frm_Calibrate_DateTime
             Case Else

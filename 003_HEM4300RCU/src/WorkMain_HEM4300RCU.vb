@@ -511,9 +511,11 @@ Module WorkMain_HEM4300RCU
                 If RealTimeData(69) >= 12 Then
                     If BigConfig_BiLiFa.ReadModValue(-1) = False Then
                         WorkNum = 0
-                        ComCmd.RConfig = False
+                        ComCmd.WConfig = False
                         ProgressBar.Visible = False
-                        MsgBox(Info(ParaSet_HEM4300.info_Text.读取数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
+                        BtnCancel.Visible = False
+                        Call RestoreInitPassword()
+                        MsgBox(Info(ParaSet_HEM4300.info_Text.写入数据失败), MsgBoxStyle.Information, Info(ParaSet_HEM4300.info_Text.提示))
                         Exit Sub
                     End If
                 End If
