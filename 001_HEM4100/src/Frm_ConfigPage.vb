@@ -283,6 +283,8 @@ Public Class Frm_ConfigPage
     End Function
 
     Protected Shared Sub SetLabelText(ByVal n As Integer, ByVal Str As String)
+        ' An edited label may hold characters the controller lacks: the next write sends them.
+        If Str <> LabelText(n) Then WriteZKFlag = True
         Select Case n
             Case 0 : Config_string.传感器3字符串 = Str
             Case 1 : Config_string.传感器4字符串 = Str

@@ -610,6 +610,8 @@ Public Class HEM4100
 
             ' String labels are read last and do not depend on the numeric sections.
             LoadStringConfig(doc)
+            ' The file's labels may hold characters the controller lacks: the next write sends them.
+            WriteZKFlag = True
 
             ReadValueFlag = True
             ' After ReadValueFlag is set, Enabled is toggled on the open form in the same way as
