@@ -1079,7 +1079,7 @@ Err_Out:
     Private Const LabelCount As Integer = 16
     Private ReadOnly LabelStart() As Integer = {130, 174, 218, 262, 342, 386, 5, 20, 35, 50, 65, 10, 30, 50, 70, 90}
 
-    Private Function GetLabel(ByVal n As Integer) As String
+    Public Function GetLabel(ByVal n As Integer) As String
         With Config_string
             Select Case n
                 Case 0 : Return .传感器3字符串

@@ -255,36 +255,12 @@ Public Class Frm_ConfigPage
     End Sub
 
     ''' <summary>
-    ''' The sixteen labels the pages edit, in the order of their words: flexible sensors 1 to 6
+    ''' Sets label n of the sixteen that Common_HEM4100.GetLabel numbers: flexible sensors 1 to 6
     ''' (0-5), digital inputs 1 to 5 (6-10), maintenance 1 to 5 (11-15).
     ''' </summary>
-    Protected Shared Function LabelText(ByVal n As Integer) As String
-        With Config_string
-            Select Case n
-                Case 0 : Return .传感器3字符串
-                Case 1 : Return .传感器4字符串
-                Case 2 : Return .传感器5字符串
-                Case 3 : Return .传感器6字符串
-                Case 4 : Return .传感器7字符串
-                Case 5 : Return .传感器8字符串
-                Case 6 : Return .开关量输入口1显示字符串
-                Case 7 : Return .开关量输入口2显示字符串
-                Case 8 : Return .开关量输入口3显示字符串
-                Case 9 : Return .开关量输入口4显示字符串
-                Case 10 : Return .开关量输入口5显示字符串
-                Case 11 : Return .维护1标签
-                Case 12 : Return .维护2标签
-                Case 13 : Return .维护3标签
-                Case 14 : Return .维护4标签
-                Case 15 : Return .维护5标签
-            End Select
-        End With
-        Return ""
-    End Function
-
     Protected Shared Sub SetLabelText(ByVal n As Integer, ByVal Str As String)
         ' An edited label may hold characters the controller lacks: the next write sends them.
-        If Str <> LabelText(n) Then WriteZKFlag = True
+        If Str <> GetLabel(n) Then WriteZKFlag = True
         Select Case n
             Case 0 : Config_string.传感器3字符串 = Str
             Case 1 : Config_string.传感器4字符串 = Str

@@ -23,7 +23,7 @@ Public Class Frm_Input
     Protected Overrides Sub ReadValue()
         MyBase.ReadValue()
         For n As Integer = 0 To 4
-            TxtLabel(n).Text = LabelText(6 + n)
+            TxtLabel(n).Text = GetLabel(6 + n)
         Next
     End Sub
 

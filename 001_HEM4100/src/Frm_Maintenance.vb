@@ -26,7 +26,7 @@ Public Class Frm_Maintenance
     Protected Overrides Sub ReadValue()
         MyBase.ReadValue()
         For n As Integer = 0 To 4
-            TxtLabel(n).Text = LabelText(11 + n)
+            TxtLabel(n).Text = GetLabel(11 + n)
         Next
     End Sub
 

@@ -60,7 +60,7 @@ Public Class Frm_Sensor
 
     Protected Overrides Sub ReadValue()
         MyBase.ReadValue()
-        TxtLabel.Text = LabelText(Num - 1)
+        TxtLabel.Text = GetLabel(Num - 1)
     End Sub
 
     Protected Overrides Sub WriteValue()
