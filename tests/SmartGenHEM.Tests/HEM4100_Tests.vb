@@ -147,50 +147,6 @@ Public MustInherit Class HEM4100_Job
             Select(Function(L) L.Substring(L.IndexOf("register ") + 9)).ToArray()
     End Function
 
-    ''' <summary>
-    ''' Answers the dialogs a job opens while it runs: notes the text of each message box and
-    ''' closes it; types Password into the password dialog and confirms it, or cancels it when
-    ''' Password is Nothing or the password was refused.
-    ''' </summary>
-    Protected Class Dialogs
-        Implements IDisposable
-        Public ReadOnly Messages As New List(Of String)
-        Public Password As String
-        Public Prompts As Integer
-        Private ReadOnly Tick As New Timer With {.Interval = 50}
-
-        Public Sub New()
-            AddHandler Tick.Tick, AddressOf Answer
-            Tick.Start()
-        End Sub
-
-        Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-            For Each F As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If Not F.Visible Then Continue For
-                Dim Shown As Form = F
-                If F.GetType().Name = "MessageBoxForm" Then
-                    ' Mono's message box keeps its text in this field.
-                    Messages.Add(CStr(F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F)))
-                    F.Close()
-                ElseIf TypeOf F Is Global.HEM4100.InPW AndAlso CStr(F.Tag) <> "answered" Then
-                    Dim Box As TextBox = F.Controls.OfType(Of TextBox).Single()
-                    If Box.Text = "" Then Prompts += 1
-                    If Box.Text = "" AndAlso Password IsNot Nothing Then
-                        Box.Text = Password
-                        F.BeginInvoke(New Action(Sub() CType(Shown.AcceptButton, Button).PerformClick()))
-                    Else
-                        F.Tag = "answered"
-                        F.BeginInvoke(New Action(Sub() CType(Shown.CancelButton, Button).PerformClick()))
-                    End If
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Tick.Dispose()
-        End Sub
-    End Class
-
 End Class
 
 ''' <summary>
