@@ -24,9 +24,6 @@ Public Class Frm_Sensor_Fuel
     End Sub
     Private Sub ReadValue()
         Try
-            ' A stored index outside the combo's item range throws here, so the fields below keep
-            ' their previous values and the error is only shown in a message box.
-            ComboBox1.SelectedIndex = BigConfig_Sensor.ConfigList(272).IndataValue
             ' Any nonzero stored value counts as checked, while WriteValue stores only 0 or 1.
             CheckBox1.Checked = IIf(BigConfig_Sensor.ConfigList(277).IndataValue = 0, False, True)
             EditConfig_1.CValue = BigConfig_Sensor.ConfigList(278).IndataValue
@@ -34,6 +31,9 @@ Public Class Frm_Sensor_Fuel
             EditConfig_2.CValue = BigConfig_Sensor.ConfigList(274).IndataValue
             EditConfig_3.CValue = BigConfig_Sensor.ConfigList(275).IndataValue
             EditConfig_4.CValue = BigConfig_Sensor.ConfigList(276).IndataValue
+            ' A stored index outside the combo's item range throws here; the fields above are
+            ' already loaded and the error is shown in a message box.
+            ComboBox1.SelectedIndex = BigConfig_Sensor.ConfigList(272).IndataValue
         Catch ex As Exception
             MsgBox(ex.Message + Chr(13) + "Error:" + Me.Name + ".ReadValue", MsgBoxStyle.Critical)
         End Try
@@ -55,10 +55,10 @@ Public Class Frm_Sensor_Fuel
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        Panel2.Enabled = CheckBox1.Checked
+        Panel2.Enabled = CheckBox1.Checked AndAlso ComboBox1.SelectedIndex <> 0
     End Sub
     Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
-        Panel3.Enabled = CheckBox2.Checked
+        Panel3.Enabled = CheckBox2.Checked AndAlso ComboBox1.SelectedIndex <> 0
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' Index 0 disables both options whatever their check state. Any other index re-enables
