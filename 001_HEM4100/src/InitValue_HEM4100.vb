@@ -797,7 +797,7 @@ Module InitValue_HEM4100
             InitValue_Config_AdjSpeed(35) = 5 '温度波特率		35
 
         Else
-            ' This branch writes only 0-25 and 29. Indices 26-28 and 30-35 are left untouched, so
+            ' This branch writes 0-25, 29 and 33-35. Indices 26-28 and 30-32 are left untouched, so
             ' values from an earlier HEM4100 call stay in place unless something else overwrites
             ' them.
             InitValue_Config_AdjSpeed(0) = 0 '控制方式		0
@@ -827,6 +827,9 @@ Module InitValue_HEM4100
             InitValue_Config_AdjSpeed(24) = 10 '最大前馈量限制		24
             InitValue_Config_AdjSpeed(25) = 50 '最小油量限制		25
             InitValue_Config_AdjSpeed(29) = 1 '怠速积分		29
+            InitValue_Config_AdjSpeed(33) = 0 '怠速Fs		33
+            InitValue_Config_AdjSpeed(34) = 0 '最小油量Fs		34
+            InitValue_Config_AdjSpeed(35) = 0 '温度波特率		35
         End If
         '///----- InitValue_Config_Maintenance
         InitValue_Config_Maintenance(0) = 0 '///维护定时1,时0-59分	0
