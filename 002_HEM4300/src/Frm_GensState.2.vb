@@ -502,6 +502,7 @@ Partial Public Class Frm_GensState
                         LblV_112.Visible = False
                         LblC_112.Visible = False
                     Case Else
+                        LblC_112.Visible = True
                         If Common.Language = 0 Then
                             LblV_111.Text = GensState4100_C(RealTimeData(1)) & RealTimeData(2) & "s"
                         ElseIf Common.Language = 1 Then
@@ -709,13 +710,13 @@ Partial Public Class Frm_GensState
                 ' is the raw register 132.
                 LblV_101.Text = "20" + Format(RealTimeData(129) Mod 100, "00") & "-" & Format(RealTimeData(130) Mod 100, "00") & "-" & Format(RealTimeData(131) Mod 100, "00") & "(" & RealTimeData(132) & ")"
                 LblV_102.Text = Format(RealTimeData(133) Mod 100, "00") & ":" & Format(RealTimeData(134) Mod 100, "00") & ":" & Format(RealTimeData(135) Mod 100, "00")
-                ' Each alarm list has 21 slots, indices 0 to 20. The counters index into them
-                ' directly.
-                Dim StrAlarm1(20) As String
+                ' The shutdown and warning lists have 96 slots and the status list 32, one per
+                ' alarm bit. The counters index into them directly.
+                Dim StrAlarm1(95) As String
 
                 Dim StrAlarm2(20) As String, StrAlarm3(20) As String
 
-                Dim StrAlarm4(20) As String, StrAlarm5(20) As String
+                Dim StrAlarm4(95) As String, StrAlarm5(31) As String
 
                 ' One entry per alarm bit: 6 status words × 16 bits = 96. Bit j of word i uses
                 ' entry 16*i+j, so bit 5 of BitData(3) (i=2) uses entry 37.
