@@ -1023,135 +1023,135 @@ Public Module ParaSet_HEM4300
     "128 保留", _
     "129 保留"}
 
-    Public Output4000_E() As String = {"000 未使用", "001 自定義時間段輸出1", _
-    "002 自定義時間段輸出2", _
-    "003 自定義時間段輸出3", _
-    "004 自定義時間段輸出4", _
-    "005 自定義時間段輸出5", _
-    "006 自定義時間段輸出6", _
-    "007 自定義組合輸出1", _
-    "008 自定義組合輸出2", _
-    "009 自定義組合輸出3", _
-    "010 自定義組合輸出4", _
-    "011 自定義組合輸出5", _
-    "012 自定義組合輸出6", _
-    "013 保留", _
-    "014 保留", _
-    "015 風門控制", _
-    "016 音響報警", _
-    "017 百葉窗控制", _
-    "018 燃油泵控制", _
-    "019 加熱器控制", _
-    "020 冷却器控制", _
-    "021 預供油輸出", _
-    "022 保留", _
-    "023 機油預潤滑輸出", _
-    "024 遠程控制", _
-    "025 保留", _
-    "026 加載控制", _
-    "027 保留", _
-    "028 起動繼電器輸出", _
-    "029 燃油繼電器輸出", _
-    "030 怠速控制", _
-    "031 升速輸出", _
-    "032 降速輸出", _
-    "033 得電停機控制", _
-    "034 運行鑰匙開關控制", _
-    "035 ECU停機", _
-    "036 ECU電源", _
-    "037 保留", _
-    "038 起動成功輸出", _
-    "039 正常運行輸出", _
-    "040 保留", _
-    "041 自動排水閥控制輸出", _
-    "042 公共報警", _
-    "043 公共停機報警", _
-    "044 公共警告報警", _
-    "045 保留", _
-    "046 電池電壓過高", _
-    "047 電池電壓過低", _
-    "048 充電失敗", _
-    "049 保留", _
-    "050 ECU警告報警", _
-    "051 ECU停機報警", _
-    "052 ECU通信失敗", _
-    "053 保留", _
-    "054 NCD燈輸出", _
-    "055 再生請求燈輸出", _
-    "056 再生禁止燈輸出", _
-    "057 排氣溫度燈輸出", _
-    "058 再生應答燈輸出", _
-    "059 輸入口1有效", _
-    "060 輸入口2有效", _
-    "061 輸入口3有效", _
-    "062 輸入口4有效", _
-    "063 輸入口5有效", _
-    "064 輸入口6有效", _
-    "065 保留", _
-    "066 保留", _
-    "067 緊急停機報警", _
-    "068 起動失敗報警", _
-    "069 停機失敗警告", _
-    "070 發動機欠速警告", _
-    "071 發動機欠速停機", _
-    "072 發動機超速警告", _
-    "073 發動機超速停機", _
-    "074 保留", _
-    "075 保留", _
-    "076 加載控制1", _
-    "077 加載控制2", _
-    "078 加載控制3", _
-    "079 發動機溫度高警告", _
-    "080 發動機溫度低警告", _
-    "081 發動機溫度高停機", _
-    "082 保留", _
-    "083 發動機油壓低警告", _
-    "084 發動機油壓低停機", _
-    "085 保留", _
-    "086 保留", _
-    "087 保留", _
-    "088 燃油位低警告", _
-    "089 保留", _
-    "090 燃油位低停機", _
-    "091 保留", _
-    "092 保留", _
-    "093 排氣壓力高警告", _
-    "094 排氣壓力低警告", _
-    "095 排氣壓力高停機", _
-    "096 排氣壓力低停機", _
-    "097 排氣溫度高警告", _
-    "098 排氣溫度低警告", _
-    "099 排氣溫度高停機", _
-    "100 排氣溫度低停機", _
-    "101 可編程傳感器1高警告", _
-    "102 可編程傳感器1低警告", _
-    "103 可編程傳感器1高停機", _
-    "104 可編程傳感器1低停機", _
-    "105 可編程傳感器2高警告", _
-    "106 可編程傳感器2低警告", _
-    "107 可編程傳感器2高停機", _
-    "108 可編程傳感器2低停機", _
-    "109 可編程傳感器3高警告", _
-    "110 可編程傳感器3低警告", _
-    "111 可編程傳感器3高停機", _
-    "112 可編程傳感器3低停機", _
-    "113 可編程傳感器4高警告", _
-    "114 可編程傳感器4低警告", _
-    "115 可編程傳感器4高停機", _
-    "116 可編程傳感器4低停機", _
-    "117 可編程傳感器5高警告", _
-    "118 可編程傳感器5低警告", _
-    "119 可編程傳感器5高停機", _
-    "120 可編程傳感器5低停機", _
-    "121 保留", _
-    "122 保留", _
-    "123 保留", _
-    "124 保留", _
-    "125 尿素液位低警告", _
-    "126 尿素液位低停機", _
-    "127 保留", _
-    "128 保留", _
-    "129 保留"}
+    Public Output4000_E() As String = {"000 Not Used", "001 Custom Period 1", _
+    "002 Custom Period 2", _
+    "003 Custom Period 3", _
+    "004 Custom Period 4", _
+    "005 Custom Period 5", _
+    "006 Custom Period 6", _
+    "007 Custom Combined 1", _
+    "008 Custom Combined 2", _
+    "009 Custom Combined 3", _
+    "010 Custom Combined 4", _
+    "011 Custom Combined 5", _
+    "012 Custom Combined 6", _
+    "013 Reserved", _
+    "014 Reserved", _
+    "015 Air Flap Control", _
+    "016 Audible Alarm", _
+    "017 Louver Control", _
+    "018 Fuel Pump Control", _
+    "019 Heater Control", _
+    "020 Cooler Control", _
+    "021 Fuel Pre-supply", _
+    "022 Reserved", _
+    "023 Pre-lubricate", _
+    "024 Remote Control", _
+    "025 Reserved", _
+    "026 Load Control", _
+    "027 Reserved", _
+    "028 Start Relay", _
+    "029 Fuel Relay", _
+    "030 Idle Control", _
+    "031 Speed Raise Output", _
+    "032 Speed Drop Output", _
+    "033 Energise to Stop", _
+    "034 RunKeySwitchControl", _
+    "035 ECU Stop", _
+    "036 ECU Power Supply", _
+    "037 Reserved", _
+    "038 Crank Success", _
+    "039 Normal Running", _
+    "040 Reserved", _
+    "041 Auto Drain Valve", _
+    "042 Common Alarm", _
+    "043 Common Shutdown", _
+    "044 Common Warning", _
+    "045 Reserved", _
+    "046 Battery Overvolt", _
+    "047 Battery Undervolt", _
+    "048 Failed to Charge", _
+    "049 Reserved", _
+    "050 ECU Warning", _
+    "051 ECU Shutdown", _
+    "052 ECU Comm.Fail", _
+    "053 Reserved", _
+    "054 NCD Lamp Output", _
+    "055 Regen Req Lamp", _
+    "056 Regen Inhibit Lamp", _
+    "057 Exhaust Temp Lamp", _
+    "058 Regen Ack Lamp", _
+    "059 Input 1 Active", _
+    "060 Input 2 Active", _
+    "061 Input 3 Active", _
+    "062 Input 4 Active", _
+    "063 Input 5 Active", _
+    "064 Input 6 Active", _
+    "065 Reserved", _
+    "066 Reserved", _
+    "067 Emergency Stop", _
+    "068 Failed to Start", _
+    "069 Failed to Stop", _
+    "070 Under Speed Warn", _
+    "071 UnderSpeedShutdown", _
+    "072 Over Speed Warn", _
+    "073 OverSpeedShutdown", _
+    "074 Reserved", _
+    "075 Reserved", _
+    "076 Load Control 1", _
+    "077 Load Control 2", _
+    "078 Load Control 3", _
+    "079 High Temp Warning", _
+    "080 Low Temp Warning", _
+    "081 High Temp Shutdown", _
+    "082 Reserved", _
+    "083 Engine Low OP Warn", _
+    "084 Engine Low OP Shut", _
+    "085 Reserved", _
+    "086 Reserved", _
+    "087 Reserved", _
+    "088 Low Fuel Level Warn", _
+    "089 Reserved", _
+    "090 Low Fuel Level Shut", _
+    "091 Reserved", _
+    "092 Reserved", _
+    "093 High Exhaust Press Warn", _
+    "094 Low Exhaust Press Warn", _
+    "095 High Exhaust Press Shut", _
+    "096 Low Exhaust Press Shut", _
+    "097 High Exhaust Temp Warn", _
+    "098 Low Exhaust Temp Warn", _
+    "099 High Exhaust Temp Shut", _
+    "100 Low Exhaust Temp Shut", _
+    "101 Flexible Sensor 1 High Warn", _
+    "102 Flexible Sensor 1 Low Warn", _
+    "103 Flexible Sensor 1 High Shut", _
+    "104 Flexible Sensor 1 Low Shut", _
+    "105 Flexible Sensor 2 High Warn", _
+    "106 Flexible Sensor 2 Low Warn", _
+    "107 Flexible Sensor 2 High Shut", _
+    "108 Flexible Sensor 2 Low Shut", _
+    "109 Flexible Sensor 3 High Warn", _
+    "110 Flexible Sensor 3 Low Warn", _
+    "111 Flexible Sensor 3 High Shut", _
+    "112 Flexible Sensor 3 Low Shut", _
+    "113 Flexible Sensor 4 High Warn", _
+    "114 Flexible Sensor 4 Low Warn", _
+    "115 Flexible Sensor 4 High Shut", _
+    "116 Flexible Sensor 4 Low Shut", _
+    "117 Flexible Sensor 5 High Warn", _
+    "118 Flexible Sensor 5 Low Warn", _
+    "119 Flexible Sensor 5 High Shut", _
+    "120 Flexible Sensor 5 Low Shut", _
+    "121 Reserved", _
+    "122 Reserved", _
+    "123 Reserved", _
+    "124 Reserved", _
+    "125 DEF Level Low Warn", _
+    "126 DEF Level Low Shut", _
+    "127 Reserved", _
+    "128 Reserved", _
+    "129 Reserved"}
 
     ''' <summary>
     ''' Same three meanings as AdjSpeedType but a separate array with different English wording. An
@@ -1946,7 +1946,7 @@ Public Module ParaSet_HEM4300
     ''' </summary>
     Public Alarm1_C() As String = {"速度信号丢失警告", "保留", "起动失败警告", "停机失败警告", "电池过压警告", "电池欠压警告", "ECU通信失败警告", "ECU警告",
                                    "机油压力低警告", "水温过高报警", "空滤堵塞报警", "尿素液位低警告", "柴滤堵塞警告", "水位过低警告", "保留"}
-    Public Alarm1_TW() As String = {"速度信号丢失警告", "充电失败警告", "起动失败警告", "停机失败警告", "电池过压警告", "电池欠压警告", "ECU通信失败警告", "ECU警告",
+    Public Alarm1_TW() As String = {"速度信号丢失警告", "保留", "起动失败警告", "停机失败警告", "电池过压警告", "电池欠压警告", "ECU通信失败警告", "ECU警告",
                                     "机油压力报警", "水温过高报警", "空滤堵塞报警", "尿素液位报警", "柴滤报警", "水位过低报警", "保留"}
     Public Alarm1_E() As String = {"Loss Of Speed Warn", "Reserved", "Fail to Start ", "Fail to Stop", "Battery High Voltage ", "Battery Low Voltage", "ECU Com Fail Warn", "ECU Warn",
                                    "Low oil Pressure", "Water Temp. High", "Air Filter Plug", "Low Urea Level", "Fuel Filter Plug", "Water Level Too Low", "Reserved"}
