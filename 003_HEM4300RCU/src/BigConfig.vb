@@ -138,7 +138,7 @@ Public Class BigConfig
                     ' with write permission.
                     If i = 3 And Not IFWriteContrPassword Then Continue For                   '写入控制器密码检测是否允许
                 End If
-                If (Me Is BigConfig_Engine And RealTimeData(69) < 18) And ConfigList(i).Address > Mod_Enum_HEM4300RCU.Addr_Config_Engine + 70 Then Continue For '检测不同版本时可能存在的设置数量不同的情况
+                If (Me Is BigConfig_Engine And RealTimeData(69) < 18) And ConfigList(i).Address >= Mod_Enum_HEM4300RCU.Addr_Config_Engine + 70 Then Continue For '检测不同版本时可能存在的设置数量不同的情况
                 ' The engine setting at base + 90 exists only on firmware 19 to 30.
                 If (Me Is BigConfig_Engine And (RealTimeData(69) < 19 Or RealTimeData(69) > 30)) And ConfigList(i).Address = Mod_Enum_HEM4300RCU.Addr_Config_Engine + 90 Then Continue For
                 If Me Is BigConfig_Engine And RealTimeData(69) < 32 Then

@@ -220,17 +220,17 @@ Public Class HEM4300RCU_ConfigTests
                 Assert.True(BigConfig_Engine.ReadConfig(-1))
                 Assert.Contains("read at 1200, count " & {70, 90, 92}(V - 17), LogNow(Link))
             Next
-            ' Engine settings past 70 are written from version 18, 74-78 from 32, 90 from 19 to 30.
+            ' Engine settings from 70 on are written from version 18, 74-78 from 32, 90 from 19 to 30.
             For Each V As Integer In {17, 20, 32}
-                For Each i As Integer In {72, 75, 90}
+                For Each i As Integer In {70, 72, 75, 90}
                     BigConfig_Engine.ConfigList(i).IndataValue = BigConfig_Engine.ConfigList(i).ModValue + V
                 Next
                 ClearLog(Link)
                 RealTimeData(69) = V
                 Assert.True(BigConfig_Engine.WriteConfig(35, 5, -1))
-                Dim Expected As String() = If(V = 17, New String() {}, If(V = 20, {"1272", "1290"}, {"1272", "1275"}))
+                Dim Expected As String() = If(V = 17, New String() {}, If(V = 20, {"1270", "1272", "1290"}, {"1270", "1272", "1275"}))
                 Assert.Equal(Expected, Writes(LogNow(Link)).Select(Function(W) W.Split(" "c)(0)).ToArray())
-                For Each i As Integer In {72, 75, 90}
+                For Each i As Integer In {70, 72, 75, 90}
                     BigConfig_Engine.ConfigList(i).ModValue = BigConfig_Engine.ConfigList(i).IndataValue
                 Next
             Next
