@@ -509,6 +509,7 @@ Partial Public Class Frm_GensState
                     LblV_112.Visible = False
                     LblC_112.Visible = False
                 Case Else
+                    LblC_112.Visible = True
                     If Language = _Language.Chinese Then
 
                         If RealTimeData(1) = 0 And BitDataN(BitData(41), 15) = True Then
@@ -860,11 +861,11 @@ Partial Public Class Frm_GensState
 
             '------报警,停机，警告 显示--------
             'Alarms Temp strings
-            Dim Alarms1(20) As String
+            Dim Alarms1(95) As String
             Dim Alarms2(20) As String
             Dim Alarms3(20) As String
-            Dim Alarms4(20) As String
-            Dim Alarms5(20) As String
+            Dim Alarms4(95) As String
+            Dim Alarms5(31) As String
             ' 96 entries cover six 16-bit status words.
             Dim Alarms6(95) As String
 
@@ -1080,9 +1081,10 @@ Partial Public Class Frm_GensState
             End If
 
         Catch ex As Exception
+            System.Diagnostics.Trace.WriteLine("Frm_GensState.Timer1_Tick: " & ex.ToString())
         Finally
             ' This runs on every path out of the Try, including the early Exit Sub on a
-            ' communication error and any exception that the empty Catch swallows. The timer
+            ' communication error and any exception that the Catch writes to the trace output. The timer
             ' therefore always restarts, and the next tick starts only after this one has
             ' finished.
             Timer1.Enabled = True

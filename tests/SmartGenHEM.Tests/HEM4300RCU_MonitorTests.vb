@@ -225,6 +225,16 @@ Public Class HEM4300RCU_MonitorTests
         Assert.EndsWith("(2)", Find(Of Label)(Page, "Lbl_Alarm1").Text)
         Assert.Equal({Warn_TW(16)}, Find(Of ListBox)(Page, "ListBox4").Items.Cast(Of String))
         Assert.Equal({Indicate_TW(31)}, Find(Of ListBox)(Page, "ListBox5").Items.Cast(Of String))
+        ' Each list holds as many entries as it has bits.
+        BitData(1) = &HFFFF
+        BitData(2) = &HFFFF
+        BitData(13) = &HFFFF
+        BitData(14) = &HFFFF
+        BitData(25) = &HFFFF
+        BitData(26) = &HFFFF
+        Wait(Function() Find(Of ListBox)(Page, "ListBox5").Items.Count = 32)
+        Assert.Equal(32, Shutdowns.Items.Count)
+        Assert.Equal(32, Find(Of ListBox)(Page, "ListBox4").Items.Count)
 
         Common.Com_Err = True
         Wait(Function() Find(Of Label)(Page, "LblV_101").Text = "XX-XX-XX")
