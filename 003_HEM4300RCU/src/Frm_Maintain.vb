@@ -9,6 +9,7 @@ Imports SmartGenHEM.Common
 Public Class Frm_Maintain
 
     Private frmLoad As Boolean = False
+    Private readOk As Boolean = False
     ''' <summary>
     ''' When the form is enabled again, ReadValueFlag decides the direction. If it is set, the
     ''' controls are reloaded from the table. Otherwise the controls are pushed into the table.
@@ -125,8 +126,9 @@ Public Class Frm_Maintain
                     Me.TextBox2.Text = Config_string.维护14标签
                     Me.TextBox3.Text = Config_string.维护15标签
             End Select
+            readOk = True
         Catch ex As Exception
-
+            readOk = False
         End Try
 
     End Sub
@@ -135,6 +137,8 @@ Public Class Frm_Maintain
     ''' field. There is no Try here, so a failure propagates to the caller.
     ''' </summary>
     Private Sub WriteValue()
+        ' A page that did not load fully is not written back, so the table keeps its stored values.
+        If Not readOk Then Return
 
         Dim nMaintenanceTime As DateTime = Me.DateTimePicker1.Value
         ' The year is stored as an offset from 2000. The picker is limited to 2000-2099, which

@@ -159,6 +159,17 @@ Public Class HEM4300RCU_ConfigTests
     End Sub
 
     <Fact>
+    Public Sub A_maintenance_page_that_cannot_load_leaves_the_table_as_it_was()
+        ' Reminder 1 holds no month, so the page cannot show its date.
+        BigConfig_Maintenance.ConfigList(11).IndataValue = 777
+        BigConfig_Maintenance.ConfigList(20).IndataValue = 0
+        Open("Maintenance 1-3")
+        Open("AdjSpeed")
+        Assert.Equal(CUShort(777), BigConfig_Maintenance.ConfigList(11).IndataValue)
+        Assert.Equal(CUShort(0), BigConfig_Maintenance.ConfigList(20).IndataValue)
+    End Sub
+
+    <Fact>
     Public Sub The_password_is_asked_only_for_a_controllers_own_and_guards_the_write()
         Using Link As New Controller("HEM4300RCU.settings"), Answers As New Dialogs
             Open("AdjSpeed")
