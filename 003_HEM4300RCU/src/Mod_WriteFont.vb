@@ -383,6 +383,7 @@ Module Mod_WriteFont
         End If
         Dim Codestr As String = ""
         StrWord = ""
+        StrWordUcode = ""
         For i As Integer = 0 To Unicode_Contr_Normal.Count - 1
             ' Adding 0x10000 forces five hex digits, so dropping the first leaves a zero-padded
             ' four-digit code: 0x00A9 gives 100A9, then 00A9.
@@ -402,6 +403,7 @@ Module Mod_WriteFont
         End If
         Codestr = ""
         MenuString = ""
+        OtherStrWordUcode = ""
         For i As Integer = 0 To Unicode_Contr_New.Count - 1
             Codestr = Mid(Hex(Unicode_Contr_New.Item(i) + &H10000), 2, 4)
             OtherStrWordUcode += Codestr
@@ -1145,14 +1147,14 @@ Module Mod_WriteFont
                     ' endProgressBar.
                     common.ProgressBar.Value = startProgressBar + Math.Floor((Offset \ MaxLen + 1) * (endProgressBar - startProgressBar) / ProgressCount)
                 End If
-                ' Only chunked reads and block writes loop; everything else finishes after one
-                ' exchange.
-                If Not (DataLeng > MaxLen And (FunNum = 3 Or FunNum = 10)) Then GoTo ReadOver
                 If Not ReadWriteDataShow Then
                     RetryCount -= 1
                     If RetryCount > 0 Then Continue Do
                     GoTo ExitPro
                 End If
+                ' Only chunked reads and block writes loop; everything else finishes after one
+                ' accepted exchange.
+                If Not (DataLeng > MaxLen And (FunNum = 3 Or FunNum = 10)) Then GoTo ReadOver
                 Exit Do
             Loop
             ' Next chunk. The outer loop ends through ReadOver when the remaining DataLeng fits in
