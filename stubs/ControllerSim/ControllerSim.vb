@@ -165,9 +165,9 @@ Module ControllerSim
 
     ''' <summary>
     ''' Reply to function 9 or 10. Two callers wait for different lengths:
-    ''' Mod_WriteFont.ReadWriteDataShow (003) waits for 8 bytes for both functions: slave,
+    ''' Mod_WriteFont.ReadWriteDataShow (HEM4300RCU) waits for 8 bytes for both functions: slave,
     ''' function, the 32-bit address, CRC (it compares bytes 0, 1, 4 and 5).
-    ''' ReadWritePic (001's start-up picture and character writes) waits for 10 bytes for
+    ''' ReadWritePic (HEM4100's start-up picture and character writes) waits for 10 bytes for
     ''' function 9 (the request echoed, CRC checked) and 9 bytes for function 10 (the request up to
     ''' its count byte, then CRC).
     ''' The frames carry nothing else to tell them apart, so the target address decides:

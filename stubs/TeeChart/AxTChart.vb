@@ -1,6 +1,6 @@
 ' Stand-in for the TeeChart ActiveX chart control (AxTeeChart.AxTChart). The real control is a COM
 ' component that cannot be had on this machine (no COM), so this is a small managed WinForms
-' control, original code written only from what 003_HEM4300RCU/src/Frm_curve.vb and
+' control, original code written only from what HEM4300RCU/Frm_curve.vb and
 ' Frm_curve.Designer.vb call: it holds series of points, draws them as lines with point markers
 ' on a left and a bottom axis, draws the header and the annotation texts, maps mouse positions
 ' to values, zooms by a left-button drag while Zoom.Enable is set, and raises OnMouseDown,

@@ -1,7 +1,7 @@
 ' Stand-in for the TeeChart ActiveX chart control: the TeeChart namespace part (series, value
 ' lists, axes, header, zoom, annotation tools). The real control is a COM component that cannot
 ' be had on this machine. This is original code written only from what
-' 003_HEM4300RCU/src/Frm_curve.vb calls; it holds only those members. The control itself is
+' HEM4300RCU/Frm_curve.vb calls; it holds only those members. The control itself is
 ' AxTeeChart.AxTChart in AxTChart.vb.
 Option Strict On
 
