@@ -77,7 +77,7 @@ Public Class Frm_Sensor_Fuel
     End Sub
 
     Private Sub Linguister()
-        ' Any language other than zh_CN or zh_TW gets the English labels.
+        ' Any language other than Chinese or TW gets the English labels.
         If SmartGenHEM.Common.Language = SmartGenHEM.Common._Language.Chinese Then
             GroupBox1.Text = "燃油位传感器关联设置"
             Label1.Text = "关联传感器设置"

@@ -476,7 +476,7 @@ Partial Public Class Frm_GensState
         btn.BackColor = Color.FromArgb(50, 172, 0, 247)
     End Sub
 
-    Private Sub Frm_GenStatus_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub Frm_GensState_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
         ' Panel1 is centred while the form is wider than it. For example, a 1000-wide form with an
         ' 800-wide panel gives Left = 100. Otherwise the panel is pinned 10 pixels from the left.

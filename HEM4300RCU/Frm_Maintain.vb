@@ -14,7 +14,7 @@ Public Class Frm_Maintain
     ''' When the form is enabled again, ReadValueFlag decides the direction. If it is set, the
     ''' controls are reloaded from the table. Otherwise the controls are pushed into the table.
     ''' </summary>
-    Private Sub Frm_Alt_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+    Private Sub Frm_Maintain_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
         If Me.Enabled Then
             If ReadValueFlag Then
                 ReadValue()
@@ -25,12 +25,12 @@ Public Class Frm_Maintain
 
     End Sub
 
-    Private Sub Frm_Alt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Maintain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing writes the controls back, so edits made since the last enable are kept.
         WriteValue()
     End Sub
 
-    Private Sub Frm_Alt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Maintain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Every combo box must be filled before ReadValue runs. Setting SelectedIndex on an empty
         ' list throws, and ReadValue's catch would then skip the rest of the page.
