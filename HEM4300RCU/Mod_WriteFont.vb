@@ -1164,9 +1164,6 @@ Module Mod_WriteFont
             RecLen = 0
         Loop
 ReadOver:
-        If FunNum = 9 Or FunNum = 10 Then
-            ReadWriteDataShow = True
-        End If
 ExitPro:
         If Not ReadWriteDataShow Then
             common.ComData_Err = True
