@@ -987,8 +987,8 @@ Module InitValue_HEM4100
             InitValue_Config_Maintenance(129) = 1234
         End If
 
-        ' BackUp is written only for HEM4000. For any other model the array is left as it was, yet
-        ' it is still wrapped at the end with all 10 words.
+        ' BackUp is written only for HEM4000. For any other model the array is cleared, so no
+        ' HEM4000 defaults of an earlier call are wrapped at the end with the 10 words.
         If SmartGenHEM.Common.ModName = "HEM4000" Then
 
             '调速执行器后备
@@ -1002,6 +1002,8 @@ Module InitValue_HEM4100
             InitValue_Config_BackUp(7) = 60
             InitValue_Config_BackUp(8) = 5
             InitValue_Config_BackUp(9) = 50 'external control
+        Else
+            Array.Clear(InitValue_Config_BackUp, 0, 10)
         End If
 
         ' Every table is wrapped only after all model-dependent branches above have run, so each

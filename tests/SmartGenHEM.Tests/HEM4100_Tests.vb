@@ -179,6 +179,8 @@ Public Class HEM4100_FileTests
         ' Opened by the other model of the part: the file's model is taken, and the open page
         ' shows the file's label.
         Choose("HEM4100")
+        ' The back-up group's defaults are HEM4000's alone; HEM4100 does not keep them.
+        Assert.Equal(CUShort(0), BigConfig_BackUp.ConfigList(9).InitValue)
         Dim Page As Form = Open("Input")
         Labels(Page)(0).Text = ""
         Config_string.开关量输入口1显示字符串 = ""
