@@ -167,7 +167,7 @@ Public Class Frm_curve
 
     Private Sub SetNumsPoint_Value()
         Dim tmpIndex As Byte
-        If Curve_Type = CurveType.MPa曲线 And Curve_CommBox.SelectedIndex = 2 Then
+        If Curve_Type = CurveType.MPa曲线 And (Curve_CommBox.SelectedIndex = 2 Or Curve_CommBox.SelectedIndex = 3) Then
             For Each tmpYnum As NumericUpDown In YNums
                 tmpYnum.DecimalPlaces = 1
                 tmpYnum.Increment = 0.1
@@ -196,7 +196,7 @@ Public Class Frm_curve
             Next
 
         ElseIf Curve_Type = CurveType.水压曲线 Then
-            If PressureUnit = Pressure_Unit.MPa And Curve_CommBox.SelectedIndex = 2 Then
+            If PressureUnit = Pressure_Unit.MPa And (Curve_CommBox.SelectedIndex = 2 Or Curve_CommBox.SelectedIndex = 3) Then
                 For Each tmpYnum As NumericUpDown In YNums
                     tmpYnum.DecimalPlaces = 1
                     tmpYnum.Increment = 0.1
@@ -221,7 +221,7 @@ Public Class Frm_curve
                     XNums(tmpIndex).Value = DisCurve.Points(tmpIndex).X
                     YNums(tmpIndex).Value = DisCurve.Points(tmpIndex).Y / 10
                 Next
-            ElseIf PressureUnit = Pressure_Unit.kPa And Curve_CommBox.SelectedIndex = 2 Then
+            ElseIf PressureUnit = Pressure_Unit.kPa And (Curve_CommBox.SelectedIndex = 2 Or Curve_CommBox.SelectedIndex = 3) Then
                 For Each tmpXnum As NumericUpDown In XNums
                     tmpXnum.DecimalPlaces = 1
                     tmpXnum.Increment = 0.1
@@ -1167,7 +1167,7 @@ Public Class Frm_curve
             If Curve_Type = CurveType.MPa曲线 Or (Curve_Type = CurveType.水压曲线 And PressureUnit = Pressure_Unit.MPa) Then
                 If AxTChart1.Tools.Items(1).asAnnotation.Text = "psi" Then
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "MPa"
-                    For k = 0 To XYNums
+                    For k = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(k) = AxTChart1.Series(0).ValueLists.Items(0).Value(k)
                         ' The value is rounded to one decimal before converting psi to MPa. For
                         ' example, 145.0 psi / 14.5 * 100 / 1000 gives 1.0 MPa.
@@ -1185,7 +1185,7 @@ Public Class Frm_curve
 
                 ElseIf AxTChart1.Tools.Items(1).asAnnotation.Text = "MPa" Then
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "bar"
-                    For j = 0 To XYNums
+                    For j = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(j) = AxTChart1.Series(0).ValueLists.Items(0).Value(j)
                         ' MPa to bar is a factor of 10. For example, 1.0 MPa becomes 10 bar. The
                         ' axis margin is then 1 rather than 5.
@@ -1201,7 +1201,7 @@ Public Class Frm_curve
                     Next
                 ElseIf AxTChart1.Tools.Items(1).asAnnotation.Text = "bar" Then
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "psi"
-                    For i = 0 To XYNums
+                    For i = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         AxTChart1.Series(0).PointValue(i) = Val(Format(AxTChart1.Series(0).PointValue(i), "0.0")) * 14.5
                     Next i
@@ -1219,7 +1219,7 @@ Public Class Frm_curve
                 If AxTChart1.Tools.Items(1).asAnnotation.Text = "psi" Then
 
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "kPa"
-                    For i = 0 To XYNums
+                    For i = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         ' psi to kPa is / 14.5 * 100. For example, 145 psi becomes 1000 kPa.
                         AxTChart1.Series(0).PointValue(i) = AxTChart1.Series(0).PointValue(i) / 14.5 * 100
@@ -1234,7 +1234,7 @@ Public Class Frm_curve
                 ElseIf AxTChart1.Tools.Items(1).asAnnotation.Text = "kPa" Then
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "bar"
 
-                    For i = 0 To XYNums
+                    For i = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         AxTChart1.Series(0).PointValue(i) = AxTChart1.Series(0).PointValue(i) / 100
                     Next i
@@ -1249,7 +1249,7 @@ Public Class Frm_curve
 
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "psi"
 
-                    For i = 0 To XYNums
+                    For i = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         AxTChart1.Series(0).PointValue(i) = AxTChart1.Series(0).PointValue(i) * 14.5
                     Next i
@@ -1261,7 +1261,7 @@ Public Class Frm_curve
                     Next
                 ElseIf AxTChart1.Tools.Items(1).asAnnotation.Text = "°C" Then
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "°F"
-                    For i = 0 To XYNums
+                    For i = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         ' °C to °F is * 1.8 + 32. For example, 100 °C becomes 212 °F.
                         AxTChart1.Series(0).PointValue(i) = AxTChart1.Series(0).PointValue(i) * 1.8 + 32
@@ -1269,7 +1269,7 @@ Public Class Frm_curve
                     AxTChart1.Axis.Left.SetMinMax((AxTChart1.Axis.Left.Minimum + 1) * 1.8 + 32 - 5, AxTChart1.Axis.Left.Maximum * 1.8 + 32)
                 ElseIf AxTChart1.Tools.Items(1).asAnnotation.Text = "°F" Then
                     AxTChart1.Tools.Items(1).asAnnotation.Text = "°C"
-                    For i = 0 To XYNums
+                    For i = 0 To XYNums - 1
                         AxTChart1.Series(0).ValueLists.Items(0).Value(i) = AxTChart1.Series(0).ValueLists.Items(0).Value(i)
                         AxTChart1.Series(0).PointValue(i) = (AxTChart1.Series(0).PointValue(i) - 32) / 1.8
                     Next i

@@ -348,8 +348,10 @@ Public Class HEM4300RCU_ConfigTests
         Curve_CommBox.SelectedIndex = 1
         Curve_Caption = "MPa"
         Try
-            For Each Kind As CurveType In {CurveType.MPa曲线, CurveType.水压曲线}
-                Curve_Type = Kind
+            ' Selection 3, the voltage curve, keeps X in tenths of a volt, as the save stores it.
+            For Each Kind_ As Integer() In {New Integer() {CurveType.MPa曲线, 1}, New Integer() {CurveType.水压曲线, 1}, New Integer() {CurveType.MPa曲线, 3}, New Integer() {CurveType.水压曲线, 3}}
+                Curve_Type = CType(Kind_(0), CurveType)
+                Curve_CommBox.SelectedIndex = Kind_(1)
                 PressureUnit = Pressure_Unit.MPa
                 ' Sensor 2, 3 and 4 hold different curves; sensor 3 is the one these save to.
                 For Each N As Integer In {2, 3, 4}
@@ -362,6 +364,7 @@ Public Class HEM4300RCU_ConfigTests
                 Using Dialog As New Frm_curve
                     Dialog.ShowDialog()
                 End Using
+                Assert.Equal(Enumerable.Range(0, 8).Select(Function(i) CUShort(10 * i + 5)), BigConfig_Sensor.ConfigList.Skip(124).Take(8).Select(Function(C) C.IndataValue))
                 Assert.Equal(Enumerable.Range(30, 8).Select(Function(Y) CUShort(Y)), BigConfig_Sensor.ConfigList.Skip(132).Take(8).Select(Function(C) C.IndataValue))
             Next
         Finally
